@@ -1,0 +1,21 @@
+''' <summary>
+''' All values are strings, including stock, quantities and cost, so callers must parse them before
+''' doing any arithmetic.
+''' </summary>
+Class detail_preorder
+
+    Public Property id_produk As String
+    Public Property nama_produk As String
+    Public Property id_satuan As String
+    Public Property nama_satuan As String
+    Public Property jenis_produk As String
+    Public Property stok_produk As String
+    Public Property qty_kemasan As String
+    Public Property qty As String
+    Public Property acc_qty As String
+    Public Property acc_keterangan As String
+    Public Property harga_pokok_produksi As String 'langsung simpan total hpp nya disini jadi jika satuannya kg atau liter harga totalnya bukan per kg/liternya
+    Public Property id_pegawai_req As String
+    Public Property nama_pegawai_req As String
+
+End Class
