@@ -54,7 +54,7 @@ Public Class Form_in_transaksi
                                 For Each data As Penjualan In listData
                                     ' Values go in the column order set in createtable, so
                                     ' changing either means changing both.
-                                    table.Rows.Add(values:={data.id_penjualan, data.nomor_nota, Convert.ToDateTime(data.tanggal_transaksi), data.id_customer, data.nama_customer, Convert.ToDateTime(data.jatuh_tempo), data.sisa_kredit})
+                                    table.Rows.Add({data.id_penjualan, data.nomor_nota, Convert.ToDateTime(data.tanggal_transaksi), data.id_customer, data.nama_customer, Convert.ToDateTime(data.jatuh_tempo), data.sisa_kredit})
                                 Next
                                 GridControl1.DataSource = table
                         End Select

@@ -145,7 +145,7 @@ Public Class Form_input_penjualan
                 row.Item("qty") = Convert.ToString(f.TextEdit2.Text.Replace(",", "."))
                 db_temp.Rows.Add(row)
 
-                pdata = "id_outlet=" + id_outlet
+                pdata = "id_outlet=" + base_api.id_outlet
                 ' The DataTable serializes as a JSON array of objects with string id_produk and
                 ' qty fields, one per cart line.
                 pdata += "&detail_produk=" + JsonConvert.SerializeObject(db_temp)
@@ -313,7 +313,7 @@ Public Class Form_input_penjualan
             row.Item("id_produk") = row1.Rows(0)(0).ToString()
             row.Item("qty") = row1.Rows(0)(1).ToString()
             db_temp.Rows.Add(row)
-            pdata = "id_outlet=" + id_outlet
+            pdata = "id_outlet=" + base_api.id_outlet
             pdata += "&detail_produk=" + JsonConvert.SerializeObject(db_temp)
             pdata += "&token=" + token
             Console.WriteLine(pdata)
@@ -418,7 +418,7 @@ Public Class Form_input_penjualan
                     db_temp.Rows.Add(dr_temp)
                 Next
 
-                pdata = "id_outlet=" + id_outlet
+                pdata = "id_outlet=" + base_api.id_outlet
                 pdata += "&detail_produk=" + JsonConvert.SerializeObject(db_temp)
                 pdata += "&token=" + token
                 Console.WriteLine(pdata)

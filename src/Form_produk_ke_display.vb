@@ -60,7 +60,7 @@ Public Class form_produk_ke_display
                 pdata &= "&expiry_date=" & Format(Convert.ToDateTime(dtexpired_date.EditValue), "yyyy-MM-dd")
                 pdata &= "&qty=" & tbqty.Text
                 pdata &= "&token=" & token
-                pdata &= "&id_outlet=" & id_outlet
+                pdata &= "&id_outlet=" & base_api.id_outlet
                 pdata &= "&id_pegawai=" & id_user
                 Dim postjson = baseUrlCRUD("etalase/produk_ke_display", pdata, "POST")
                 If sukses Then
@@ -92,7 +92,7 @@ Public Class form_produk_ke_display
                 pdata &= "&expiry_date=" & Format(Convert.ToDateTime(dtexpired_date.EditValue), "yyyy-MM-dd")
                 pdata &= "&qty=" & tbqty.Text
                 pdata &= "&token=" & token
-                pdata &= "&id_outlet=" & id_outlet
+                pdata &= "&id_outlet=" & base_api.id_outlet
                 pdata &= "&id_pegawai=" & id_user
                 Dim postjson = baseUrlCRUD("etalase/produk_ke_etalase", pdata, "POST")
                 If sukses Then

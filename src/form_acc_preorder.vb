@@ -16,7 +16,7 @@ Public Class form_acc_preorder
             GridControl1.DataSource = Nothing
             pdata = "id_preorder=" & id_preorder
             pdata += "&id_pegawai="
-            pdata += "&id_outlet=" & id_outlet
+            pdata += "&id_outlet=" & base_api.id_outlet
             pdata += "&token=" & token
             Dim Obj As JObject = baseUrlCRUD("pembelian/preorder/detail", pdata, "GET")
             If sukses Then

@@ -30,7 +30,7 @@ Public Class form_atur_expired
             GridControl1.DataSource = Nothing
             pdata = "kata_kunci="
             pdata &= "&token=" & token
-            pdata &= "&id_outlet=" & id_outlet
+            pdata &= "&id_outlet=" & base_api.id_outlet
             Dim respon As JObject = baseUrlCRUD("produk/list_need_ed", pdata, "GET")
             If sukses = True Then
                 token = respon("token").ToString
@@ -111,7 +111,7 @@ Public Class form_atur_expired
             pdata &= "&qty=" & qty_value
             ' Only the date part is sent; the time is dropped.
             pdata &= "&expiry_date=" & Format(expiry_date, "yyyy-MM-dd")
-            pdata &= "&id_outlet=" & id_outlet
+            pdata &= "&id_outlet=" & base_api.id_outlet
             pdata &= "&token=" & token
             Dim respon As JObject = baseUrlCRUD("produk/set_ed", pdata, "POST")
             If sukses = True Then

@@ -66,7 +66,7 @@ Partial Public Class form_beranda
             ' earlier list.
             GridControl1.DataSource = Nothing
             pdata = "katakunci=" & katakunci
-            pdata = pdata & "&id_outlet=" & id_outlet
+            pdata = pdata & "&id_outlet=" & base_api.id_outlet
             pdata = pdata & "&id_kota=" & id_kota
             ' The token is sent with every request and is replaced by the one each successful
             ' response returns.

@@ -19,7 +19,7 @@ Partial Public Class form_beranda
         pdata = "id_produk=" & id_produk
         pdata &= "&id_display=" & id_display
         pdata &= "&token=" & token
-        pdata &= "&id_outlet=" & id_outlet
+        pdata &= "&id_outlet=" & base_api.id_outlet
 
         Dim obj As JObject = baseUrlCRUD("etalase/list_produk_display", pdata, "GET")
 
@@ -68,7 +68,7 @@ Partial Public Class form_beranda
             pdata &= "&id_etalase=" & id_etalase
             pdata &= "&expiry_date=" & expiry_date
             pdata &= "&token=" & token
-            pdata &= "&id_outlet=" & id_outlet
+            pdata &= "&id_outlet=" & base_api.id_outlet
 
             Dim obj As JObject = baseUrlCRUD("etalase/list_produk", pdata, "GET")
 
@@ -117,7 +117,7 @@ Partial Public Class form_beranda
             pdata &= "&pagination_number=" & pagination_number
             pdata &= "&display_only=" & display_only
             pdata &= "&token=" & token
-            pdata &= "&id_outlet=" & id_outlet
+            pdata &= "&id_outlet=" & base_api.id_outlet
 
             Dim obj As JObject = baseUrlCRUD("produk/list", pdata, "GET")
 

@@ -250,7 +250,7 @@ Partial Public Class form_beranda
                 pdata = ""
                 pdata = "id=" & Convert.ToString(GridView36.GetRowCellValue(GridView36.FocusedRowHandle, "id_produk"))
                 pdata &= "&id_pegawai=" & id_user
-                pdata &= "&id_outlet=" & id_outlet
+                pdata &= "&id_outlet=" & base_api.id_outlet
                 pdata &= "&token=" & token
 
                 Dim json As Newtonsoft.Json.Linq.JObject = baseUrlCRUD("produk/delete", pdata, "POST")

@@ -59,7 +59,7 @@ Partial Class form_beranda
                                 tableDaftarPiutang.Rows.Add(row.id_penjualan, row.nomor_nota, Convert.ToDateTime(row.tanggal_transaksi), row.nama_customer, row.total_kredit, row.sisa_kredit, Convert.ToDateTime(row.jatuh_tempo), row.id_customer)
                             Next
                             table_dump.Clear()
-                            For x = 0 To tableDaftarPiutang.Rows.Count - 1
+                            For x As Integer = 0 To tableDaftarPiutang.Rows.Count - 1
                                 If status = "1" Then
                                     ' status "1" keeps only sales that were on credit and have
                                     ' nothing left to pay. Both values are compared as text, not

@@ -60,7 +60,7 @@ Public Class form_customer
                 pdata = pdata + "&alamat=" + tbalamat.Text
                 pdata = pdata + "&no_telp=" + tbnotelpon.Text
                 pdata = pdata + "&token=" + base_api.token
-                pdata = pdata + "&id_outlet=" + id_outlet
+                pdata = pdata + "&id_outlet=" + base_api.id_outlet
                 json = baseUrlCRUD("customer/input", pdata, "POST")
                 If base_api.sukses Then
                     ' The token is replaced on every answered request, before the success flag is
@@ -91,7 +91,7 @@ Public Class form_customer
                 pdata = pdata + "&alamat=" + tbalamat.Text
                 pdata = pdata + "&no_telp=" + tbnotelpon.Text
                 pdata = pdata + "&token=" + base_api.token
-                pdata = pdata + "&id_outlet=" + id_outlet
+                pdata = pdata + "&id_outlet=" + base_api.id_outlet
                 json = baseUrlCRUD("customer/edit", pdata, "POST")
                 If base_api.sukses Then
                     base_api.token = json("token").ToString

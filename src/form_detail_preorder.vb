@@ -22,7 +22,7 @@ Public Class form_detail_preorder
             Dim array As List(Of JToken)
             pdata = "id_preorder=" + id_preorder
             pdata = pdata + "&id_pegawai="
-            pdata = pdata + "&id_outlet=" + id_outlet
+            pdata = pdata + "&id_outlet=" + base_api.id_outlet
             pdata = pdata + "&token=" + token
             json = baseUrlCRUD("pembelian/preorder/detail", pdata, "GET")
             If sukses Then

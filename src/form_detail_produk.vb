@@ -132,7 +132,7 @@ Public Class form_detail_produk
             pdata = pdata & "&id_pegawai=" & id_user
             ' This holds one JSON entry per unit row. qty carries the row's qty_kemasan.
             pdata = pdata & "&harga_jual_grosir=" & JsonConvert.SerializeObject(ListHarga)
-            pdata = pdata & "&id_outlet=" & id_outlet
+            pdata = pdata & "&id_outlet=" & base_api.id_outlet
             pdata = pdata & "&token=" & token
             ' The token is stripped before the data is written to the console and the XML log.
             Dim pdataLog As String = pdata.Replace("&token=" & token, "")
@@ -219,7 +219,7 @@ Public Class form_detail_produk
             pdata &= "&available_only="
             pdata &= "&for_kasir="
             pdata = pdata & "&token=" & token
-            pdata = pdata & "&id_outlet=" & id_outlet
+            pdata = pdata & "&id_outlet=" & base_api.id_outlet
             Dim json As New JObject
             json = baseUrlCRUD("produk/detail", pdata, "GET")
             If sukses = True Then

@@ -63,7 +63,7 @@ Public Class form_display_ke_etalase
                 pdata &= "&expiry_date=" & Format(Convert.ToDateTime(dtexpired_date.EditValue), "yyyy-MM-dd")
                 pdata &= "&qty=" & tbqty.Text
                 pdata &= "&token=" & token
-                pdata &= "&id_outlet=" & id_outlet
+                pdata &= "&id_outlet=" & base_api.id_outlet
                 pdata &= "&id_pegawai=" & id_user
                 Dim json_object As JObject = baseUrlCRUD("etalase/display_ke_etalase", pdata, "POST")
                 If sukses Then
@@ -95,7 +95,7 @@ Public Class form_display_ke_etalase
                 pdata &= "&expiry_date=" & Format(Convert.ToDateTime(dtexpired_date.EditValue), "yyyy-MM-dd")
                 pdata &= "&qty=" & tbqty.Text
                 pdata &= "&token=" & token
-                pdata &= "&id_outlet=" & id_outlet
+                pdata &= "&id_outlet=" & base_api.id_outlet
                 pdata &= "&id_pegawai=" & id_user
                 Dim json_object As JObject = baseUrlCRUD("etalase/etalase_ke_display", pdata, "POST")
                 If sukses Then

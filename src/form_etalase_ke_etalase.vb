@@ -41,7 +41,7 @@ Public Class form_etalase_ke_etalase
 
             pdata = pdata & "&qty=" & tbqty.Text
             pdata = pdata & "&token=" & token
-            pdata = pdata & "&id_outlet=" & id_outlet
+            pdata = pdata & "&id_outlet=" & base_api.id_outlet
             pdata = pdata & "&id_pegawai=" & id_user
 
             Dim jstr As JObject = baseUrlCRUD("etalase/etalase_ke_etalase", pdata, "POST")

@@ -152,7 +152,7 @@ Public Class form_konversi_produksi
         pdata = pdata & "&bahan_operasional=" & Newtonsoft.Json.JsonConvert.SerializeObject(listObj_loop)
 
         pdata = pdata & "&id_pegawai=" & id_user
-        pdata = pdata & "&id_outlet=" & id_outlet
+        pdata = pdata & "&id_outlet=" & base_api.id_outlet
         pdata = pdata & "&token=" & token
 
 

@@ -42,7 +42,7 @@ Public Class form_list_preorder
             pdata &= "&acc_only=" & If(is_acc, "1", If(is_done_force, "1", If(is_order, "1", "")))
             pdata &= "&start_date=" & start_date
             pdata &= "&end_date=" & end_date
-            pdata &= "&id_outlet=" & id_outlet
+            pdata &= "&id_outlet=" & base_api.id_outlet
             pdata &= "&token=" & token
 
             Dim json = baseUrlCRUD("pembelian/preorder/list", pdata, "GET")

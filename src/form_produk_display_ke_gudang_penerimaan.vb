@@ -50,7 +50,7 @@ Public Class form_produk_display_ke_gudang_penerimaan
             pdata = pdata & "&expiry_date=" & If(is_display, "", Format(Convert.ToDateTime(dtexpired_date.EditValue), "yyyy-MM-dd"))
             pdata = pdata & "&qty=" & tbqty.Text
             pdata = pdata & "&token=" & token
-            pdata = pdata & "&id_outlet=" & id_outlet
+            pdata = pdata & "&id_outlet=" & base_api.id_outlet
             pdata = pdata & "&id_pegawai=" & id_user
 
             Dim jO As Newtonsoft.Json.Linq.JObject = baseUrlCRUD("etalase/etalase_atau_display_ke_gudang_penerimaan", pdata, "POST")

@@ -26,7 +26,7 @@ Public Class form_produk_gudang_penerimaan
             pdata += "&id_produk="
             pdata += "&id_satuan="
             pdata += "&kata_kunci="
-            pdata += "&id_outlet=" & id_outlet
+            pdata += "&id_outlet=" & base_api.id_outlet
             pdata += "&token=" & token
 
             Dim jsonDoc As JObject = baseUrlCRUD("produk/list_ed", pdata, "GET")

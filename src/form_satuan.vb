@@ -9,7 +9,7 @@ Public Class form_satuan
         ' The grid stays unbound if the request fails or the response has no "data" property.
         GridControl1.DataSource = Nothing
 
-        pdata = "id_outlet=" & id_outlet
+        pdata = "id_outlet=" & base_api.id_outlet
         pdata = pdata & "&token=" & token
 
         Dim readData As JObject = baseUrlCRUD("produk/satuan/list", pdata, "GET")
@@ -94,7 +94,7 @@ Public Class form_satuan
                 pdata = pdata & "&is_paten=" & If(is_paten, "1", "0")
                 ' qty is sent only for fixed-quantity units, otherwise it is empty.
                 pdata = pdata & "&qty=" & If(is_paten, qty, "")
-                pdata = pdata & "&id_outlet=" & id_outlet
+                pdata = pdata & "&id_outlet=" & base_api.id_outlet
                 pdata = pdata & "&token=" & token
 
                 readData = baseUrlCRUD("produk/satuan/input", pdata, "POST")

@@ -50,7 +50,7 @@ Public Class form_stok_opname
             pdata = pdata & "&keterangan=" & tbketerangan.Text
             pdata = pdata & "&id_pegawai=" & id_user
             pdata = pdata & "&token=" & token
-            pdata = pdata & "&id_outlet=" & id_outlet
+            pdata = pdata & "&id_outlet=" & base_api.id_outlet
             ' Mask the token in the copy used for the console and the local log, so the session
             ' token is never written out by either.
             Dim logdata As String = pdata.Replace("&token=" & token, "&token=***")

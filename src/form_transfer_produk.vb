@@ -85,7 +85,7 @@ Public Class form_transfer_produk
         Try
             Dim listPack = New List(Of Produk_Transfer)
 
-            For x = 0 To GridView2.RowCount - 1
+            For x As Integer = 0 To GridView2.RowCount - 1
                 Dim pack As New Produk_Transfer
                 pack.id_satuan_fr = GridView2.GetRowCellValue(x, "id_satuan").ToString
                 pack.id_produk_fr = GridView2.GetRowCellValue(x, "id_produk").ToString
@@ -103,7 +103,7 @@ Public Class form_transfer_produk
             ' list_produk carries the JSON array of Produk_Transfer rows.
             pdata = pdata + "&list_produk=" + JsonConvert.SerializeObject(listPack)
             pdata = pdata + "&id_pegawai=" + id_user
-            pdata = pdata + "&id_outlet=" + id_outlet
+            pdata = pdata + "&id_outlet=" + base_api.id_outlet
             ' The copy is taken before the token is appended, so the console line and the XML log
             ' never contain the token.
             Dim logData As String = pdata
