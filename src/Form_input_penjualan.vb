@@ -578,20 +578,15 @@ Public Class Form_input_penjualan
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim ftr As New Form_Tutup_kas
-        If ftr.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Me.Close()
-        End If
+        ' FormClosing asks for the till closing.
+        Me.Close()
     End Sub
 
     Private Sub Form_input_penjualan_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' For KASIR, closing this form opens the till-closing dialog. e.Cancel is never set, so
-        ' cancelling that dialog does not stop the form from closing.
+        ' For KASIR, closing this form opens the till-closing dialog; only OK lets it close.
         If jabatan = "KASIR" Then
             Dim ftr As New Form_Tutup_kas
-            If ftr.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Me.Close()
-            End If
+            e.Cancel = ftr.ShowDialog <> Windows.Forms.DialogResult.OK
         End If
     End Sub
 End Class

@@ -1,3 +1,4 @@
+Imports Produk_retur_penjualan = Penjualanretail_lorvetor.Produk_Retur
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraEditors.Controls

@@ -37,8 +37,7 @@ Namespace DevExpress.XtraWaitForm
         Inherits DevExpress.XtraEditors.XtraForm
 
         Public Sub New()
-            FormBorderStyle = FormBorderStyle.FixedSingle
-            ControlBox = False
+            FormBorderStyle = FormBorderStyle.None
             ShowInTaskbar = False
             StartPosition = FormStartPosition.CenterScreen
             TopMost = True

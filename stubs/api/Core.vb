@@ -11,7 +11,7 @@ Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 
-<AttributeUsage(AttributeTargets.Method)>
+<AttributeUsage(AttributeTargets.Method, AllowMultiple:=True)>
 Public Class RouteAttribute
     Inherits Attribute
     Public ReadOnly Path As String
@@ -209,8 +209,9 @@ Public Module Server
         ConnStr = New MySqlConnectionStringBuilder(cs) With {.SslMode = MySqlSslMode.None, .CharacterSet = "utf8mb4", .TreatTinyAsBoolean = False, .ConvertZeroDateTime = True}.ConnectionString
         For Each t In Assembly.GetExecutingAssembly().GetTypes()
             For Each m In t.GetMethods(BindingFlags.Public Or BindingFlags.Static)
-                Dim a = m.GetCustomAttribute(Of RouteAttribute)()
-                If a IsNot Nothing Then Routes(a.Path.Trim("/"c)) = m
+                For Each a In m.GetCustomAttributes(Of RouteAttribute)()
+                    Routes(a.Path.Trim("/"c)) = m
+                Next
             Next
         Next
         Dim basePath = New Uri(prefix).AbsolutePath
