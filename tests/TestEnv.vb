@@ -54,7 +54,7 @@ Public Module TestEnv
             If h.Value Is Nothing Then Continue For
             seen.Add(f)
             handlers.Remove(h)
-            h.Value(f)
+            h.Value.Invoke(f)
         Next
     End Sub
 End Module

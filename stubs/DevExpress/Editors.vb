@@ -387,6 +387,13 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Overridable Property [ReadOnly] As Boolean
+            Get
+                Return Not Inner.Enabled
+            End Get
+            Set(value As Boolean)
+                Inner.Enabled = Not value
+            End Set
+        End Property
 
         Public Overrides Property Text As String
             Get
@@ -462,15 +469,6 @@ Namespace DevExpress.XtraEditors
             Box.Checked = Not IsDBNull(Current) AndAlso Current IsNot Nothing AndAlso Convert.ToBoolean(Current)
         End Sub
 
-        Public Overrides Property [ReadOnly] As Boolean
-            Get
-                Return Not Box.Enabled
-            End Get
-            Set(value As Boolean)
-                Box.Enabled = Not value
-            End Set
-        End Property
-
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             If Properties.Caption IsNot Nothing Then Box.Text = Properties.Caption
@@ -528,15 +526,6 @@ Namespace DevExpress.XtraEditors
             If i >= 0 Then Box.SelectedIndex = i Else Box.SelectedIndex = -1 : Box.Text = Convert.ToString(Current)
         End Sub
 
-        Public Overrides Property [ReadOnly] As Boolean
-            Get
-                Return Not Box.Enabled
-            End Get
-            Set(value As Boolean)
-                Box.Enabled = Not value
-            End Set
-        End Property
-
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             Sync()
@@ -557,15 +546,6 @@ Namespace DevExpress.XtraEditors
                                              Box.CustomFormat = "dd/MM/yyyy"
                                          End Sub
         End Sub
-
-        Public Overrides Property [ReadOnly] As Boolean
-            Get
-                Return Not Box.Enabled
-            End Get
-            Set(value As Boolean)
-                Box.Enabled = Not value
-            End Set
-        End Property
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
