@@ -39,6 +39,7 @@ Module base_api
                     End Using
                     Dim response As HttpWebResponse = request.GetResponse
                     Dim responsestring As String = New StreamReader(response.GetResponseStream).ReadToEnd
+                    response.Close()
                     Console.WriteLine(pdata)
                     Console.WriteLine(responsestring.ToString)
                     o = JObject.Parse(responsestring.ToString)
@@ -49,6 +50,7 @@ Module base_api
                     Dim response As HttpWebResponse = request.GetResponse()
                     responsereader = New StreamReader(response.GetResponseStream())
                     o = JsonConvert.DeserializeObject(responsereader.ReadToEnd())
+                    response.Close()
             End Select
 
             sukses = True

@@ -472,7 +472,7 @@ Public Class form_tambah_pembelian
 
     Private Sub tbpenggunaandeposit_EditValueChanged(sender As Object, e As EventArgs) Handles tbpenggunaandeposit.EditValueChanged
 
-        Dim gunadepo As Decimal = Convert.ToDecimal(If(tbpenggunaandeposit.Text = "", "0", tbdeposit.Text))
+        Dim gunadepo As Decimal = Convert.ToDecimal(If(tbpenggunaandeposit.Text = "", "0", tbpenggunaandeposit.Text))
         If gunadepo > Convert.ToDecimal(tbdeposit.Text) Then
             MsgBox("Maaf, deposit supplier kurang", MsgBoxStyle.Critical, "Informasi")
             Return

@@ -307,10 +307,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As New AppearanceObject
     End Class
 
-    Public Class BaseControl
-        Inherits Control
-    End Class
-
     Public Class LabelControl
         Inherits Label
         Public ReadOnly Property Appearance As New AppearanceObject
@@ -331,7 +327,7 @@ Namespace DevExpress.XtraEditors
 
     ' An editor: a WinForms control (Inner) fills it; EditValue is the value, Inner shows it.
     Public MustInherit Class BaseEdit
-        Inherits BaseControl
+        Inherits Control
         Private Shared ReadOnly Errors As New ErrorProvider()
         Protected Inner As Control
         Protected Current As Object
@@ -466,7 +462,8 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overrides Sub ShowValue()
-            Box.Checked = Not IsDBNull(Current) AndAlso Current IsNot Nothing AndAlso Convert.ToBoolean(Current)
+            Dim text = Convert.ToString(Current).ToLower()
+            Box.Checked = text = "true" OrElse text = "1"
         End Sub
 
         Protected Overrides Sub OnCreateControl()

@@ -45,7 +45,8 @@ Namespace DevExpress.XtraGrid
         Friend Const InvalidRowHandle As Integer = -2147483648
         Friend ReadOnly Grid As New DataGridView() With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False,
             .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersWidth = 24,
-            .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .BackgroundColor = SystemColors.Window}
+            .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .BackgroundColor = SystemColors.Window,
+            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
         Friend ReadOnly NewRowBar As New LinkLabel() With {.Dock = DockStyle.Top, .Height = 20, .Visible = False,
             .Text = "Klik di sini untuk menambah baris baru"}
         Private _view As BaseView, _source As Object
@@ -422,7 +423,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 col.DataPropertyName = c.FieldName
                 col.HeaderText = If(c.Caption, c.FieldName)
                 col.Tag = c
-                If c.Width > 0 Then col.Width = c.Width
+                If c.Width > 0 Then col.FillWeight = c.Width
                 col.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse TypeOf c.ColumnEdit Is RepositoryItemLookUpEditBase OrElse (c.ColumnEdit IsNot Nothing AndAlso c.ColumnEdit.ReadOnly)
                 col.DefaultCellStyle.Format = c.DisplayFormat.FormatString
                 g.Columns.Add(col)
