@@ -1002,7 +1002,7 @@ Partial Class form_beranda
         Me.Button22.Name = "Button22"
         Me.Button22.Size = New System.Drawing.Size(174, 52)
         Me.Button22.TabIndex = 0
-        Me.Button22.Text = "Tambah (F1)"
+        Me.Button22.Text = "Tambah"
         Me.Button22.UseVisualStyleBackColor = False
         '
         'Tabreturpenjualan
@@ -1179,7 +1179,7 @@ Partial Class form_beranda
         Me.Button30.Name = "Button30"
         Me.Button30.Size = New System.Drawing.Size(154, 52)
         Me.Button30.TabIndex = 0
-        Me.Button30.Text = "Tambah (F1)"
+        Me.Button30.Text = "Tambah"
         Me.Button30.UseVisualStyleBackColor = False
         Me.TableLayoutPanel23.ColumnCount = 2
         Me.TableLayoutPanel23.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 284.0!))

@@ -6,7 +6,6 @@ Public Class form_login
     Private Sub btnlogin_Click(sender As Object, e As EventArgs) Handles btnlogin.Click
         If tbusername.Text = "" Or tbpassword.Text = "" Then
             MsgBox("Username dan password harus diisi", MsgBoxStyle.Exclamation, "Informasi")
-            tbusername.Select()
             Exit Sub
         End If
         Try

@@ -15,6 +15,11 @@ Public Class MasterApiTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
+    ' Clicked after the dialog handler returns, so the message box it opens can be answered.
+    Private Shared Sub Click(f As Form, name As String)
+        f.BeginInvoke(New Action(Sub() Find(f, name).PerformClick()))
+    End Sub
+
     Private Shared Function NewKota() As String
         Dim nama = Uniq("Kota")
         Post("kota/input", "nama=" & nama & "&provinsi=Jawa Timur")
@@ -47,7 +52,7 @@ Public Class MasterApiTests
                                                Find(f, "searchkota").EditValue = kota
                                                Find(f, "tbalamat").Text = "Jl. Mawar 1"
                                                Find(f, "tbnotelpon").Text = "08123"
-                                               Find(f, "Button2").PerformClick()
+                                               Click(f, "Button2")
                                            End Sub)
         Assert.Equal(DialogResult.OK, New form_customer().ShowDialog())
         Dim row = Customer(nama)
@@ -66,7 +71,7 @@ Public Class MasterApiTests
                                                Find(f, "tbnamacustomer").Text = nama & "B"
                                                Find(f, "tbalamat").Text = "Jl. B"
                                                Find(f, "tbnotelpon").Text = "082"
-                                               Find(f, "Button2").PerformClick()
+                                               Click(f, "Button2")
                                            End Sub)
         Assert.Equal(DialogResult.OK, New form_customer With {.is_new = False, .id_customer = id, .id_kota = kota}.ShowDialog())
         Dim row = Customer(nama & "B")
@@ -88,7 +93,7 @@ Public Class MasterApiTests
                                                           Find(f, "searchkota").EditValue = kota
                                                           Find(f, "tbalamat").Text = "Jl. C"
                                                           Find(f, "tbnomortelpon").Text = "0341"
-                                                          Find(f, "Button2").PerformClick()
+                                                          Click(f, "Button2")
                                                       End Sub)
             Assert.Equal(DialogResult.OK, form.ShowDialog())
         Next

@@ -37,7 +37,7 @@ Public Class PembelianTests
         Dim kota = Post("kota/input", "nama=" & Uniq("Kota") & "&provinsi=Jawa Timur")("data").ToString
         Dim sup = Post("supplier/input", "nama=" & Uniq("Sup") & "&limit_jatuh_tempo=30&id_kota=" & kota & "&alamat=Jl. C&no_telp=0341")("data").ToString
         Dim sat = Post("produk/satuan/input", "nama=" & Uniq("DUS") & "&qty=&is_paten=0")("data").ToString
-        Dim prod = Post("produk/input", "nama=" & Uniq("Gula") & "&barcode=" & Uniq("") & "&jenis_produk=PRODUK&id_kategori=&harga_pokok_produksi=0&is_available=1" &
+        Dim prod = Post("produk/input", "nama=" & Uniq("Gula") & "&barcode=" & Uniq("") & "&jenis_produk=PRODUK&id_kategori=0&harga_pokok_produksi=0&is_available=1" &
                         "&harga_jual_grosir=[{""id_satuan"":""" & sat & """,""qty"":""1"",""harga_jual"":""20000"",""minimum_stok"":""0""}]&id_outlet=1")("data")("id_produk").ToString
         Return {sup, prod, sat}
     End Function

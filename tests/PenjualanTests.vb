@@ -25,6 +25,12 @@ Public Class PenjualanTests
         Return o.GetType().GetProperty(name, Any).GetValue(o)
     End Function
 
+    ' TestEnv.OnDialog, the handler run from the form's message loop: under Mono the test timer does not
+    ' tick while its own handler runs, so a message box the handler opens would never be answered.
+    Private Shared Sub OnDialog(Of T As Form)(handler As Action(Of T))
+        TestEnv.OnDialog(Of T)(Sub(f) f.BeginInvoke(New MethodInvoker(Sub() handler(f))))
+    End Sub
+
     Private Shared Sub Run(o As Object, handler As String, Optional sender As Object = Nothing, Optional e As EventArgs = Nothing)
         o.GetType().GetMethod(handler, Any).Invoke(o, {sender, If(e, EventArgs.Empty)})
     End Sub
@@ -32,7 +38,7 @@ Public Class PenjualanTests
     ' A product sold at 3000 a piece whose 10 opening pieces stand on a new display; returns (id_produk, id_satuan).
     Private Shared Function Produk() As String()
         Dim satuan = Post("produk/satuan/input", "nama=" & Uniq("S"))("data").ToString
-        Dim id = Post("produk/input", "nama=" & Uniq("Prd") & "&barcode=" & Uniq("") & "&jenis_produk=PRODUK&harga_pokok_produksi=2000&is_available=1&stok_awal_id_satuan=" & satuan &
+        Dim id = Post("produk/input", "nama=" & Uniq("Prd") & "&barcode=" & Uniq("") & "&jenis_produk=PRODUK&id_kategori=0&harga_pokok_produksi=2000&is_available=1&stok_awal_id_satuan=" & satuan &
                       "&stok_awal_qty=10&harga_jual_grosir=[{""id_satuan"":""" & satuan & """,""qty"":""1"",""harga_jual"":""3000"",""minimum_stok"":""0""}]")("data")("id_produk").ToString
         Post("etalase/produk_ke_display", "id_produk=" & id & "&id_satuan=" & satuan & "&qty=10&id_display=" & Post("gudang/input_display", "nama=" & Uniq("D"))("data").ToString)
         Return {id, satuan}
@@ -55,8 +61,8 @@ Public Class PenjualanTests
     ' At the till: a member buys 3 pieces (after "abc" is refused as a quantity) and pays 5000 cash of 9000.
     Private Shared Function Jual(p As String(), id_customer As String) As List(Of String)
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        TestEnv.OnDialog(Of Form_input_penjualan)(Sub(f)
-                                                      TestEnv.OnDialog(Of Form_in_produk_penjualan)(Sub(d)
+        OnDialog(Of Form_input_penjualan)(Sub(f)
+                                                      OnDialog(Of Form_in_produk_penjualan)(Sub(d)
                                                                                                         Find(d, "SearchLookUpEdit1").EditValue = p(0)
                                                                                                         Find(d, "TextEdit2").Text = "abc"
                                                                                                         Find(d, "Button2").PerformClick()
@@ -66,8 +72,8 @@ Public Class PenjualanTests
                                                                                                     End Sub)
                                                       Run(f, "Button3_Click")
                                                       Find(f, "SearchMember").EditValue = id_customer
-                                                      TestEnv.OnDialog(Of ReportPreviewForm)(Sub(r) r.Close())
-                                                      TestEnv.OnDialog(Of FormBayar)(Sub(b)
+                                                      OnDialog(Of ReportPreviewForm)(Sub(r) r.Close())
+                                                      OnDialog(Of FormBayar)(Sub(b)
                                                                                          Find(b, "Txtbayar").Text = "5000"
                                                                                          Find(b, "txtjatuhtempo").Text = "14"
                                                                                          Find(b, "btnsimpan").PerformClick()
@@ -100,7 +106,7 @@ Public Class PenjualanTests
         cart.Columns.Add("qty")
         cart.Rows.Add(p(0), "2.00")
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        TestEnv.OnDialog(Of FormBayar)(Sub(f)
+        OnDialog(Of FormBayar)(Sub(f)
                                            Find(f, "Txtbayar").Text = "1000"
                                            Find(f, "btnsimpan").PerformClick()
                                            f.Close()
@@ -120,7 +126,7 @@ Public Class PenjualanTests
         Jual(Produk(), c)
         Dim nota = Sale(c)("nomor_nota").ToString
         Dim lines As Integer = 0, qty As Object = Nothing, bayar As String = ""
-        TestEnv.OnDialog(Of Form_Detail_penjualan)(Sub(f)
+        OnDialog(Of Form_Detail_penjualan)(Sub(f)
                                                        lines = M(f, "GridView1").RowCount
                                                        qty = M(f, "GridView1").GetRowCellValue(0, "qty")
                                                        bayar = Find(f, "TextEdit4").Text
@@ -147,8 +153,8 @@ Public Class PenjualanTests
         Jual(p, c)
         Dim id = Sale(c)("id_penjualan").ToString
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        TestEnv.OnDialog(Of form_pilih_produk_etalase_display)(Sub(f) Run(f, "GridView31_DoubleClick"))
-        TestEnv.OnDialog(Of form_input_retur_penjualan)(Sub(f)
+        OnDialog(Of form_pilih_produk_etalase_display)(Sub(f) Run(f, "GridView31_DoubleClick"))
+        OnDialog(Of form_input_retur_penjualan)(Sub(f)
                                                             Run(f, "GridControl2_DoubleClick")
                                                             Dim view = M(f, "GridView1")
                                                             view.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "qty_retur", "5")
@@ -165,7 +171,7 @@ Public Class PenjualanTests
         Assert.Equal("0", Sale(c)("sisa_kredit").ToString)
 
         Dim rows As DataTable = Nothing
-        TestEnv.OnDialog(Of Form_Detail_retur_penjualan)(Sub(f)
+        OnDialog(Of Form_Detail_retur_penjualan)(Sub(f)
                                                              rows = M(f, "GridControl1").DataSource
                                                              f.Close()
                                                          End Sub)
@@ -188,7 +194,7 @@ Public Class PenjualanTests
         Dim s = Sale(c)
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
         Dim paid As Integer = 0
-        TestEnv.OnDialog(Of form_input_piutang)(Sub(f)
+        OnDialog(Of form_input_piutang)(Sub(f)
                                                     Find(f, "Txtbayar").Text = "2000"
                                                     Find(f, "CheckEdit2").Checked = True
                                                     Find(f, "Button3").PerformClick()
@@ -214,10 +220,10 @@ Public Class PenjualanTests
     Public Sub PromoAddChangeDeleteAndItsPriceApplied()
         Dim p = Produk(), kode = Uniq("PR")
         Dim texts = TestEnv.Answer(MsgBoxResult.Yes)
-        TestEnv.OnDialog(Of form_promo)(Sub(f)
+        OnDialog(Of form_promo)(Sub(f)
                                             Find(f, "btnsimpan").PerformClick()
                                             Find(f, "tbkodeproduk").Text = kode
-                                            TestEnv.OnDialog(Of form_in_produk)(Sub(d)
+                                            OnDialog(Of form_in_produk)(Sub(d)
                                                                                     Find(d, "SearchLookUpEdit1").EditValue = p(0)
                                                                                     Find(d, "SearchLookUpEdit2").EditValue = p(1)
                                                                                     Find(d, "TextEdit1").Text = "100"
@@ -234,7 +240,7 @@ Public Class PenjualanTests
             Dim view = M(b, "GridView8")
             view.FocusedRowHandle = 0
             Assert.Equal(kode, CStr(view.GetRowCellValue(0, "kode_promo")))
-            TestEnv.OnDialog(Of form_detail_promo)(Sub(f)
+            OnDialog(Of form_detail_promo)(Sub(f)
                                                        Assert.Equal(1, M(f, "GridView1").RowCount)
                                                        Find(f, "dtawal").EditValue = Today.AddDays(-10)
                                                        Find(f, "dtakhir").EditValue = Today.AddDays(-1)
@@ -258,14 +264,14 @@ Public Class PenjualanTests
         Dim jabatan = base_api.jabatan
         base_api.jabatan = "KASIR"
         Try
-            TestEnv.OnDialog(Of Form_buka_kas)(Sub(f)
+            OnDialog(Of Form_buka_kas)(Sub(f)
                                                    Find(f, "TextEdit1").Text = "abc"
                                                    Find(f, "Button2").PerformClick()
                                                    Find(f, "TextEdit1").Text = CStr(awal)
                                                    Find(f, "Button2").PerformClick()
                                                End Sub)
-            TestEnv.OnDialog(Of Form_input_penjualan)(Sub(f) Find(f, "Button1").PerformClick())
-            TestEnv.OnDialog(Of Form_Tutup_kas)(Sub(f)
+            OnDialog(Of Form_input_penjualan)(Sub(f) Find(f, "Button1").PerformClick())
+            OnDialog(Of Form_Tutup_kas)(Sub(f)
                                                     Find(f, "TextEdit1").Text = CStr(akhir)
                                                     Find(f, "Button2").PerformClick()
                                                 End Sub)
@@ -277,11 +283,11 @@ Public Class PenjualanTests
         End Try
         Assert.Contains("Saldo awal harus diisi angka.", texts)
         Dim rows As DataTable = Nothing
-        TestEnv.OnDialog(Of ReportPreviewForm)(Sub(p)
+        OnDialog(Of ReportPreviewForm)(Sub(p)
                                                    rows = p.Report.Rows
                                                    p.Close()
                                                End Sub)
-        TestEnv.OnDialog(Of Form_closing)(Sub(f)
+        OnDialog(Of Form_closing)(Sub(f)
                                               Find(f, "Button1").PerformClick()
                                               f.Close()
                                           End Sub)

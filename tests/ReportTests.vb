@@ -19,8 +19,9 @@ Public Class ReportTests
 
     ' A product (harga jual 3000, HPP 2000 a piece) whose 10 opening pieces are moved to a new display.
     Private Shared Function Produk() As (id As String, satuan As String, nama As String)
+        TestEnv.Answer(MsgBoxResult.Ok)
         Dim nama = Uniq("Prd"), satuan = Post("produk/satuan/input", "nama=" & Uniq("S"))("data").ToString
-        Dim id = Post("produk/input", "nama=" & nama & "&barcode=" & Uniq("") & "&jenis_produk=PRODUK&harga_pokok_produksi=2000&is_available=1&stok_awal_id_satuan=" & satuan &
+        Dim id = Post("produk/input", "nama=" & nama & "&barcode=" & Uniq("") & "&jenis_produk=PRODUK&id_kategori=0&harga_pokok_produksi=2000&is_available=1&stok_awal_id_satuan=" & satuan &
                       "&stok_awal_qty=10&harga_jual_grosir=[{""id_satuan"":""" & satuan & """,""qty"":""1"",""harga_jual"":""3000"",""minimum_stok"":""0""}]")("data")("id_produk").ToString
         Dim display = Post("gudang/input_display", "nama=" & Uniq("D"))("data").ToString
         Post("etalase/produk_ke_display", "id_produk=" & id & "&id_satuan=" & satuan & "&qty=10&id_display=" & display)

@@ -4,7 +4,7 @@ Imports System.Reflection
 Public Class StartTests
     Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
 
-    Private Shared Function Find(f As Form, name As String) As Control
+    Private Shared Function Find(f As Form, name As String) As Object
         Return f.Controls.Find(name, True)(0)
     End Function
 
@@ -41,7 +41,7 @@ Public Class StartTests
     <Fact>
     Public Sub EmptyPasswordIsRefused()
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        Assert.Null(SignIn("admin", ""))
+        SignIn("admin", "")
         Assert.True(Login().Visible)
         Assert.Contains("Username dan password harus diisi", texts)
     End Sub

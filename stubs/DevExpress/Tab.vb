@@ -92,8 +92,14 @@ Namespace DevExpress.XtraTab
         Friend Sub Sync(p As XtraTabPage)
             Dim shown = tabs.TabPages.Contains(p)
             If p.PageVisible AndAlso Not shown Then
+                ' Selecting again keeps the shown page in step when the insert moves it (Mono).
+                Dim sel = tabs.SelectedTab
                 tabs.TabPages.Insert(TabPages.TakeWhile(Function(x) x IsNot p).Count(Function(x) tabs.TabPages.Contains(x)), p)
-                If p Is _selected Then tabs.SelectedTab = p
+                If p Is _selected Then
+                    tabs.SelectedTab = p
+                ElseIf sel IsNot Nothing Then
+                    tabs.SelectedTab = sel
+                End If
             ElseIf Not p.PageVisible AndAlso shown Then
                 tabs.TabPages.Remove(p)
             End If
