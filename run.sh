@@ -45,7 +45,8 @@ case "${1:-}" in
     build
     dotnet build tests/Tests.vbproj -nologo -v q -o "$OUT/tests"
     db; api; display
-    mono "$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)" "$OUT/tests/Tests.dll" -parallel none -noshadow ${TEST_ARGS:-}
+    cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/* "$OUT/tests/"  # the program writes file_log beside the runner
+    mono "$OUT/tests/xunit.console.exe" "$OUT/tests/Tests.dll" -parallel none -noshadow ${TEST_ARGS:-}
     ;;
   *) echo "usage: bash run.sh test|start|resetdb"; exit 2 ;;
 esac

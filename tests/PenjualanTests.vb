@@ -50,6 +50,13 @@ Public Class PenjualanTests
         Return Post("customer/input", "nama=" & Uniq("Budi") & "&deposit=2000&id_kota=" & kota & "&alamat=Jl. A&no_telp=0812")("data").ToString
     End Function
 
+    ' The main window as it stands after loading (its tables get their columns then), not shown.
+    Private Shared Function Beranda() As form_beranda
+        Dim b As New form_beranda
+        Run(b, "form_beranda_Load")
+        Return b
+    End Function
+
     Private Shared Function Display(id_produk As String) As String
         Return base_api.dataMaster("etalase/list_produk_display?id_produk=" & id_produk).Rows(0)("qty").ToString
     End Function
@@ -132,7 +139,7 @@ Public Class PenjualanTests
                                                        bayar = Find(f, "TextEdit4").Text
                                                        f.Close()
                                                    End Sub)
-        Using b As New form_beranda
+        Using b = Beranda()
             M(b, "DateEdit14").EditValue = Now
             M(b, "DateEdit15").EditValue = Now
             Run(b, "Button21_Click")
@@ -175,7 +182,7 @@ Public Class PenjualanTests
                                                              rows = M(f, "GridControl1").DataSource
                                                              f.Close()
                                                          End Sub)
-        Using b As New form_beranda
+        Using b = Beranda()
             M(b, "DateEdit16").EditValue = Now
             M(b, "DateEdit17").EditValue = Now
             Run(b, "Button23_Click")
@@ -233,7 +240,7 @@ Public Class PenjualanTests
                                             Run(f, "ButtonTambah_Click")
                                             Find(f, "btnsimpan").PerformClick()
                                         End Sub)
-        Using b As New form_beranda
+        Using b = Beranda()
             Run(b, "Button12_Click")
             Assert.Contains("Kode promo harus diisi.", texts)
             Assert.Equal("5000", Harga(p(0)))
@@ -275,7 +282,7 @@ Public Class PenjualanTests
                                                     Find(f, "TextEdit1").Text = CStr(akhir)
                                                     Find(f, "Button2").PerformClick()
                                                 End Sub)
-            Using b As New form_beranda
+            Using b = Beranda()
                 Run(b, "Button22_Click")
             End Using
         Finally

@@ -18,6 +18,7 @@ Public Module TestEnv
         base_api.nama = d("nama").ToString
         base_api.jabatan = d("jabatan").ToString
         base_api.id_outlet = d("id_outlet").ToString
+        getData()
     End Sub
 
     ' The next time a form of type T is shown, handler runs on it.
@@ -54,7 +55,7 @@ Public Module TestEnv
             If h.Value Is Nothing Then Continue For
             seen.Add(f)
             handlers.Remove(h)
-            h.Value.Invoke(f)
+            f.BeginInvoke(h.Value, New Object() {f})
         Next
     End Sub
 End Module

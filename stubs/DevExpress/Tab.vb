@@ -83,26 +83,25 @@ Namespace DevExpress.XtraTab
                 Return TryCast(tabs.SelectedTab, XtraTabPage)
             End Get
             Set(value As XtraTabPage)
-                _selected = value
-                If tabs.TabPages.Contains(value) Then tabs.SelectedTab = value
+                If tabs.TabPages.Contains(value) Then tabs.SelectedTab = value Else _selected = value
             End Set
         End Property
 
         ' Shows a page in the tab strip (in collection order) while PageVisible, else takes it out.
         Friend Sub Sync(p As XtraTabPage)
-            Dim shown = tabs.TabPages.Contains(p)
-            If p.PageVisible AndAlso Not shown Then
-                ' Selecting again keeps the shown page in step when the insert moves it (Mono).
-                Dim sel = tabs.SelectedTab
+            If p.PageVisible = tabs.TabPages.Contains(p) Then Return
+            Dim sel = tabs.SelectedTab
+            If p.PageVisible Then
                 tabs.TabPages.Insert(TabPages.TakeWhile(Function(x) x IsNot p).Count(Function(x) tabs.TabPages.Contains(x)), p)
-                If p Is _selected Then
-                    tabs.SelectedTab = p
-                ElseIf sel IsNot Nothing Then
-                    tabs.SelectedTab = sel
-                End If
-            ElseIf Not p.PageVisible AndAlso shown Then
+                If p Is _selected Then sel = p : _selected = Nothing
+            Else
                 tabs.TabPages.Remove(p)
             End If
+            If sel Is Nothing OrElse Not tabs.TabPages.Contains(sel) Then sel = tabs.TabPages.Cast(Of TabPage).FirstOrDefault()
+            ' Mono keeps showing the old page when an insert or remove shifts the selected index, so
+            ' the page is selected afresh.
+            tabs.SelectedIndex = -1
+            tabs.SelectedTab = sel
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
