@@ -15,11 +15,6 @@ Public Class MasterApiTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
-    ' Clicked after the dialog handler returns, so the message box it opens can be answered.
-    Private Shared Sub Click(f As Form, name As String)
-        f.BeginInvoke(New Action(Sub() Find(f, name).PerformClick()))
-    End Sub
-
     Private Shared Function NewKota() As String
         Dim nama = Uniq("Kota")
         Post("kota/input", "nama=" & nama & "&provinsi=Jawa Timur")
@@ -52,7 +47,7 @@ Public Class MasterApiTests
                                                Find(f, "searchkota").EditValue = kota
                                                Find(f, "tbalamat").Text = "Jl. Mawar 1"
                                                Find(f, "tbnotelpon").Text = "08123"
-                                               Click(f, "Button2")
+                                               Find(f, "Button2").PerformClick()
                                            End Sub)
         Assert.Equal(DialogResult.OK, New form_customer().ShowDialog())
         Dim row = Customer(nama)
@@ -69,9 +64,10 @@ Public Class MasterApiTests
         TestEnv.Answer(MsgBoxResult.Ok)
         TestEnv.OnDialog(Of form_customer)(Sub(f)
                                                Find(f, "tbnamacustomer").Text = nama & "B"
+                                               Find(f, "tbsaldo").Text = "7000"
                                                Find(f, "tbalamat").Text = "Jl. B"
                                                Find(f, "tbnotelpon").Text = "082"
-                                               Click(f, "Button2")
+                                               Find(f, "Button2").PerformClick()
                                            End Sub)
         Assert.Equal(DialogResult.OK, New form_customer With {.is_new = False, .id_customer = id, .id_kota = kota}.ShowDialog())
         Dim row = Customer(nama & "B")
@@ -93,7 +89,7 @@ Public Class MasterApiTests
                                                           Find(f, "searchkota").EditValue = kota
                                                           Find(f, "tbalamat").Text = "Jl. C"
                                                           Find(f, "tbnomortelpon").Text = "0341"
-                                                          Click(f, "Button2")
+                                                          Find(f, "Button2").PerformClick()
                                                       End Sub)
             Assert.Equal(DialogResult.OK, form.ShowDialog())
         Next

@@ -25,12 +25,6 @@ Public Class PenjualanTests
         Return o.GetType().GetProperty(name, Any).GetValue(o)
     End Function
 
-    ' TestEnv.OnDialog, the handler run from the form's message loop: under Mono the test timer does not
-    ' tick while its own handler runs, so a message box the handler opens would never be answered.
-    Private Shared Sub OnDialog(Of T As Form)(handler As Action(Of T))
-        TestEnv.OnDialog(Of T)(Sub(f) f.BeginInvoke(New MethodInvoker(Sub() handler(f))))
-    End Sub
-
     Private Shared Sub Run(o As Object, handler As String, Optional sender As Object = Nothing, Optional e As EventArgs = Nothing)
         o.GetType().GetMethod(handler, Any).Invoke(o, {sender, If(e, EventArgs.Empty)})
     End Sub
@@ -65,29 +59,32 @@ Public Class PenjualanTests
         Return base_api.baseUrlCRUD("penjualan/list", "id_customer=" & id_customer & "&token=" & base_api.token, "GET")("data")(0)
     End Function
 
-    ' At the till: a member buys 3 pieces (after "abc" is refused as a quantity) and pays 5000 cash of 9000.
+    ' At the till: a member buys 2 pieces (after "abc" is refused as a quantity), changes it to 3 in the cart and
+    ' pays 5000 cash of 9000.
     Private Shared Function Jual(p As String(), id_customer As String) As List(Of String)
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        OnDialog(Of Form_input_penjualan)(Sub(f)
-                                                      OnDialog(Of Form_in_produk_penjualan)(Sub(d)
-                                                                                                        Find(d, "SearchLookUpEdit1").EditValue = p(0)
-                                                                                                        Find(d, "TextEdit2").Text = "abc"
-                                                                                                        Find(d, "Button2").PerformClick()
-                                                                                                        Assert.NotEqual(DialogResult.OK, d.DialogResult)
-                                                                                                        Find(d, "TextEdit2").Text = "3"
-                                                                                                        Find(d, "Button2").PerformClick()
-                                                                                                    End Sub)
-                                                      Run(f, "Button3_Click")
-                                                      Find(f, "SearchMember").EditValue = id_customer
-                                                      OnDialog(Of ReportPreviewForm)(Sub(r) r.Close())
-                                                      OnDialog(Of FormBayar)(Sub(b)
-                                                                                         Find(b, "Txtbayar").Text = "5000"
-                                                                                         Find(b, "txtjatuhtempo").Text = "14"
-                                                                                         Find(b, "btnsimpan").PerformClick()
-                                                                                     End Sub)
-                                                      Run(f, "ButtonBayar_Click")
-                                                      f.Close()
-                                                  End Sub)
+        TestEnv.OnDialog(Of Form_input_penjualan)(Sub(f)
+            TestEnv.OnDialog(Of Form_in_produk_penjualan)(Sub(d)
+                Find(d, "SearchLookUpEdit1").EditValue = p(0)
+                Find(d, "TextEdit2").Text = "abc"
+                Find(d, "Button2").PerformClick()
+                Assert.NotEqual(DialogResult.OK, d.DialogResult)
+                Find(d, "TextEdit2").Text = "2"
+                Find(d, "Button2").PerformClick()
+            End Sub)
+            Run(f, "Button3_Click")
+            M(f, "GridView1").SetRowCellValue(0, "qty", 3D)
+            M(f, "GridView1").UpdateCurrentRow()
+            Find(f, "SearchMember").EditValue = id_customer
+            TestEnv.OnDialog(Of ReportPreviewForm)(Sub(r) r.Close())
+            TestEnv.OnDialog(Of FormBayar)(Sub(b)
+                Find(b, "Txtbayar").Text = "5000"
+                Find(b, "txtjatuhtempo").Text = "14"
+                Find(b, "btnsimpan").PerformClick()
+            End Sub)
+            Run(f, "ButtonBayar_Click")
+            f.Close()
+        End Sub)
         Using f As New Form_input_penjualan
             f.ShowDialog()
         End Using
@@ -113,11 +110,11 @@ Public Class PenjualanTests
         cart.Columns.Add("qty")
         cart.Rows.Add(p(0), "2.00")
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        OnDialog(Of FormBayar)(Sub(f)
-                                           Find(f, "Txtbayar").Text = "1000"
-                                           Find(f, "btnsimpan").PerformClick()
-                                           f.Close()
-                                       End Sub)
+        TestEnv.OnDialog(Of FormBayar)(Sub(f)
+            Find(f, "Txtbayar").Text = "1000"
+            Find(f, "btnsimpan").PerformClick()
+            f.Close()
+        End Sub)
         Using f As New FormBayar(cart)
             Find(f, "txtTotalBayar").Text = "6000"
             Assert.NotEqual(DialogResult.OK, f.ShowDialog())
@@ -133,12 +130,12 @@ Public Class PenjualanTests
         Jual(Produk(), c)
         Dim nota = Sale(c)("nomor_nota").ToString
         Dim lines As Integer = 0, qty As Object = Nothing, bayar As String = ""
-        OnDialog(Of Form_Detail_penjualan)(Sub(f)
-                                                       lines = M(f, "GridView1").RowCount
-                                                       qty = M(f, "GridView1").GetRowCellValue(0, "qty")
-                                                       bayar = Find(f, "TextEdit4").Text
-                                                       f.Close()
-                                                   End Sub)
+        TestEnv.OnDialog(Of Form_Detail_penjualan)(Sub(f)
+            lines = M(f, "GridView1").RowCount
+            qty = M(f, "GridView1").GetRowCellValue(0, "qty")
+            bayar = Find(f, "TextEdit4").Text
+            f.Close()
+        End Sub)
         Using b = Beranda()
             M(b, "DateEdit14").EditValue = Now
             M(b, "DateEdit15").EditValue = Now
@@ -160,16 +157,16 @@ Public Class PenjualanTests
         Jual(p, c)
         Dim id = Sale(c)("id_penjualan").ToString
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        OnDialog(Of form_pilih_produk_etalase_display)(Sub(f) Run(f, "GridView31_DoubleClick"))
-        OnDialog(Of form_input_retur_penjualan)(Sub(f)
-                                                            Run(f, "GridControl2_DoubleClick")
-                                                            Dim view = M(f, "GridView1")
-                                                            view.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "qty_retur", "5")
-                                                            Assert.False(view.UpdateCurrentRow())
-                                                            view.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "qty_retur", "2")
-                                                            view.UpdateCurrentRow()
-                                                            Find(f, "Btnsimpan").PerformClick()
-                                                        End Sub)
+        TestEnv.OnDialog(Of form_pilih_produk_etalase_display)(Sub(f) Run(f, "GridView31_DoubleClick"))
+        TestEnv.OnDialog(Of form_input_retur_penjualan)(Sub(f)
+            Run(f, "GridControl2_DoubleClick")
+            Dim view = M(f, "GridView1")
+            view.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "qty_retur", "5")
+            Assert.False(view.UpdateCurrentRow())
+            view.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "qty_retur", "2")
+            view.UpdateCurrentRow()
+            Find(f, "Btnsimpan").PerformClick()
+        End Sub)
         Using f As New form_input_retur_penjualan With {.id_penjualan = id, .id_customer = c}
             f.ShowDialog()
         End Using
@@ -178,10 +175,10 @@ Public Class PenjualanTests
         Assert.Equal("0", Sale(c)("sisa_kredit").ToString)
 
         Dim rows As DataTable = Nothing
-        OnDialog(Of Form_Detail_retur_penjualan)(Sub(f)
-                                                             rows = M(f, "GridControl1").DataSource
-                                                             f.Close()
-                                                         End Sub)
+        TestEnv.OnDialog(Of Form_Detail_retur_penjualan)(Sub(f)
+            rows = M(f, "GridControl1").DataSource
+            f.Close()
+        End Sub)
         Using b = Beranda()
             M(b, "DateEdit16").EditValue = Now
             M(b, "DateEdit17").EditValue = Now
@@ -201,13 +198,13 @@ Public Class PenjualanTests
         Dim s = Sale(c)
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
         Dim paid As Integer = 0
-        OnDialog(Of form_input_piutang)(Sub(f)
-                                                    Find(f, "Txtbayar").Text = "2000"
-                                                    Find(f, "CheckEdit2").Checked = True
-                                                    Find(f, "Button3").PerformClick()
-                                                    paid = M(f, "GridView3").RowCount
-                                                    f.Close()
-                                                End Sub)
+        TestEnv.OnDialog(Of form_input_piutang)(Sub(f)
+            Find(f, "Txtbayar").Text = "2000"
+            Find(f, "CheckEdit2").Checked = True
+            Find(f, "Button3").PerformClick()
+            paid = M(f, "GridView3").RowCount
+            f.Close()
+        End Sub)
         Using f As New form_input_piutang With {.id = s("id_penjualan").ToString, .id_customer = c}
             Find(f, "TxtSisa").Text = "4000"
             f.ShowDialog()
@@ -227,19 +224,19 @@ Public Class PenjualanTests
     Public Sub PromoAddChangeDeleteAndItsPriceApplied()
         Dim p = Produk(), kode = Uniq("PR")
         Dim texts = TestEnv.Answer(MsgBoxResult.Yes)
-        OnDialog(Of form_promo)(Sub(f)
-                                            Find(f, "btnsimpan").PerformClick()
-                                            Find(f, "tbkodeproduk").Text = kode
-                                            OnDialog(Of form_in_produk)(Sub(d)
-                                                                                    Find(d, "SearchLookUpEdit1").EditValue = p(0)
-                                                                                    Find(d, "SearchLookUpEdit2").EditValue = p(1)
-                                                                                    Find(d, "TextEdit1").Text = "100"
-                                                                                    Find(d, "TextEdit2").Text = "2500"
-                                                                                    Find(d, "Button2").PerformClick()
-                                                                                End Sub)
-                                            Run(f, "ButtonTambah_Click")
-                                            Find(f, "btnsimpan").PerformClick()
-                                        End Sub)
+        TestEnv.OnDialog(Of form_promo)(Sub(f)
+            Find(f, "btnsimpan").PerformClick()
+            Find(f, "tbkodeproduk").Text = kode
+            TestEnv.OnDialog(Of form_in_produk)(Sub(d)
+                Find(d, "SearchLookUpEdit1").EditValue = p(0)
+                Find(d, "SearchLookUpEdit2").EditValue = p(1)
+                Find(d, "TextEdit1").Text = "100"
+                Find(d, "TextEdit2").Text = "2500"
+                Find(d, "Button2").PerformClick()
+            End Sub)
+            Run(f, "ButtonTambah_Click")
+            Find(f, "btnsimpan").PerformClick()
+        End Sub)
         Using b = Beranda()
             Run(b, "Button12_Click")
             Assert.Contains("Kode promo harus diisi.", texts)
@@ -247,12 +244,12 @@ Public Class PenjualanTests
             Dim view = M(b, "GridView8")
             view.FocusedRowHandle = 0
             Assert.Equal(kode, CStr(view.GetRowCellValue(0, "kode_promo")))
-            OnDialog(Of form_detail_promo)(Sub(f)
-                                                       Assert.Equal(1, M(f, "GridView1").RowCount)
-                                                       Find(f, "dtawal").EditValue = Today.AddDays(-10)
-                                                       Find(f, "dtakhir").EditValue = Today.AddDays(-1)
-                                                       Find(f, "btnsimpan").PerformClick()
-                                                   End Sub)
+            TestEnv.OnDialog(Of form_detail_promo)(Sub(f)
+                Assert.Equal(1, M(f, "GridView1").RowCount)
+                Find(f, "dtawal").EditValue = Today.AddDays(-10)
+                Find(f, "dtakhir").EditValue = Today.AddDays(-1)
+                Find(f, "btnsimpan").PerformClick()
+            End Sub)
             Run(b, "GridView8_DoubleClick")
             Assert.Equal("6000", Harga(p(0)))
             Run(b, "GridView8_KeyDown", view, New KeyEventArgs(Keys.Delete Or Keys.Control))
@@ -271,17 +268,17 @@ Public Class PenjualanTests
         Dim jabatan = base_api.jabatan
         base_api.jabatan = "KASIR"
         Try
-            OnDialog(Of Form_buka_kas)(Sub(f)
-                                                   Find(f, "TextEdit1").Text = "abc"
-                                                   Find(f, "Button2").PerformClick()
-                                                   Find(f, "TextEdit1").Text = CStr(awal)
-                                                   Find(f, "Button2").PerformClick()
-                                               End Sub)
-            OnDialog(Of Form_input_penjualan)(Sub(f) Find(f, "Button1").PerformClick())
-            OnDialog(Of Form_Tutup_kas)(Sub(f)
-                                                    Find(f, "TextEdit1").Text = CStr(akhir)
-                                                    Find(f, "Button2").PerformClick()
-                                                End Sub)
+            TestEnv.OnDialog(Of Form_buka_kas)(Sub(f)
+                Find(f, "TextEdit1").Text = "abc"
+                Find(f, "Button2").PerformClick()
+                Find(f, "TextEdit1").Text = CStr(awal)
+                Find(f, "Button2").PerformClick()
+            End Sub)
+            TestEnv.OnDialog(Of Form_input_penjualan)(Sub(f) Find(f, "Button1").PerformClick())
+            TestEnv.OnDialog(Of Form_Tutup_kas)(Sub(f)
+                Find(f, "TextEdit1").Text = CStr(akhir)
+                Find(f, "Button2").PerformClick()
+            End Sub)
             Using b = Beranda()
                 Run(b, "Button22_Click")
             End Using
@@ -290,14 +287,14 @@ Public Class PenjualanTests
         End Try
         Assert.Contains("Saldo awal harus diisi angka.", texts)
         Dim rows As DataTable = Nothing
-        OnDialog(Of ReportPreviewForm)(Sub(p)
-                                                   rows = p.Report.Rows
-                                                   p.Close()
-                                               End Sub)
-        OnDialog(Of Form_closing)(Sub(f)
-                                              Find(f, "Button1").PerformClick()
-                                              f.Close()
-                                          End Sub)
+        TestEnv.OnDialog(Of ReportPreviewForm)(Sub(p)
+            rows = p.Report.Rows
+            p.Close()
+        End Sub)
+        TestEnv.OnDialog(Of Form_closing)(Sub(f)
+            Find(f, "Button1").PerformClick()
+            f.Close()
+        End Sub)
         Using f As New Form_closing
             f.ShowDialog()
         End Using

@@ -38,6 +38,8 @@ Public Module TestEnv
     Private Sub Watch()
         If timer IsNot Nothing Then Return
         timer = New Timer With {.Interval = 100}
+        ' An exception in a handler is noted instead of opening mono's exception dialog, which would wait.
+        AddHandler Application.ThreadException, Sub(s, e) texts.Add("Exception: " & e.Exception.ToString)
         AddHandler timer.Tick, AddressOf Tick
         timer.Start()
     End Sub
