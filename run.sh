@@ -33,9 +33,10 @@ api() {
 }
 display() {
   if [ -z "${DISPLAY:-}" ]; then
-    export DISPLAY=:99
-    pgrep -f "Xvfb :99" >/dev/null || (Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 &)
-    sleep 1
+    local n=90; while [ -e /tmp/.X$n-lock ]; do n=$((n+1)); done
+    (Xvfb :$n -screen 0 1366x768x24 >/dev/null 2>&1 &)
+    export DISPLAY=:$n
+    for i in $(seq 20); do [ -e /tmp/.X11-unix/X$n ] && break; sleep 0.5; done
   fi
 }
 case "${1:-}" in

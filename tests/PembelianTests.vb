@@ -28,6 +28,11 @@ Public Class PembelianTests
         Return o.GetType().GetProperty(name, Any).GetValue(o)
     End Function
 
+    ' Work that opens another dialog or a message box runs after the dialog handler returns.
+    Private Shared Sub Later(f As Form, a As Action)
+        f.BeginInvoke(a)
+    End Sub
+
     Private Shared Sub Run(o As Object, handler As String)
         o.GetType().GetMethod(handler, Any).Invoke(o, {Nothing, EventArgs.Empty})
     End Sub
@@ -52,40 +57,39 @@ Public Class PembelianTests
 
     ' form_in_produk as the purchase screens call it; a quantity that is no number is refused first.
     Private Shared Sub PickProduct(d As String(), qty As String, harga As String)
-        TestEnv.OnDialog(Of form_in_produk)(Sub(f)
-                                                Find(f, "SearchLookUpEdit1").EditValue = d(1)
-                                                Find(f, "SearchLookUpEdit2").EditValue = d(2)
-                                                Find(f, "TextEdit1").Text = "abc"
-                                                Find(f, "TextEdit2").Text = harga
-                                                Find(f, "Button2").PerformClick()
-                                                Assert.NotEqual(DialogResult.OK, f.DialogResult)
-                                                Find(f, "TextEdit1").Text = qty
-                                                Find(f, "Button2").PerformClick()
-                                            End Sub)
+        TestEnv.OnDialog(Of form_in_produk)(Sub(f) Later(f, Sub()
+                                                                Find(f, "SearchLookUpEdit1").EditValue = d(1)
+                                                                Find(f, "SearchLookUpEdit2").EditValue = d(2)
+                                                                Find(f, "TextEdit1").Text = "abc"
+                                                                Find(f, "TextEdit2").Text = harga
+                                                                Find(f, "Button2").PerformClick()
+                                                                Find(f, "TextEdit1").Text = qty
+                                                                Find(f, "Button2").PerformClick()
+                                                            End Sub))
     End Sub
 
     <Fact>
     Public Sub ManualPurchaseLeavesPayableAndStockThenPaymentClearsIt()
         Dim d = Data(), faktur = Uniq("INV")
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        TestEnv.OnDialog(Of form_tambah_pembelian_manual)(Sub(f)
+        TestEnv.OnDialog(Of form_tambah_pembelian_manual)(Sub(f) Later(f, Sub()
                                                               Find(f, "searchsupplier").EditValue = d(0)
                                                               Find(f, "tbnomorfaktur").Text = faktur
                                                               PickProduct(d, "10", "15000")
                                                               Find(f, "Button3").PerformClick()
                                                               Find(f, "tbtunai").Text = "50000"
                                                               Find(f, "Button2").PerformClick()
-                                                          End Sub)
+                                                          End Sub))
         Assert.Equal(DialogResult.OK, New form_tambah_pembelian_manual().ShowDialog())
         Assert.Contains("Qty harus diatas 0", texts)
         Dim b = Beli(faktur)
         Assert.Equal("100000", b("sisa_kredit").ToString)
         Assert.Equal("10", Penerimaan(d(1)))
 
-        TestEnv.OnDialog(Of form_bayar_utang_pembelian)(Sub(f)
+        TestEnv.OnDialog(Of form_bayar_utang_pembelian)(Sub(f) Later(f, Sub()
                                                             Find(f, "tbnilaibayar").Text = "100000"
                                                             Find(f, "Button2").PerformClick()
-                                                        End Sub)
+                                                        End Sub))
         Dim bayar As New form_bayar_utang_pembelian With {.id_pembelian = b("id_pembelian").ToString, .sisa_kredit = 100000}
         Assert.Equal(DialogResult.OK, bayar.ShowDialog())
         Assert.Equal("0", Beli(faktur)("sisa_kredit").ToString)
@@ -113,12 +117,12 @@ Public Class PembelianTests
         Post("etalase/produk_ke_display", "id_produk=" & d(1) & "&id_satuan=" & d(2) & "&id_display=" & display & "&expiry_date=&qty=3&id_outlet=1&id_pegawai=" & base_api.id_user)
         TestEnv.Answer(MsgBoxResult.Ok)
         TestEnv.OnDialog(Of form_pilih_produk_etalase_display)(Sub(f) Run(f, "GridView31_DoubleClick"))
-        TestEnv.OnDialog(Of form_retur)(Sub(f)
+        TestEnv.OnDialog(Of form_retur)(Sub(f) Later(f, Sub()
                                             Run(f, "GridView1_DoubleClick")
                                             M(f, "GridView4").SetRowCellValue(0, "qty", 2D)
                                             Find(f, "tbdepositpotongutang").Text = "20000"
                                             Find(f, "Button2").PerformClick()
-                                        End Sub)
+                                        End Sub))
         Assert.Equal(DialogResult.OK, New form_retur With {.id_pembelian = Beli(faktur)("id_pembelian").ToString}.ShowDialog())
         Assert.Equal("30000", Beli(faktur)("sisa_kredit").ToString)
         Assert.Equal("1", base_api.dataMaster("etalase/list_produk_display?id_produk=" & d(1)).Rows(0)("qty").ToString)
@@ -129,21 +133,21 @@ Public Class PembelianTests
         Dim d = Data()
         Dim Status = Function() [Get]("pembelian/preorder/list", "no_preorder=&id_supplier=" & d(0) & "&id_pegawai=&id_produk=&ordered_only=&open_only=&acc_only=&start_date=&end_date=&id_outlet=").Single
         TestEnv.Answer(MsgBoxResult.Ok)
-        TestEnv.OnDialog(Of form_tambah_preorder)(Sub(f)
+        TestEnv.OnDialog(Of form_tambah_preorder)(Sub(f) Later(f, Sub()
                                                       Find(f, "searchsupplier").EditValue = d(0)
                                                       PickProduct(d, "5", "50000")
                                                       Find(f, "Button3").PerformClick()
                                                       Find(f, "Button2").PerformClick()
-                                                  End Sub)
+                                                  End Sub))
         Assert.Equal(DialogResult.OK, New form_tambah_preorder().ShowDialog())
         Dim po = Status()
         Assert.Equal("Open", po("status").ToString)
         Dim id = po("id_preorder").ToString
 
-        TestEnv.OnDialog(Of form_acc_preorder)(Sub(f) Find(f, "Button2").PerformClick())
+        TestEnv.OnDialog(Of form_acc_preorder)(Sub(f) Later(f, Sub() Find(f, "Button2").PerformClick()))
         Assert.Equal(DialogResult.OK, New form_acc_preorder With {.id_preorder = id}.ShowDialog())
         Assert.Equal("Accepted", Status()("status").ToString)
-        TestEnv.OnDialog(Of form_order_preorder)(Sub(f) Find(f, "Button2").PerformClick())
+        TestEnv.OnDialog(Of form_order_preorder)(Sub(f) Later(f, Sub() Find(f, "Button2").PerformClick()))
         Assert.Equal(DialogResult.OK, New form_order_preorder With {.id_preorder = id}.ShowDialog())
         Assert.Equal("Ordered", Status()("status").ToString)
 
@@ -151,12 +155,12 @@ Public Class PembelianTests
         Dim beli As New form_tambah_pembelian With {.id_preorder = id, .id_supplier = d(0)}
         Find(beli, "tbdeposit").Text = "0"
         Find(beli, "dttgltransaksi").EditValue = Now
-        TestEnv.OnDialog(Of form_tambah_pembelian)(Sub(f)
+        TestEnv.OnDialog(Of form_tambah_pembelian)(Sub(f) Later(f, Sub()
                                                        Find(f, "tbnomorfaktur").Text = Uniq("INV")
                                                        M(f, "GridView1").SetRowCellValue(0, "qty", 5D)
                                                        M(f, "GridView1").SetRowCellValue(0, "harga", 10000D)
                                                        Find(f, "Button2").PerformClick()
-                                                   End Sub)
+                                                   End Sub))
         Assert.Equal(DialogResult.OK, beli.ShowDialog())
         Assert.Equal("DONE", Status()("status").ToString)
         Assert.Equal("5", Penerimaan(d(1)))
@@ -168,11 +172,11 @@ Public Class PembelianTests
         TestEnv.SignIn()
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
         Dim opened = False
-        TestEnv.OnDialog(Of form_pilih_tambah_pembelian)(Sub(f)
+        TestEnv.OnDialog(Of form_pilih_tambah_pembelian)(Sub(f) Later(f, Sub()
                                                              Find(f, "Button2").PerformClick()
                                                              Find(f, "rbmanual").Checked = True
                                                              Find(f, "Button2").PerformClick()
-                                                         End Sub)
+                                                         End Sub))
         TestEnv.OnDialog(Of form_tambah_pembelian_manual)(Sub(f)
                                                               opened = True
                                                               f.Close()

@@ -17,6 +17,14 @@ Public Class ReportTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
+    ' Clicks the button once the dialog handler has returned, so that the dialogs it opens are answered too; then closes the form.
+    Private Shared Sub Click(f As Form, button As String)
+        f.BeginInvoke(Sub()
+                          Find(f, button).PerformClick()
+                          f.Close()
+                      End Sub)
+    End Sub
+
     ' A product (harga jual 3000, HPP 2000 a piece) whose 10 opening pieces are moved to a new display.
     Private Shared Function Produk() As (id As String, satuan As String, nama As String)
         TestEnv.Answer(MsgBoxResult.Ok)
@@ -44,8 +52,7 @@ Public Class ReportTests
                                                End Sub)
         TestEnv.OnDialog(Of F)(Sub(form)
                                    fill?.Invoke(form)
-                                   Find(form, button).PerformClick()
-                                   form.Close()
+                                   Click(form, button)
                                End Sub)
         Using form As New F
             form.ShowDialog()
@@ -67,7 +74,7 @@ Public Class ReportTests
                                                End Sub)
         TestEnv.OnDialog(Of FormBayar)(Sub(f)
                                            Find(f, "Txtbayar").Text = "10000"
-                                           Find(f, "btnsimpan").PerformClick()
+                                           Click(f, "btnsimpan")
                                        End Sub)
         Using f As New FormBayar(cart)
             Find(f, "txtTotalBayar").Text = "6000"

@@ -185,6 +185,20 @@ Public Class StokTests
         Assert.Equal(4D, Penerimaan(p, "expiry_date", "2030-01-31"))
     End Sub
 
+    <Fact>
+    Public Sub GudangPenerimaanListsTheStoreInPieces()
+        Dim p = NewProduk(), qty As Object = Nothing
+        TestEnv.Answer(MsgBoxResult.Ok)
+        TestEnv.OnDialog(Of form_produk_gudang_penerimaan)(Sub(f)
+                                                                qty = CType(M(f, "GridControl1").DataSource, DataTable).Select("id_produk = '" & p & "'").Single()("qty")
+                                                                f.Close()
+                                                            End Sub)
+        Using b = Beranda()
+            M(b, "BarButtonItem12").PerformClick()
+        End Using
+        Assert.Equal(120D, CDec(qty))
+    End Sub
+
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
