@@ -80,7 +80,7 @@ End Sub
     
     <Global.System.Configuration.UserScopedSettingAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.Configuration.DefaultSettingValueAttribute(":18555/project/penjualanretail_lorvetor_new/")>  _
+     Global.System.Configuration.DefaultSettingValueAttribute("/project/penjualanretail_lorvetor_new/")>  _
     Public Property path_api() As String
         Get
             Return CType(Me("path_api"),String)

@@ -19,20 +19,6 @@ Public Class PembelianTests
         Return base_api.baseUrlCRUD(path, pdata & "&token=" & base_api.token, "GET")("data")
     End Function
 
-    Private Shared Function Find(f As Form, name As String) As Object
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    ' A form's Friend member (grid views are no controls).
-    Private Shared Function M(o As Object, name As String) As Object
-        Return o.GetType().GetProperty(name, Any).GetValue(o)
-    End Function
-
-    ' Work that opens another dialog or a message box runs after the dialog handler returns.
-    Private Shared Sub Later(f As Form, a As Action)
-        f.BeginInvoke(a)
-    End Sub
-
     Private Shared Sub Run(o As Object, handler As String)
         o.GetType().GetMethod(handler, Any).Invoke(o, {Nothing, EventArgs.Empty})
     End Sub
@@ -57,39 +43,39 @@ Public Class PembelianTests
 
     ' form_in_produk as the purchase screens call it; a quantity that is no number is refused first.
     Private Shared Sub PickProduct(d As String(), qty As String, harga As String)
-        TestEnv.OnDialog(Of form_in_produk)(Sub(f) Later(f, Sub()
-                                                                Find(f, "SearchLookUpEdit1").EditValue = d(1)
-                                                                Find(f, "SearchLookUpEdit2").EditValue = d(2)
-                                                                Find(f, "TextEdit1").Text = "abc"
-                                                                Find(f, "TextEdit2").Text = harga
-                                                                Find(f, "Button2").PerformClick()
-                                                                Find(f, "TextEdit1").Text = qty
-                                                                Find(f, "Button2").PerformClick()
-                                                            End Sub))
+        TestEnv.OnDialog(Of form_in_produk)(Sub(f)
+                                                f.SearchLookUpEdit1.EditValue = d(1)
+                                                f.SearchLookUpEdit2.EditValue = d(2)
+                                                f.TextEdit1.Text = "abc"
+                                                f.TextEdit2.Text = harga
+                                                f.Button2.PerformClick()
+                                                f.TextEdit1.Text = qty
+                                                f.Button2.PerformClick()
+                                            End Sub)
     End Sub
 
     <Fact>
     Public Sub ManualPurchaseLeavesPayableAndStockThenPaymentClearsIt()
         Dim d = Data(), faktur = Uniq("INV")
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        TestEnv.OnDialog(Of form_tambah_pembelian_manual)(Sub(f) Later(f, Sub()
-                                                              Find(f, "searchsupplier").EditValue = d(0)
-                                                              Find(f, "tbnomorfaktur").Text = faktur
+        TestEnv.OnDialog(Of form_tambah_pembelian_manual)(Sub(f)
+                                                              f.searchsupplier.EditValue = d(0)
+                                                              f.tbnomorfaktur.Text = faktur
                                                               PickProduct(d, "10", "15000")
-                                                              Find(f, "Button3").PerformClick()
-                                                              Find(f, "tbtunai").Text = "50000"
-                                                              Find(f, "Button2").PerformClick()
-                                                          End Sub))
+                                                              f.Button3.PerformClick()
+                                                              f.tbtunai.Text = "50000"
+                                                              f.Button2.PerformClick()
+                                                          End Sub)
         Assert.Equal(DialogResult.OK, New form_tambah_pembelian_manual().ShowDialog())
         Assert.Contains("Qty harus diatas 0", texts)
         Dim b = Beli(faktur)
         Assert.Equal("100000", b("sisa_kredit").ToString)
         Assert.Equal("10", Penerimaan(d(1)))
 
-        TestEnv.OnDialog(Of form_bayar_utang_pembelian)(Sub(f) Later(f, Sub()
-                                                            Find(f, "tbnilaibayar").Text = "100000"
-                                                            Find(f, "Button2").PerformClick()
-                                                        End Sub))
+        TestEnv.OnDialog(Of form_bayar_utang_pembelian)(Sub(f)
+                                                            f.tbnilaibayar.Text = "100000"
+                                                            f.Button2.PerformClick()
+                                                        End Sub)
         Dim bayar As New form_bayar_utang_pembelian With {.id_pembelian = b("id_pembelian").ToString, .sisa_kredit = 100000}
         Assert.Equal(DialogResult.OK, bayar.ShowDialog())
         Assert.Equal("0", Beli(faktur)("sisa_kredit").ToString)
@@ -97,8 +83,8 @@ Public Class PembelianTests
 
         Dim rows = 0, nilai As Object = Nothing
         TestEnv.OnDialog(Of form_lihat_history_pembayaran)(Sub(f)
-                                                               rows = M(f, "GridView1").RowCount
-                                                               nilai = M(f, "GridView1").GetRowCellValue(0, "nilai_bayar")
+                                                               rows = f.GridView1.RowCount
+                                                               nilai = f.GridView1.GetRowCellValue(0, "nilai_bayar")
                                                                f.Close()
                                                            End Sub)
         Dim history As New form_lihat_history_pembayaran With {.id_pembelian = b("id_pembelian").ToString}
@@ -117,12 +103,12 @@ Public Class PembelianTests
         Post("etalase/produk_ke_display", "id_produk=" & d(1) & "&id_satuan=" & d(2) & "&id_display=" & display & "&expiry_date=&qty=3&id_outlet=1&id_pegawai=" & base_api.id_user)
         TestEnv.Answer(MsgBoxResult.Ok)
         TestEnv.OnDialog(Of form_pilih_produk_etalase_display)(Sub(f) Run(f, "GridView31_DoubleClick"))
-        TestEnv.OnDialog(Of form_retur)(Sub(f) Later(f, Sub()
+        TestEnv.OnDialog(Of form_retur)(Sub(f)
                                             Run(f, "GridView1_DoubleClick")
-                                            M(f, "GridView4").SetRowCellValue(0, "qty", 2D)
-                                            Find(f, "tbdepositpotongutang").Text = "20000"
-                                            Find(f, "Button2").PerformClick()
-                                        End Sub))
+                                            f.GridView4.SetRowCellValue(0, "qty", 2D)
+                                            f.tbdepositpotongutang.Text = "20000"
+                                            f.Button2.PerformClick()
+                                        End Sub)
         Assert.Equal(DialogResult.OK, New form_retur With {.id_pembelian = Beli(faktur)("id_pembelian").ToString}.ShowDialog())
         Assert.Equal("30000", Beli(faktur)("sisa_kredit").ToString)
         Assert.Equal("1", base_api.dataMaster("etalase/list_produk_display?id_produk=" & d(1)).Rows(0)("qty").ToString)
@@ -133,34 +119,34 @@ Public Class PembelianTests
         Dim d = Data()
         Dim Status = Function() [Get]("pembelian/preorder/list", "no_preorder=&id_supplier=" & d(0) & "&id_pegawai=&id_produk=&ordered_only=&open_only=&acc_only=&start_date=&end_date=&id_outlet=").Single
         TestEnv.Answer(MsgBoxResult.Ok)
-        TestEnv.OnDialog(Of form_tambah_preorder)(Sub(f) Later(f, Sub()
-                                                      Find(f, "searchsupplier").EditValue = d(0)
+        TestEnv.OnDialog(Of form_tambah_preorder)(Sub(f)
+                                                      f.searchsupplier.EditValue = d(0)
                                                       PickProduct(d, "5", "50000")
-                                                      Find(f, "Button3").PerformClick()
-                                                      Find(f, "Button2").PerformClick()
-                                                  End Sub))
+                                                      f.Button3.PerformClick()
+                                                      f.Button2.PerformClick()
+                                                  End Sub)
         Assert.Equal(DialogResult.OK, New form_tambah_preorder().ShowDialog())
         Dim po = Status()
         Assert.Equal("Open", po("status").ToString)
         Dim id = po("id_preorder").ToString
 
-        TestEnv.OnDialog(Of form_acc_preorder)(Sub(f) Later(f, Sub() Find(f, "Button2").PerformClick()))
+        TestEnv.OnDialog(Of form_acc_preorder)(Sub(f) f.Button2.PerformClick())
         Assert.Equal(DialogResult.OK, New form_acc_preorder With {.id_preorder = id}.ShowDialog())
         Assert.Equal("Accepted", Status()("status").ToString)
-        TestEnv.OnDialog(Of form_order_preorder)(Sub(f) Later(f, Sub() Find(f, "Button2").PerformClick()))
+        TestEnv.OnDialog(Of form_order_preorder)(Sub(f) f.Button2.PerformClick())
         Assert.Equal(DialogResult.OK, New form_order_preorder With {.id_preorder = id}.ShowDialog())
         Assert.Equal("Ordered", Status()("status").ToString)
 
         ' As form_beranda fills it from the picked pre-order.
         Dim beli As New form_tambah_pembelian With {.id_preorder = id, .id_supplier = d(0)}
-        Find(beli, "tbdeposit").Text = "0"
-        Find(beli, "dttgltransaksi").EditValue = Now
-        TestEnv.OnDialog(Of form_tambah_pembelian)(Sub(f) Later(f, Sub()
-                                                       Find(f, "tbnomorfaktur").Text = Uniq("INV")
-                                                       M(f, "GridView1").SetRowCellValue(0, "qty", 5D)
-                                                       M(f, "GridView1").SetRowCellValue(0, "harga", 10000D)
-                                                       Find(f, "Button2").PerformClick()
-                                                   End Sub))
+        beli.tbdeposit.Text = "0"
+        beli.dttgltransaksi.EditValue = Now
+        TestEnv.OnDialog(Of form_tambah_pembelian)(Sub(f)
+                                                       f.tbnomorfaktur.Text = Uniq("INV")
+                                                       f.GridView1.SetRowCellValue(0, "qty", 5D)
+                                                       f.GridView1.SetRowCellValue(0, "harga", 10000D)
+                                                       f.Button2.PerformClick()
+                                                   End Sub)
         Assert.Equal(DialogResult.OK, beli.ShowDialog())
         Assert.Equal("DONE", Status()("status").ToString)
         Assert.Equal("5", Penerimaan(d(1)))
@@ -172,11 +158,11 @@ Public Class PembelianTests
         TestEnv.SignIn()
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
         Dim opened = False
-        TestEnv.OnDialog(Of form_pilih_tambah_pembelian)(Sub(f) Later(f, Sub()
-                                                             Find(f, "Button2").PerformClick()
-                                                             Find(f, "rbmanual").Checked = True
-                                                             Find(f, "Button2").PerformClick()
-                                                         End Sub))
+        TestEnv.OnDialog(Of form_pilih_tambah_pembelian)(Sub(f)
+                                                             f.Button2.PerformClick()
+                                                             f.rbmanual.Checked = True
+                                                             f.Button2.PerformClick()
+                                                         End Sub)
         TestEnv.OnDialog(Of form_tambah_pembelian_manual)(Sub(f)
                                                               opened = True
                                                               f.Close()
