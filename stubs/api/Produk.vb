@@ -76,7 +76,7 @@ Public Module Produk
         Dim satuan = JArray.Parse(If(r.S("harga_jual_grosir") = "", "[]", r.S("harga_jual_grosir")))
         If satuan.Count = 0 Then Throw New ApiError("Data satuan belum diinput / kosong")
         If CInt(Db.Scalar("SELECT COUNT(*) FROM tb_produk WHERE is_deleted = 0 AND barcode = @0 AND id <> @1", r.S("barcode"), Val(id))) > 0 Then Throw New ApiError("Barcode sudah dipakai produk lain")
-        Dim args As Object() = {r.S("nama"), r.S("barcode"), r.S("jenis_produk"), r.S("id_kategori"), Math.Round(r.Num("harga_pokok_produksi")), If(r.Flag("is_available"), 1, 0), id}
+        Dim args As Object() = {r.S("nama"), r.S("barcode"), r.S("jenis_produk"), CInt(Val(r.S("id_kategori"))), Math.Round(r.Num("harga_pokok_produksi")), If(r.Flag("is_available"), 1, 0), id}
         If id = "" Then
             id = Db.Insert("INSERT INTO tb_produk (nama, barcode, jenis_produk, id_kategori, harga_pokok_produksi, is_available) VALUES (@0, @1, @2, NULLIF(@3, 0), @4, @5)", args).ToString
         ElseIf CInt(Db.Scalar("SELECT COUNT(*) FROM tb_produk WHERE is_deleted = 0 AND id = @0", id)) = 0 Then
