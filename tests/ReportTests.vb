@@ -161,12 +161,15 @@ Public Class ReportTests
     Public Sub StockCardRefusesMissingDate()
         Dim p = Produk()
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        Dim rows = Preview(Of form_laporan_kartu_stok)(Sub(f)
-                                                           Find(f, "searchproduk").EditValue = p.id
-                                                           Find(f, "DateEdit1").EditValue = Nothing
-                                                       End Sub)
-        Assert.Null(rows)
-        Assert.Contains("Silakan Pilih tanggal terlebih dahulu.", texts)
+        TestEnv.OnDialog(Of form_laporan_kartu_stok)(Sub(f)
+                                                         Find(f, "searchproduk").EditValue = p.id
+                                                         Find(f, "DateEdit1").EditValue = Nothing
+                                                         Click(f, "btnsimpan")
+                                                     End Sub)
+        Using f As New form_laporan_kartu_stok
+            f.ShowDialog()
+        End Using
+        Assert.Equal({"Silakan Pilih tanggal terlebih dahulu."}, texts)
     End Sub
 
     <Fact>
