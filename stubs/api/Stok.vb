@@ -81,7 +81,7 @@ Public Module Stok
     <Route("produk/list_stok_opname")>
     Public Function ListStokOpname(r As Req) As Object
         Return Db.Query("SELECT o.id AS id_stok_opname, o.waktu, o.id_produk, p.nama AS nama_produk, p.barcode, o.id_satuan, s.nama AS nama_satuan, o.jenis_sumber, o.id_etalase_display," &
-            " COALESCE(e.nama, d.nama) AS nama_etalase_display, o.expiry_date, o.qty_sebelum, o.sisa_stok, o.selisih, o.jenis, o.keterangan, o.id_pegawai, pg.nama AS nama_pegawai" &
+            " COALESCE(e.nama, d.nama) AS nama_etalase_display, o.expiry_date, o.qty_sebelum, o.sisa_stok, o.selisih, o.jenis, o.keterangan, o.id_pegawai, pg.nama AS nama_pegawai, o.jenis AS jenis_opname, pg.nama AS nama" &
             " FROM tb_stok_opname o JOIN tb_produk p ON p.id = o.id_produk JOIN tb_satuan s ON s.id = o.id_satuan LEFT JOIN tb_pegawai pg ON pg.id = o.id_pegawai" &
             " LEFT JOIN tb_etalase e ON o.jenis_sumber = 'ETALASE' AND e.id = o.id_etalase_display LEFT JOIN tb_display d ON o.jenis_sumber = 'DISPLAY' AND d.id = o.id_etalase_display" &
             " WHERE (@0 = '' OR o.id_produk = @0) AND (@1 = '' OR o.id_satuan = @1) AND (@2 = '' OR o.jenis_sumber = @2) AND (@3 = '' OR o.id_pegawai = @3) AND (@4 = '' OR o.jenis = @4) ORDER BY o.id DESC",
