@@ -17,14 +17,6 @@ Public Class ReportTests
         Return f.Controls.Find(name, True)(0)
     End Function
 
-    ' Clicks the button once the dialog handler has returned, so that the dialogs it opens are answered too; then closes the form.
-    Private Shared Sub Click(f As Form, button As String)
-        f.BeginInvoke(Sub()
-                          Find(f, button).PerformClick()
-                          f.Close()
-                      End Sub)
-    End Sub
-
     ' A product (harga jual 3000, HPP 2000 a piece) whose 10 opening pieces are moved to a new display.
     Private Shared Function Produk() As (id As String, satuan As String, nama As String)
         TestEnv.Answer(MsgBoxResult.Ok)
@@ -52,7 +44,8 @@ Public Class ReportTests
                                                End Sub)
         TestEnv.OnDialog(Of F)(Sub(form)
                                    fill?.Invoke(form)
-                                   Click(form, button)
+                                   Find(form, button).PerformClick()
+                                   form.Close()
                                End Sub)
         Using form As New F
             form.ShowDialog()
@@ -74,7 +67,7 @@ Public Class ReportTests
                                                End Sub)
         TestEnv.OnDialog(Of FormBayar)(Sub(f)
                                            Find(f, "Txtbayar").Text = "10000"
-                                           Click(f, "btnsimpan")
+                                           Find(f, "btnsimpan").PerformClick()
                                        End Sub)
         Using f As New FormBayar(cart)
             Find(f, "txtTotalBayar").Text = "6000"
@@ -164,7 +157,8 @@ Public Class ReportTests
         TestEnv.OnDialog(Of form_laporan_kartu_stok)(Sub(f)
                                                          Find(f, "searchproduk").EditValue = p.id
                                                          Find(f, "DateEdit1").EditValue = Nothing
-                                                         Click(f, "btnsimpan")
+                                                         Find(f, "btnsimpan").PerformClick()
+                                                         f.Close()
                                                      End Sub)
         Using f As New form_laporan_kartu_stok
             f.ShowDialog()
