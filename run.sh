@@ -46,7 +46,7 @@ case "${1:-}" in
     build
     dotnet build tests/Tests.vbproj -nologo -v q -o "$OUT/tests"
     db; api; display
-    cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/. "$OUT/tests/"  # the program writes file_log beside the runner
+    cp -r "$(dotnet nuget locals global-packages -l | sed 's/^[^:]*: //')"/xunit.runner.console/2.9.3/tools/net472/. "$OUT/tests/"  # the program writes file_log beside the runner
     mono "$OUT/tests/xunit.console.exe" "$OUT/tests/Tests.dll" -parallel none -noshadow ${TEST_ARGS:-}
     ;;
   *) echo "usage: bash run.sh test|start|resetdb"; exit 2 ;;
