@@ -20,6 +20,7 @@ Public Class Pembelian
     Public Property id_preorder As String
     Public Property id_supplier As String
     Public Property nama_supplier As String
+    Public Property deposit As String
     Public Property id_admin As String
     Public Property nama_admin As String
 

@@ -142,4 +142,8 @@ Public Class form_acc_preorder
         Call prosesPreorder(False)
 
     End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
 End Class

@@ -228,6 +228,9 @@ Partial Public Class form_beranda
         tablePembelian.Columns.Add(New DataColumn("sisa_kredit", GetType(Decimal)))
         tablePembelian.Columns.Add(New DataColumn("nama_supplier", GetType(String)))
         tablePembelian.Columns.Add(New DataColumn("nama_admin", GetType(String)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_nominal_nota_awal", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_nominal_nota_akhir", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("persentase_potongan_nota", GetType(Decimal)))
         GridControl3.DataSource = tablePembelian
     End Sub
     Sub createTableReturPembelian()

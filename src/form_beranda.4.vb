@@ -64,6 +64,7 @@ Partial Public Class form_beranda
         tableHutang.Columns.Add(New DataColumn("sisa_kredit", GetType(Decimal)))
         tableHutang.Columns.Add(New DataColumn("nama_supplier", GetType(String)))
         tableHutang.Columns.Add(New DataColumn("nama_admin", GetType(String)))
+        tableHutang.Columns.Add(New DataColumn("deposit", GetType(Decimal)))
         GridControl6.DataSource = tableHutang
     End Sub
     Sub createTableHistoryPembayaran()
@@ -82,7 +83,7 @@ Partial Public Class form_beranda
     End Sub
     Private Sub tampilDataCustomer(ByVal katakunci As String, ByVal saldo_kurang_dari As String, ByVal saldo_lebih_dari As String, ByVal id_kota As String)
         Try
-            GridControl1.DataSource = Nothing
+            GridControl2.DataSource = Nothing
 
             ' The second argument is sent as no_customer and the third as id_customer. Values are
             ' appended as they are, with no encoding.
@@ -142,7 +143,7 @@ Partial Public Class form_beranda
     End Sub
     Private Sub tampilDataPoPembelian(ByVal no_preorder As String, ByVal id_supplier As String, ByVal id_pegawai As String, ByVal id_produk As String, ByVal ordered_only As String, ByVal open_only As String, ByVal acc_only As String, ByVal start_date As String, ByVal end_date As String)
         Try
-            GridControl1.DataSource = Nothing
+            GridControl4.DataSource = Nothing
 
             pdata = "no_preorder=" + no_preorder
             pdata = pdata + "&id_supplier=" + id_supplier
@@ -219,7 +220,7 @@ Partial Public Class form_beranda
                                     ' Dates go through Convert.ToDateTime and amounts through
                                     ' Convert.ToDecimal. A null amount becomes 0. A value that
                                     ' can't be converted throws and ends the load in the catch.
-                                    tablePembelian.Rows.Add(itm.id_pembelian, itm.nomor_faktur, Convert.ToDateTime(itm.tanggal_faktur), Convert.ToDateTime(itm.jatuh_tempo), itm.keterangan, Convert.ToDecimal(itm.penggunaan_deposit), Convert.ToDecimal(itm.tunai), Convert.ToDecimal(itm.total_kredit), Convert.ToDecimal(itm.sisa_kredit), itm.nama_supplier, itm.nama_admin)
+                                    tablePembelian.Rows.Add(itm.id_pembelian, itm.nomor_faktur, Convert.ToDateTime(itm.tanggal_faktur), Convert.ToDateTime(itm.jatuh_tempo), itm.keterangan, Convert.ToDecimal(itm.penggunaan_deposit), Convert.ToDecimal(itm.tunai), Convert.ToDecimal(itm.total_kredit), Convert.ToDecimal(itm.sisa_kredit), itm.nama_supplier, itm.nama_admin, Convert.ToDecimal(itm.potongan_nominal_nota_awal), Convert.ToDecimal(itm.potongan_nominal_nota_akhir), Convert.ToDecimal(itm.persentase_potongan_nota))
                                 Next
                                 GridControl3.DataSource = tablePembelian
                         End Select
@@ -238,7 +239,7 @@ Partial Public Class form_beranda
 
     Private Sub tampilDataHutang(ByVal nomor_faktur As String, ByVal id_produk As String, ByVal start_date As String, ByVal end_date As String)
         Try
-            GridControl3.DataSource = Nothing
+            GridControl6.DataSource = Nothing
 
             pdata = "nomor_faktur=" + nomor_faktur
             pdata = pdata + "&id_produk=" + id_produk
@@ -263,7 +264,7 @@ Partial Public Class form_beranda
                                 For Each itm As Pembelian In itemData
                                     ' The values are in the order of the columns made in
                                     ' createTableHutang.
-                                    tableHutang.Rows.Add(itm.id_pembelian, itm.nomor_faktur, Convert.ToDateTime(itm.tanggal_faktur), Convert.ToDateTime(itm.jatuh_tempo), itm.keterangan, Convert.ToDecimal(itm.penggunaan_deposit), Convert.ToDecimal(itm.tunai), Convert.ToDecimal(itm.total_kredit), Convert.ToDecimal(itm.sisa_kredit), itm.nama_supplier, itm.nama_admin)
+                                    tableHutang.Rows.Add(itm.id_pembelian, itm.nomor_faktur, Convert.ToDateTime(itm.tanggal_faktur), Convert.ToDateTime(itm.jatuh_tempo), itm.keterangan, Convert.ToDecimal(itm.penggunaan_deposit), Convert.ToDecimal(itm.tunai), Convert.ToDecimal(itm.total_kredit), Convert.ToDecimal(itm.sisa_kredit), itm.nama_supplier, itm.nama_admin, Convert.ToDecimal(itm.deposit))
                                 Next
                                 GridControl6.DataSource = tableHutang
                         End Select

@@ -110,7 +110,7 @@ Partial Class form_beranda
     Private Sub tampilDataStokOpname(ByVal id_produk As String, ByVal id_satuan As String, ByVal jenis_sumber As String, ByVal id_pegawai As String, ByVal jenis_opname As String)
         Try
 
-            GridControl7.DataSource = Nothing
+            GridControl12.DataSource = Nothing
 
             pdata = "id_produk=" & id_produk
             pdata += "&id_satuan=" & id_satuan

@@ -264,6 +264,7 @@ Public Class form_laporan_penjualan
                     report_penjualan_rekap_status.CreateDocument()
                     Dim reportPrintTool As DevExpress.XtraReports.UI.ReportPrintTool = New DevExpress.XtraReports.UI.ReportPrintTool(report_penjualan_rekap_status)
                     reportPrintTool.ShowPreviewDialog()
+                    Return
 
                 End If
 
@@ -360,6 +361,7 @@ Public Class form_laporan_penjualan
                         report_penjualan_rekap_status_all.CreateDocument()
                         Dim reportPrintTool As DevExpress.XtraReports.UI.ReportPrintTool = New DevExpress.XtraReports.UI.ReportPrintTool(report_penjualan_rekap_status_all)
                         reportPrintTool.ShowPreviewDialog()
+                        Return
                     End If
 
                     If RadioOff.Checked = True Then
@@ -443,6 +445,7 @@ Public Class form_laporan_penjualan
                     report_penjualan_detail_status.CreateDocument()
                     Dim reportPrintTool As DevExpress.XtraReports.UI.ReportPrintTool = New DevExpress.XtraReports.UI.ReportPrintTool(report_penjualan_detail_status)
                     reportPrintTool.ShowPreviewDialog()
+                    Return
 
                 End If
 
@@ -531,6 +534,7 @@ Public Class form_laporan_penjualan
                         report_penjualan_detail_status_all.CreateDocument()
                         Dim reportPrintTool As DevExpress.XtraReports.UI.ReportPrintTool = New DevExpress.XtraReports.UI.ReportPrintTool(report_penjualan_detail_status_all)
                         reportPrintTool.ShowPreviewDialog()
+                        Return
                     End If
 
                     If RadioOff.Checked = True Then

@@ -124,4 +124,8 @@ Public Class form_order_preorder
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         prosesPreorder(False)
     End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
 End Class

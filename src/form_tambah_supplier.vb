@@ -15,7 +15,6 @@ Public Class form_tambah_supplier
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim saldo As Decimal = Decimal.Parse(tblimitjatuhtempo.Text, NumberStyles.Currency)
         ' Only the first empty field gets an error message; the remaining fields are checked on
         ' the next click.
         If (tbnamasupplier.Text.Trim.Length = 0) Then

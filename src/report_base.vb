@@ -12,7 +12,7 @@ Public MustInherit Class report_base
 
     Protected Sub New(judul As String, sql As String, parameter As String)
         Dim query As New CustomSqlQuery With {.Name = "laporan", .Sql = sql}
-        For Each nama In parameter.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+        For Each nama As String In parameter.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
             query.Parameters.Add(New QueryParameter With {.Name = nama, .Type = GetType(Expression), .Value = New Expression("?" & nama, GetType(String))})
             Parameters.Add(New Parameter With {.Name = nama, .Description = nama, .Type = GetType(String), .Value = ""})
         Next

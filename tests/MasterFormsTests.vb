@@ -2,7 +2,8 @@ Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 
 ' The master-data dialogs as the ribbon and form_akun open them (New, ShowDialog): a row typed
-' into a grid's new-item row is stored by the stand-in and listed when the dialog opens again.
+' into a grid's new-item row is stored by the stand-in and listed when the dialog opens again;
+' form_akun's rows are also edited and deleted in its grid.
 Public Class MasterFormsTests
     Private Shared Function Uniq(prefix As String) As String
         Return prefix & Guid.NewGuid.ToString("N").Substring(0, 8)
@@ -82,15 +83,30 @@ Public Class MasterFormsTests
         AddedIsListed(Of form_etalase)("GridControl2", "nama", Uniq("Dis"))
     End Sub
 
-    ' form_akun › Tambah: the employee is picked in form_list_pegawai, form_tambah_akun saves the account.
-    <Fact>
-    Public Sub AccountAddedForChosenEmployeeIsListed()
-        Dim nama = Uniq("Peg"), user = Uniq("u"), users As New List(Of String)
-        Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
+    ' The handle of the row whose field holds value.
+    Private Shared Function RowOf(v As GridView, field As String, value As String) As Integer
+        Return Enumerable.Range(0, v.RowCount).First(Function(i) Convert.ToString(v.GetRowCellValue(i, field)) = value)
+    End Function
+
+    ' form_akun as the ribbon opens it: act runs on it and its grid, then it closes.
+    Private Shared Sub InAkun(act As Action(Of form_akun, GridView))
+        TestEnv.OnDialog(Of form_akun)(Sub(f)
+                                           act(f, View(f, "GridControl1"))
+                                           f.Close()
+                                       End Sub)
+        Using f As New form_akun
+            f.ShowDialog()
+        End Using
+    End Sub
+
+    ' form_akun › Tambah for a new employee (password "rahasia"): the employee is picked in
+    ' form_list_pegawai, form_tambah_akun saves the account; returns the usernames form_akun lists then.
+    Private Shared Function AddAccount(user As String) As List(Of String)
+        Dim nama = Uniq("Peg"), users As New List(Of String)
         AddRow(Of form_pegawai)("GridControl1", "nama_pegawai", nama, "jabatan", "KASIR")
         TestEnv.OnDialog(Of form_list_pegawai)(Sub(f)
                                                    Dim v = View(f, "GridControl1")
-                                                   v.FocusedRowHandle = Enumerable.Range(0, v.RowCount).First(Function(i) v.GetRowCellValue(i, "nama_pegawai").ToString = nama)
+                                                   v.FocusedRowHandle = RowOf(v, "nama_pegawai", nama)
                                                    f.DialogResult = DialogResult.OK
                                                End Sub)
         TestEnv.OnDialog(Of form_tambah_akun)(Sub(f)
@@ -98,17 +114,60 @@ Public Class MasterFormsTests
                                                   f.Controls.Find("tbpassword", True)(0).Text = "rahasia"
                                                   CType(f.Controls.Find("Button2", True)(0), Button).PerformClick()
                                               End Sub)
-        TestEnv.OnDialog(Of form_akun)(Sub(f)
-                                           CType(f.Controls.Find("Button1", True)(0), Button).PerformClick()
-                                           Dim v = View(f, "GridControl1")
-                                           users.AddRange(Enumerable.Range(0, v.RowCount).Select(Function(i) v.GetRowCellValue(i, "username").ToString))
-                                           f.Close()
-                                       End Sub)
-        Using f As New form_akun
-            f.ShowDialog()
-        End Using
-        Assert.Contains(user, users)
-        Assert.True(CBool(base_api.baseUrlCRUD("akun/login", "username=" & user & "&password=rahasia", "POST")("sukses")))
+        InAkun(Sub(f, v)
+                   CType(f.Controls.Find("Button1", True)(0), Button).PerformClick()
+                   users.AddRange(Enumerable.Range(0, v.RowCount).Select(Function(i) v.GetRowCellValue(i, "username").ToString))
+               End Sub)
+        Return users
+    End Function
+
+    Private Shared Function SignsIn(user As String) As Boolean
+        Return CBool(base_api.baseUrlCRUD("akun/login", "username=" & user & "&password=rahasia", "POST")("sukses"))
+    End Function
+
+    <Fact>
+    Public Sub AccountAddedForChosenEmployeeIsListed()
+        Dim user = Uniq("u")
+        TestEnv.Answer(MsgBoxResult.Ok)
+        Assert.Contains(user, AddAccount(user))
+        Assert.True(SignsIn(user))
+    End Sub
+
+    ' form_akun's grid: a username edited in a row signs in with the old password, a blanked one
+    ' is sent (the grid's check does not stop an edit) and refused; Ctrl+Delete removes the account.
+    <Fact>
+    Public Sub AccountEditedInGridThenDeleted()
+        Dim user = Uniq("u"), baru = Uniq("u")
+        Dim texts = TestEnv.Answer(MsgBoxResult.Yes)
+        AddAccount(user)
+        InAkun(Sub(f, v)
+                   v.FocusedRowHandle = RowOf(v, "username", user)
+                   For Each name In {"", baru}
+                       v.SetRowCellValue(v.FocusedRowHandle, "username", name)
+                       v.UpdateCurrentRow()
+                   Next
+               End Sub)
+        Assert.Contains("username wajib diisi", texts)
+        Assert.True(SignsIn(baru))
+        InAkun(Sub(f, v)
+                   v.FocusedRowHandle = RowOf(v, "username", baru)
+                   f.GetType().GetMethod("GridView1_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {v, New KeyEventArgs(Keys.Control Or Keys.Delete)})
+               End Sub)
+        Assert.Contains("Hapus data berhasil!", texts)
+        Assert.DoesNotContain(baru, Listed(Of form_akun)("GridControl1", "username"))
+    End Sub
+
+    ' Master Data › Satuan: a fixed unit is listed with its pack size; the same name again is refused.
+    <Fact>
+    Public Sub SatuanAddedOnceIsListed()
+        Dim nama = Uniq("SAT")
+        AddedIsListed(Of form_satuan)("GridControl1", "nama", nama, "is_paten", "True", "qty", "12")
+        Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
+        AddRow(Of form_satuan)("GridControl1", "nama", nama.ToLower)
+        Assert.DoesNotContain("Input data berhasil!", texts)
+        Dim names = Listed(Of form_satuan)("GridControl1", "nama")
+        Assert.Single(names, Function(n) n.Equals(nama, StringComparison.OrdinalIgnoreCase))
+        Assert.Equal(12D, CDec(Listed(Of form_satuan)("GridControl1", "qty")(names.IndexOf(nama))))
     End Sub
 
     ' The dialog refuses the row itself (a message, the row stays in edit); nothing reaches the server.

@@ -101,15 +101,20 @@ Public Class PembelianTests
              "&list_produk=[{""id_produk"":""" & d(1) & """,""id_satuan"":""" & d(2) & """,""qty"":""5"",""harga"":""10000"",""potongan_nominal_awal"":""0"",""potongan_persen_1"":""0"",""potongan_persen_2"":""0"",""potongan_persen_3"":""0"",""potongan_persen_4"":""0"",""potongan_persen_5"":""0"",""potongan_nominal_akhir"":""0"",""set_modal"":""False""}]")
         Dim display = Post("gudang/input_display", "nama=" & Uniq("Dsp") & "&id_outlet=1")("data").ToString
         Post("etalase/produk_ke_display", "id_produk=" & d(1) & "&id_satuan=" & d(2) & "&id_display=" & display & "&expiry_date=&qty=3&id_outlet=1&id_pegawai=" & base_api.id_user)
-        TestEnv.Answer(MsgBoxResult.Ok)
+        Dim texts = TestEnv.Answer(MsgBoxResult.Ok), refused As Object = Nothing
         TestEnv.OnDialog(Of form_pilih_produk_etalase_display)(Sub(f) Run(f, "GridView31_DoubleClick"))
         TestEnv.OnDialog(Of form_retur)(Sub(f)
                                             Run(f, "GridView1_DoubleClick")
-                                            f.GridView4.SetRowCellValue(0, "qty", 2D)
+                                            ' More than the 5 bought is refused and the line keeps its quantity.
+                                            TestEnv.TypeInto(f.GridControl2, "qty", "6")
+                                            refused = f.GridView4.GetRowCellValue(0, "qty")
+                                            TestEnv.TypeInto(f.GridControl2, "qty", "2")
                                             f.tbdepositpotongutang.Text = "20000"
                                             f.Button2.PerformClick()
                                         End Sub)
         Assert.Equal(DialogResult.OK, New form_retur With {.id_pembelian = Beli(faktur)("id_pembelian").ToString}.ShowDialog())
+        Assert.Contains("Maaf Quantity yang dimasukkan melebihi dari quantity yang dibeli", texts)
+        Assert.Equal(0D, CDec(refused))
         Assert.Equal("30000", Beli(faktur)("sisa_kredit").ToString)
         Assert.Equal("1", base_api.dataMaster("etalase/list_produk_display?id_produk=" & d(1)).Rows(0)("qty").ToString)
     End Sub

@@ -158,18 +158,19 @@ Public Class PenjualanTests
         Dim id = Sale(c)("id_penjualan").ToString
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
         TestEnv.OnDialog(Of form_pilih_produk_etalase_display)(Sub(f) Run(f, "GridView31_DoubleClick"))
+        Dim refused As Integer = -1
         TestEnv.OnDialog(Of form_input_retur_penjualan)(Sub(f)
             Run(f, "GridControl2_DoubleClick")
-            Dim view = M(f, "GridView1")
-            view.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "qty_retur", "5")
-            Assert.False(view.UpdateCurrentRow())
-            view.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "qty_retur", "2")
-            view.UpdateCurrentRow()
+            ' The return line waits as the grid's last row for the quantity the clerk types.
+            TestEnv.TypeInto(Find(f, "GridControl1"), "qty_retur", "5")
+            refused = M(f, "GridView1").RowCount
+            TestEnv.TypeInto(Find(f, "GridControl1"), "qty_retur", "2")
             Find(f, "Btnsimpan").PerformClick()
         End Sub)
         Using f As New form_input_retur_penjualan With {.id_penjualan = id, .id_customer = c}
             f.ShowDialog()
         End Using
+        Assert.Equal(0, refused)
         Assert.Contains("Transaksi Retur berhasil!", texts)
         Assert.Equal("9", Display(p(0)))
         Assert.Equal("0", Sale(c)("sisa_kredit").ToString)

@@ -21,6 +21,16 @@ Public Module TestEnv
         getData()
     End Sub
 
+    ' Types text into field's cell of the last row of a grid (a GridControl), as the user does.
+    Public Sub TypeInto(grid As Control, field As String, text As String)
+        Dim g = grid.Controls.OfType(Of DataGridView).Single
+        g.CurrentCell = g.Rows(g.Rows.Count - 1).Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.DataPropertyName = field)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EndEdit()
+        Application.DoEvents()
+    End Sub
+
     ' The next time a form of type T is shown, handler runs on it.
     Public Sub OnDialog(Of T As Form)(handler As Action(Of T))
         handlers.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) handler(CType(f, T))))

@@ -1,4 +1,4 @@
--- Promos, sales with their lines, receivable payments, sales returns and till sessions (api.md section 8).
+-- Promos, sales with their lines, receivable payments, sales returns and till sessions.
 CREATE TABLE tb_promo (id INT AUTO_INCREMENT PRIMARY KEY, kode_promo VARCHAR(50) NOT NULL, keterangan VARCHAR(255) NOT NULL DEFAULT '', date_start DATE NOT NULL, date_end DATE NOT NULL, aktif TINYINT NOT NULL DEFAULT 1, is_deleted TINYINT NOT NULL DEFAULT 0) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE tb_promo_produk (id INT AUTO_INCREMENT PRIMARY KEY, id_promo INT NOT NULL, id_produk INT NOT NULL, jenis_promo VARCHAR(30) NOT NULL) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 -- kuota: packs the promo may be sold at in all (0 = no limit)

@@ -1,4 +1,4 @@
--- Pre-orders, purchases, payable payments and purchase returns (api.md sections 6.10, 6.11 and 8).
+-- Pre-orders, purchases, payable payments and purchase returns.
 -- status Open | Accepted | Ordered | DONE | Canceled
 CREATE TABLE tb_preorder (
   id INT AUTO_INCREMENT PRIMARY KEY,

@@ -527,6 +527,7 @@ Namespace DevExpress.XtraEditors
             MyBase.OnCreateControl()
             Sync()
             If Properties.TextEditStyle <> TextEditStyles.Standard Then Box.DropDownStyle = ComboBoxStyle.DropDownList
+            ShowValue()
         End Sub
     End Class
 

@@ -334,12 +334,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
     End Class
 
-    ' Row handles are positions in the BindingSource (0..RowCount-1); the new item row, filled by
-    ' AddNewRow/SetRowCellValue before UpdateCurrentRow adds it, is GridControl.NewItemRowHandle.
+    ' Row handles are positions in the BindingSource (0..RowCount-1); the new item row that AddNewRow
+    ' starts is shown as the last row and is GridControl.NewItemRowHandle until UpdateCurrentRow commits it.
     Public Class GridView
         Inherits ColumnView
         Private ReadOnly Rows As New BindingSource()
-        Private _grid As GridControl, _pending As Dictionary(Of String, Object), _dirty As Boolean
+        Private _grid As GridControl, _pending As Object, _adding As Boolean, _dirty As Boolean
         Private _count As Integer, _queued As Boolean, _old As Object
         Private _editors As New Dictionary(Of String, BaseEdit)
         Public Property DetailHeight As Integer
@@ -364,8 +364,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             OptionsBehavior.View = Me
             OptionsView.View = Me
             AddHandler Rows.ListChanged, Sub()
-                                             If Rows.Count = _count Then Return
-                                             _count = Rows.Count
+                                             If RowCount = _count Then Return
+                                             _count = RowCount
                                              RaiseEvent RowCountChanged(Me, EventArgs.Empty)
                                          End Sub
         End Sub
@@ -383,8 +383,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 AddHandler value.DoubleClick, Sub(s, e) RaiseEvent DoubleClick(Me, e)
                 AddHandler g.KeyDown, AddressOf GridKeyDown
                 AddHandler g.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then EditCell(e.ColumnIndex)
-                AddHandler g.CellBeginEdit, Sub(s, e) _old = GetRowCellValue(e.RowIndex, CType(g.Columns(e.ColumnIndex).Tag, GridColumn))
+                AddHandler g.CellBeginEdit, Sub(s, e)
+                                                _old = GetRowCellValue(HandleOf(e.RowIndex), CType(g.Columns(e.ColumnIndex).Tag, GridColumn))
+                                                If _pending Is Nothing Then TryCast(Rows.Current, IEditableObject)?.BeginEdit()
+                                            End Sub
                 AddHandler g.CellEndEdit, AddressOf GridCellEdited
+                ' Leaving the new item row validates it; an invalid one keeps the focus.
+                AddHandler g.RowValidating, Sub(s, e) If HandleOf(e.RowIndex) = GridControl.NewItemRowHandle AndAlso Not UpdateCurrentRow() Then e.Cancel = True
                 AddHandler value.NewRowBar.LinkClicked, Sub()
                                                             AddNewRow()
                                                             ShowEditForm()
@@ -396,6 +401,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Overrides Sub Bind()
             If _grid Is Nothing OrElse Initializing Then Return
             _pending = Nothing
+            _dirty = False
             Dim table = TryCast(_grid.DataSource, DataTable)
             Rows.DataSource = If(table IsNot Nothing, New DataView(table), _grid.DataSource)
             RefreshColumns()
@@ -470,24 +476,31 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Sub GridCellEdited(sender As Object, e As DataGridViewCellEventArgs)
-            Dim c = CType(_grid.Grid.Columns(e.ColumnIndex).Tag, GridColumn), v = GetRowCellValue(e.RowIndex, c)
+            Dim h = HandleOf(e.RowIndex), c = CType(_grid.Grid.Columns(e.ColumnIndex).Tag, GridColumn), v = GetRowCellValue(h, c)
             If Object.Equals(v, _old) Then Return
             _dirty = True
-            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(e.RowIndex, c, v))
-            _grid.Grid.BeginInvoke(New MethodInvoker(Sub() EndInplaceEdit(e.RowIndex)))
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(h, c, v))
+            _grid.Grid.BeginInvoke(New MethodInvoker(Sub() EndInplaceEdit(h)))
         End Sub
 
         ' An edited row is committed (validated) once the cell edit is over.
         Private Sub EndInplaceEdit(row As Integer)
-            If row < 0 OrElse row >= RowCount Then Return
-            FocusedRowHandle = row
-            _dirty = True
+            If row <> GridControl.NewItemRowHandle Then
+                If row < 0 OrElse row >= RowCount Then Return
+                FocusedRowHandle = row
+                _dirty = True
+            End If
             UpdateCurrentRow()
         End Sub
 
+        ' The handle of a DataGridView row: the new item row stands last.
+        Private Function HandleOf(index As Integer) As Integer
+            Return If(_pending IsNot Nothing AndAlso index = RowCount, GridControl.NewItemRowHandle, index)
+        End Function
+
         Public ReadOnly Property RowCount As Integer
             Get
-                Return Rows.Count
+                Return Rows.Count - If(_pending IsNot Nothing OrElse _adding, 1, 0)
             End Get
         End Property
 
@@ -497,7 +510,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Return If(Rows.Count = 0, GridControl.InvalidRowHandle, Rows.Position)
             End Get
             Set(value As Integer)
-                If value >= 0 AndAlso value < Rows.Count Then Rows.Position = value
+                If value < 0 OrElse value >= RowCount OrElse (_pending IsNot Nothing AndAlso Not UpdateCurrentRow()) Then Return
+                Rows.Position = value
             End Set
         End Property
 
@@ -510,14 +524,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Public Function GetRowCellValue(rowHandle As Integer, fieldName As String) As Object
-            If rowHandle = GridControl.NewItemRowHandle Then
-                If _pending Is Nothing Then Return Nothing
-                Dim v As Object = Nothing
-                If _pending.TryGetValue(fieldName, v) Then Return v
-                Dim view = TryCast(Rows.List, DataView)
-                Return If(view IsNot Nothing AndAlso view.Table.Columns.Contains(fieldName), DBNull.Value, Nothing)
-            End If
-            If rowHandle < 0 OrElse rowHandle >= Rows.Count Then Return Nothing
+            If rowHandle = GridControl.NewItemRowHandle Then Return DataUtil.Field(_pending, fieldName)
+            If rowHandle < 0 OrElse rowHandle >= RowCount Then Return Nothing
             Return DataUtil.Field(Rows(rowHandle), fieldName)
         End Function
 
@@ -528,8 +536,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
             If rowHandle = GridControl.NewItemRowHandle Then
                 If _pending Is Nothing Then Return
-                _pending(fieldName) = value
-            ElseIf rowHandle >= 0 AndAlso rowHandle < Rows.Count Then
+                SetField(_pending, fieldName, value)
+            ElseIf rowHandle >= 0 AndAlso rowHandle < RowCount Then
+                ' The focused row's values from before the edit are kept for CancelUpdateCurrentRow.
+                If rowHandle = FocusedRowHandle AndAlso Not _dirty Then TryCast(Rows(rowHandle), IEditableObject)?.BeginEdit()
                 SetField(Rows(rowHandle), fieldName, value)
                 If rowHandle = FocusedRowHandle Then _dirty = True
             Else
@@ -548,10 +558,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             TypeDescriptor.GetProperties(item).Find(fieldName, True)?.SetValue(item, value)
         End Sub
 
-        ' Starts the new item row (the one being added); InitNewRow lets handlers fill defaults.
+        ' Starts the new item row (the one being added), focused as the last row; InitNewRow lets
+        ' handlers fill defaults.
         Public Sub AddNewRow()
             If _pending IsNot Nothing AndAlso Not UpdateCurrentRow() Then Return
-            _pending = New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+            _adding = True
+            _pending = Rows.AddNew()
+            _adding = False
             RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(GridControl.NewItemRowHandle))
         End Sub
 
@@ -570,12 +583,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             ClearColumnErrors()
             If _pending IsNot Nothing AndAlso h = GridControl.NewItemRowHandle Then
-                Dim values = _pending
+                Dim item = _pending
                 _pending = Nothing
-                Dim item = Rows.AddNew()
-                For Each kv In values
-                    SetField(item, kv.Key, kv.Value)
-                Next
                 TryCast(item, IEditableObject)?.EndEdit()
                 Rows.ResetBindings(False)
                 Rows.Position = Rows.IndexOf(item)
@@ -586,15 +595,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Public Sub CancelUpdateCurrentRow()
-            If _pending IsNot Nothing Then _pending = Nothing Else Rows.CancelEdit()
+            If _pending IsNot Nothing Then DropNewRow() Else Rows.CancelEdit()
             _dirty = False
             ClearColumnErrors()
+            _grid?.Grid.Refresh()
+        End Sub
+
+        Private Sub DropNewRow()
+            Dim item = _pending
+            _pending = Nothing
+            If TypeOf item Is IEditableObject Then CType(item, IEditableObject).CancelEdit() Else Rows.Remove(item)
         End Sub
 
         Public Sub DeleteRow(rowHandle As Integer)
             If rowHandle = GridControl.NewItemRowHandle Then
-                _pending = Nothing
-            ElseIf rowHandle >= 0 AndAlso rowHandle < Rows.Count Then
+                If _pending IsNot Nothing Then DropNewRow()
+            ElseIf rowHandle >= 0 AndAlso rowHandle < RowCount Then
                 Rows.RemoveAt(rowHandle)
             End If
         End Sub
@@ -603,6 +619,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim ed As BaseEdit = Nothing
             If _editors.TryGetValue(column.FieldName, ed) Then ed.ErrorText = errorText
             Dim h = FocusedRowHandle, g = _grid.Grid
+            If h = GridControl.NewItemRowHandle Then h = Rows.IndexOf(_pending)
             If h < 0 OrElse h >= g.Rows.Count Then Return
             For Each col As DataGridViewColumn In g.Columns
                 If col.Tag Is column Then g.Rows(h).Cells(col.Index).ErrorText = errorText
@@ -639,9 +656,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim ed = If(c.ColumnEdit, New RepositoryItemTextEdit()).CreateEditor()
                 ed.EditValue = GetRowCellValue(h, c)
                 ed.ReadOnly = Not c.OptionsColumn.AllowEdit
-                ed.Width = f.ClientSize.Width - 150
+                ed.Width = f.ClientSize.Width - 170
                 panel.Controls.Add(New Label() With {.Text = If(c.Caption, c.FieldName), .AutoSize = True, .Anchor = AnchorStyles.Left})
-                panel.Controls.Add(ed)
+                ' The editor stands in a cell of its own, beside room for its error icon.
+                Dim cell As New Panel() With {.Size = New Size(ed.Width + 20, ed.Height), .Anchor = AnchorStyles.Left}
+                cell.Controls.Add(ed)
+                panel.Controls.Add(cell)
                 _editors(c.FieldName) = ed
                 f.ClientSize = New Size(f.ClientSize.Width, f.ClientSize.Height + ed.Height + 8)
             Next

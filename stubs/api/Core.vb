@@ -53,7 +53,8 @@ Public Class Req
         Return p.ContainsKey(name)
     End Function
 
-    ' R8 id-ID style: "1.234,50", "Rp15.000,00", "12,5" (dots group thousands, comma is the decimal point)
+    ' A number as the screens send it (id-ID style): "1.234,50", "Rp15.000,00", "12,5"; dots and other signs are
+    ' dropped, the comma is the decimal point; empty gives 0, anything else unreadable is refused.
     Public Function Num(name As String) As Decimal
         Dim v = S(name).Trim
         If v = "" Then Return 0
@@ -63,7 +64,7 @@ Public Class Req
         Return d
     End Function
 
-    ' R8 dot style: "1.5", "18.00", "1.234.00" (all dots but the last group thousands)
+    ' A number in dot style: "1.5", "18.00", "1.234.00" (the last dot is the decimal point, the others group thousands)
     Public Shared Function NumDot(s As String) As Decimal
         Dim t = New String((If(s, "")).Where(Function(c) Char.IsDigit(c) OrElse c = "."c OrElse c = "-"c).ToArray)
         If t = "" Then Return 0
@@ -76,14 +77,14 @@ Public Class Req
 
     Private Shared ReadOnly DateFormats As String() = {"yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-ddTHH:mm:ss", "dd/MM/yyyy", "dd/MM/yyyy HH.mm.ss", "dd/MM/yyyy HH:mm:ss", "dd-MM-yyyy"}
 
-    ' R9; Nothing when empty or unreadable
+    ' A date in one of DateFormats; Nothing when empty or unreadable
     Public Function Dt(name As String) As Date?
         Dim d As Date
         If Date.TryParseExact(S(name).Trim, DateFormats, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
         Return Nothing
     End Function
 
-    ' R10: "1" / "True"
+    ' True for "1" or "true" (any case)
     Public Function Flag(name As String) As Boolean
         Dim v = S(name).Trim
         Return v = "1" OrElse v.Equals("true", StringComparison.OrdinalIgnoreCase)
@@ -148,7 +149,8 @@ Public Module Db
     End Function
 End Module
 
-' R1-R5: every scalar a string; whole numbers without decimals; dates yyyy-MM-dd, datetimes yyyy-MM-dd HH:mm:ss.
+' Replies as the screens read them: every scalar a string; booleans "1"/"0"; whole numbers without decimals;
+' dates yyyy-MM-dd, datetimes yyyy-MM-dd HH:mm:ss.
 Public Module Json
     Public Function Str(v As Object, Optional dbType As String = "") As JToken
         If v Is Nothing OrElse v Is DBNull.Value Then Return JValue.CreateNull()

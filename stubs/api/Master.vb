@@ -1,7 +1,8 @@
 ' Part of the backend stand-in: master data (customer, supplier, kota, kategori, outlet, gudang, etalase,
 ' display, satuan) kept in MariaDB.
 Module Master
-    ' Refuses what the client's own form checks would never send.
+    ' Refuses a request where one of the named fields is empty or blank (the dialogs check most of them first;
+    ' form_akun's grid still sends an edited account with an empty username).
     Public Sub Wajib(r As Req, ParamArray names As String())
         For Each n In names
             If r.S(n).Trim = "" Then Throw New ApiError(n & " wajib diisi")

@@ -1,8 +1,8 @@
-' Stand-in backend: purchases, payables (utang) and their payments, purchase returns (api.md 6.10).
+' Stand-in backend: purchases, payables (utang) and their payments, purchase returns.
 Imports Newtonsoft.Json.Linq
 
 Public Module Pembelian
-    ' R9, as a request date
+    ' A date in a JSON value, read as a request field's date is (Req.Dt)
     Private Function Tanggal(v As JToken) As Date?
         Dim t As New Req
         t.Add("v=" & CStr(v), False)
@@ -56,7 +56,7 @@ Public Module Pembelian
     <Route("pembelian/list")>
     Public Function List(r As Req) As Object
         Return Db.Query("SELECT p.id AS id_pembelian, p.nomor_faktur, p.time_created, p.tanggal_faktur, p.jatuh_tempo, p.keterangan, p.potongan_nominal_nota_awal, p.persentase_potongan_nota, p.potongan_nominal_nota_akhir, " &
-            "p.penggunaan_deposit, p.tunai, p.total_kredit, p.sisa_kredit, p.id_preorder, p.id_supplier, s.nama AS nama_supplier, p.id_admin, a.nama AS nama_admin " &
+            "p.penggunaan_deposit, p.tunai, p.total_kredit, p.sisa_kredit, p.id_preorder, p.id_supplier, s.nama AS nama_supplier, s.deposit, p.id_admin, a.nama AS nama_admin " &
             "FROM tb_pembelian p JOIN tb_supplier s ON s.id=p.id_supplier LEFT JOIN tb_pegawai a ON a.id=p.id_admin " &
             "WHERE (@0='' OR p.nomor_faktur LIKE CONCAT('%',@0,'%')) AND (@1='' OR EXISTS (SELECT 1 FROM tb_pembelian_detail d WHERE d.id_pembelian=p.id AND d.id_produk=@1)) " &
             "AND (@2=0 OR p.sisa_kredit>0) AND (@3 IS NULL OR p.tanggal_faktur>=@3) AND (@4 IS NULL OR p.tanggal_faktur<=@4) ORDER BY p.id DESC",

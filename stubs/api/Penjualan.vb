@@ -1,5 +1,5 @@
 ' Stand-in for the shop's backend (not to be had): pricing the cart, sales at the till, receivables and their
-' payments, sales returns and the till sessions (tb_kas), all from the database (api.md 6.9 and 7).
+' payments, sales returns and the till sessions (tb_kas), all from the database.
 Imports System.Globalization
 Imports Newtonsoft.Json.Linq
 
@@ -27,7 +27,7 @@ Public Module Penjualan
         Return awal & (CInt(Db.Scalar("SELECT COUNT(*) FROM " & tabel & " WHERE " & kolom & " LIKE @0", awal & "%")) + 1).ToString("0000")
     End Function
 
-    ' Quantity price of the unit with the largest pack not above Q, then the running promos (api.md 6.9.1).
+    ' Quantity price of the unit with the largest pack not above Q, then the running promos.
     Private Sub Hitung(keranjang As String, baris As List(Of Baris), promo As List(Of Potong))
         Dim q As New Dictionary(Of Integer, Decimal)
         For Each it As JObject In JArray.Parse(If(keranjang = "", "[]", keranjang))
@@ -180,7 +180,7 @@ Public Module Penjualan
     End Function
 
     ' Goods back to the chosen place; the value first comes off the receivable, the rest is paid in cash
-    ' (terima_tunai or no customer) or added to the customer's deposit (api.md 6.9.8).
+    ' (terima_tunai or no customer) or added to the customer's deposit.
     <Route("penjualan/retur")>
     Public Function Retur(r As Req) As Object
         Dim p = Db.Query("SELECT id_outlet, id_customer, sisa_kredit FROM tb_penjualan WHERE id=@0 FOR UPDATE", r.S("id_penjualan"))

@@ -1,4 +1,4 @@
-' Stand-in backend: pre-orders (api.md 6.11). A pre-order goes Open -> Accepted -> Ordered -> DONE (by purchases
+' Stand-in backend: pre-orders. A pre-order goes Open -> Accepted -> Ordered -> DONE (by purchases
 ' or done_force), or Canceled.
 Imports Newtonsoft.Json.Linq
 
