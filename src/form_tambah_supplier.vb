@@ -93,8 +93,7 @@ Public Class form_tambah_supplier
         InitLookUpDataKota(searchkota, base_api.dataMaster("kota/list"))
         tbnamasupplier.Select()
         If is_new = True Then
-            ' Starting the limit at "0" keeps the numeric parse on save from getting empty text
-            ' for a new supplier.
+            ' A new supplier's limit starts at 0 days.
             tblimitjatuhtempo.Text = "0"
             tbnamasupplier.Text = ""
             tbalamat.Text = ""

@@ -49,10 +49,13 @@ Public Class MasterApiTests
     ' Supplier › Tambah (form_tambah_supplier as form_beranda opens it).
     <Fact>
     Public Sub SupplierAddedIsListed()
-        Dim kota = NewKota(), nama = Uniq("Sup")
+        Dim kota = NewKota(), nama = Uniq("Sup"), kosong = ""
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
         TestEnv.OnDialog(Of form_tambah_supplier)(Sub(f)
                                                       Find(f, "tbnamasupplier").Text = nama
+                                                      Find(f, "tblimitjatuhtempo").Text = ""
+                                                      Find(f, "Button2").PerformClick()
+                                                      kosong = Find(f, "tblimitjatuhtempo").ErrorText
                                                       Find(f, "tblimitjatuhtempo").Text = "30"
                                                       Find(f, "searchkota").EditValue = kota
                                                       Find(f, "tbalamat").Text = "Jl. C"
@@ -61,6 +64,7 @@ Public Class MasterApiTests
                                                   End Sub)
         Assert.Equal(DialogResult.OK, New form_tambah_supplier().ShowDialog())
         Dim row = Assert.Single(base_api.dataMaster("supplier/list").Select("nama_supplier = '" & nama & "'"))
+        Assert.Equal("Saldo wajib diisi", kosong)
         Assert.Equal("30", row("limit_jatuh_tempo").ToString)
         Assert.Contains("Input data berhasil!", texts)
     End Sub

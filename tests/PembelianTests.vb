@@ -41,6 +41,11 @@ Public Class PembelianTests
         Return base_api.dataMaster("produk/list_need_ed").Select("id_produk = '" & prod & "'")(0)("qty").ToString
     End Function
 
+    ' The row of the purchase with nomor_faktur faktur in one of form_beranda's lists.
+    Private Shared Function RowOf(v As DevExpress.XtraGrid.Views.Grid.GridView, faktur As String) As Integer
+        Return Enumerable.Range(0, v.RowCount).First(Function(i) CStr(v.GetRowCellValue(i, "nomor_faktur")) = faktur)
+    End Function
+
     ' form_in_produk as the purchase screens call it; a quantity that is no number is refused first.
     Private Shared Sub PickProduct(d As String(), qty As String, harga As String)
         TestEnv.OnDialog(Of form_in_produk)(Sub(f)
@@ -63,7 +68,8 @@ Public Class PembelianTests
                                                               f.tbnomorfaktur.Text = faktur
                                                               PickProduct(d, "10", "15000")
                                                               f.Button3.PerformClick()
-                                                              f.tbtunai.Text = "50000"
+                                                              f.tbpotongannominalawal.Text = "5000"
+                                                              f.tbtunai.Text = "45000"
                                                               f.Button2.PerformClick()
                                                           End Sub)
         Assert.Equal(DialogResult.OK, New form_tambah_pembelian_manual().ShowDialog())
@@ -71,6 +77,20 @@ Public Class PembelianTests
         Dim b = Beli(faktur)
         Assert.Equal("100000", b("sisa_kredit").ToString)
         Assert.Equal("10", Penerimaan(d(1)))
+
+        ' Daftar Pembelian › double-click: the detail shows the invoice discount.
+        Dim potongan = ""
+        TestEnv.OnDialog(Of form_detail_pembelian)(Sub(f)
+                                                       potongan = f.tbpotongannominalawal.Text
+                                                       f.Close()
+                                                   End Sub)
+        Using beranda As New form_beranda
+            beranda.Show()
+            beranda.btnbarangkeluar.PerformClick()
+            beranda.GridView3.FocusedRowHandle = RowOf(beranda.GridView3, faktur)
+            Run(beranda, "GridView3_DoubleClick")
+        End Using
+        Assert.Equal("5000", potongan)
 
         TestEnv.OnDialog(Of form_bayar_utang_pembelian)(Sub(f)
                                                             f.tbnilaibayar.Text = "100000"
@@ -93,8 +113,10 @@ Public Class PembelianTests
         Assert.Equal(100000D, nilai)
     End Sub
 
+    ' The return cuts 10000 off the payable and gives the supplier a deposit of 10000, which then pays
+    ' part of the rest from the Hutang list.
     <Fact>
-    Public Sub ReturnTakesGoodsFromDisplayAndCutsPayable()
+    Public Sub ReturnTakesGoodsFromDisplayAndCutsPayableThenDepositPaysIt()
         Dim d = Data(), faktur = Uniq("INV")
         Post("pembelian/input", "id_supplier=" & d(0) & "&tanggal=" & Format(Now, "yyyy-MM-dd") & "&nomor_faktur=" & faktur & "&id_preorder=&limit_jatuh_tempo=30&potongan_nominal_nota_awal=0" &
              "&potongan_persen_nota=0&potongan_nominal_nota_akhir=0&penggunaan_deposit=0&pembayaran_tunai=0&keterangan=&id_pegawai=" & base_api.id_user &
@@ -109,14 +131,32 @@ Public Class PembelianTests
                                             TestEnv.TypeInto(f.GridControl2, "qty", "6")
                                             refused = f.GridView4.GetRowCellValue(0, "qty")
                                             TestEnv.TypeInto(f.GridControl2, "qty", "2")
-                                            f.tbdepositpotongutang.Text = "20000"
+                                            f.tbdepositpotongutang.Text = "10000"
+                                            f.tbterimadeposit.Text = "10000"
                                             f.Button2.PerformClick()
                                         End Sub)
         Assert.Equal(DialogResult.OK, New form_retur With {.id_pembelian = Beli(faktur)("id_pembelian").ToString}.ShowDialog())
         Assert.Contains("Maaf Quantity yang dimasukkan melebihi dari quantity yang dibeli", texts)
         Assert.Equal(0D, CDec(refused))
-        Assert.Equal("30000", Beli(faktur)("sisa_kredit").ToString)
+        Assert.Equal("40000", Beli(faktur)("sisa_kredit").ToString)
         Assert.Equal("1", base_api.dataMaster("etalase/list_produk_display?id_produk=" & d(1)).Rows(0)("qty").ToString)
+
+        Dim saldo = ""
+        TestEnv.OnDialog(Of form_bayar_utang_pembelian)(Sub(f)
+                                                            saldo = f.tbsaldodeposit.Text
+                                                            f.tbpenggunaandeposit.Text = "10000"
+                                                            f.tbnilaibayar.Text = "5000"
+                                                            f.Button2.PerformClick()
+                                                            f.Close()
+                                                        End Sub)
+        Using beranda As New form_beranda
+            beranda.Show()
+            beranda.BarButtonItem2.PerformClick()
+            beranda.GridView6.FocusedRowHandle = RowOf(beranda.GridView6, faktur)
+            Run(beranda, "GridView6_DoubleClick")
+        End Using
+        Assert.Equal("10000", saldo)
+        Assert.Equal("25000", Beli(faktur)("sisa_kredit").ToString)
     End Sub
 
     <Fact>

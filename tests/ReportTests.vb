@@ -1,8 +1,8 @@
 Imports DevExpress.XtraReports.UI
 Imports Newtonsoft.Json.Linq
 
-' Reports: each laporan form's Preview as the user runs it, the receipt after a sale, Closing Kasir,
-' barcode labels and the stock card. The rows are those the report preview shows.
+' Reports: each laporan form's Preview as the user runs it, the receipt after a sale, barcode labels
+' and the stock card (Closing Kasir: PenjualanTests). The rows are those the report preview shows.
 Public Class ReportTests
     Private Shared Function Uniq(prefix As String) As String
         Return prefix & Guid.NewGuid.ToString("N").Substring(0, 8)
@@ -35,13 +35,16 @@ Public Class ReportTests
         Return Post("supplier/input", "nama=" & Uniq("Sup") & "&limit_jatuh_tempo=0&id_kota=" & id_kota & "&alamat=Jl. A&no_telp=081")("data").ToString
     End Function
 
-    ' Shows form F, lets fill set its choices, clicks its Preview and returns the rows of the report it opened.
+    ' Shows form F, lets fill set its choices, clicks its Preview and returns the rows of the one report it opened.
     Private Shared Function Preview(Of F As {Form, New})(fill As Action(Of F), Optional button As String = "btnsimpan") As DataTable
-        Dim rows As DataTable = Nothing
-        TestEnv.OnDialog(Of ReportPreviewForm)(Sub(p)
-                                                   rows = p.Report.Rows
-                                                   p.Close()
-                                               End Sub)
+        Dim rows As DataTable = Nothing, shown = 0
+        For i = 1 To 2
+            TestEnv.OnDialog(Of ReportPreviewForm)(Sub(p)
+                                                       shown += 1
+                                                       If rows Is Nothing Then rows = p.Report.Rows
+                                                       p.Close()
+                                                   End Sub)
+        Next
         TestEnv.OnDialog(Of F)(Sub(form)
                                    fill?.Invoke(form)
                                    Find(form, button).PerformClick()
@@ -50,6 +53,8 @@ Public Class ReportTests
         Using form As New F
             form.ShowDialog()
         End Using
+        TestEnv.Forget(Of ReportPreviewForm)()
+        Assert.Equal(1, shown)
         Return rows
     End Function
 
@@ -78,8 +83,9 @@ Public Class ReportTests
 
     <Fact>
     Public Sub ReceiptAfterSaleShowsLinesPaymentAndChange()
-        Dim p = Produk()
+        Dim p = Produk(), nama = base_api.nama
         Dim nota = Jual(p.id)
+        Assert.Equal(nama, base_api.nama)
         Assert.Equal(1, nota.Rows.Count)
         Dim r = nota.Rows(0)
         Assert.Equal(p.nama, r("produk"))
@@ -97,10 +103,14 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub ClosingKasirShowsTheCashiersSale()
+    Public Sub SalesRekapByStatusShowsThatStatusOnly()
         Dim nomor = Jual(Produk().id).Rows(0)("nomor_nota")
-        Dim rows = Preview(Of Form_closing)(Nothing, "Button1")
-        Assert.Equal(6000D, CDec(rows.Select("keterangan = 'Penjualan " & nomor & "'").Single()("tunai")))
+        Dim rows = Preview(Of form_laporan_penjualan)(Sub(f)
+                                                          Find(f, "RadioStatus").Checked = True
+                                                          Find(f, "ComboBoxStatus").Text = "Lunas"
+                                                      End Sub)
+        Assert.Single(rows.Select("nomor_nota = '" & nomor & "'"))
+        Assert.All(rows.Rows.Cast(Of DataRow), Sub(r) Assert.Equal("Lunas", r("status")))
     End Sub
 
     <Fact>

@@ -59,6 +59,21 @@ Public Class StartTests
         Assert.Equal("", Find(Login(), "tbusername").Text & Find(Login(), "tbpassword").Text)
     End Sub
 
+    ' A list empties its own grid as it loads: the lists shown before it keep their rows.
+    <Fact>
+    Public Sub EachListLoadsIntoItsOwnGrid()
+        TestEnv.SignIn()
+        Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
+        Using b As New form_beranda
+            b.Show()
+            For Each item In {"BarButtonItem3", "btnbarangkeluar", "BarButtonItem18", "BarButtonItem4", "btnbarangmasuk", "BarButtonItem2", "BarButtonItem16"}
+                Member(b, item).PerformClick()
+            Next
+            Assert.All({"GridControl1", "GridControl3", "GridControl7"}, Sub(g) Assert.NotNull(Member(b, g).DataSource))
+        End Using
+        Assert.Empty(texts)
+    End Sub
+
     <Theory>
     <InlineData("btnbarang", "tabProduk")>
     <InlineData("btnsales", "tabPromo")>

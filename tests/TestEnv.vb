@@ -45,6 +45,11 @@ Public Module TestEnv
         Return texts
     End Function
 
+    ' Drops the handlers of type T that no form has used.
+    Public Sub Forget(Of T As Form)()
+        handlers.RemoveAll(Function(p) p.Key Is GetType(T))
+    End Sub
+
     Private Sub Watch()
         If timer IsNot Nothing Then Return
         timer = New Timer With {.Interval = 100}
