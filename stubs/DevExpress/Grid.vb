@@ -401,7 +401,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Overrides Sub Bind()
             If _grid Is Nothing OrElse Initializing Then Return
             _pending = Nothing
-            _dirty = False
             Dim table = TryCast(_grid.DataSource, DataTable)
             Rows.DataSource = If(table IsNot Nothing, New DataView(table), _grid.DataSource)
             RefreshColumns()
