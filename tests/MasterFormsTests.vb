@@ -83,11 +83,6 @@ Public Class MasterFormsTests
         AddedIsListed(Of form_etalase)("GridControl2", "nama", Uniq("Dis"))
     End Sub
 
-    ' The handle of the row whose field holds value.
-    Private Shared Function RowOf(v As GridView, field As String, value As String) As Integer
-        Return Enumerable.Range(0, v.RowCount).First(Function(i) Convert.ToString(v.GetRowCellValue(i, field)) = value)
-    End Function
-
     ' form_akun as the ribbon opens it: act runs on it and its grid, then it closes.
     Private Shared Sub InAkun(act As Action(Of form_akun, GridView))
         TestEnv.OnDialog(Of form_akun)(Sub(f)
@@ -106,7 +101,7 @@ Public Class MasterFormsTests
         AddRow(Of form_pegawai)("GridControl1", "nama_pegawai", nama, "jabatan", "KASIR")
         TestEnv.OnDialog(Of form_list_pegawai)(Sub(f)
                                                    Dim v = View(f, "GridControl1")
-                                                   v.FocusedRowHandle = RowOf(v, "nama_pegawai", nama)
+                                                   v.FocusedRowHandle = TestEnv.RowOf(v, "nama_pegawai", nama)
                                                    f.DialogResult = DialogResult.OK
                                                End Sub)
         TestEnv.OnDialog(Of form_tambah_akun)(Sub(f)
@@ -141,7 +136,7 @@ Public Class MasterFormsTests
         Dim texts = TestEnv.Answer(MsgBoxResult.Yes)
         AddAccount(user)
         InAkun(Sub(f, v)
-                   v.FocusedRowHandle = RowOf(v, "username", user)
+                   v.FocusedRowHandle = TestEnv.RowOf(v, "username", user)
                    For Each name In {"", baru}
                        v.SetRowCellValue(v.FocusedRowHandle, "username", name)
                        v.UpdateCurrentRow()
@@ -150,7 +145,7 @@ Public Class MasterFormsTests
         Assert.Contains("username wajib diisi", texts)
         Assert.True(SignsIn(baru))
         InAkun(Sub(f, v)
-                   v.FocusedRowHandle = RowOf(v, "username", baru)
+                   v.FocusedRowHandle = TestEnv.RowOf(v, "username", baru)
                    f.GetType().GetMethod("GridView1_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {v, New KeyEventArgs(Keys.Control Or Keys.Delete)})
                End Sub)
         Assert.Contains("Hapus data berhasil!", texts)

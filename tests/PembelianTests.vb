@@ -41,11 +41,6 @@ Public Class PembelianTests
         Return base_api.dataMaster("produk/list_need_ed").Select("id_produk = '" & prod & "'")(0)("qty").ToString
     End Function
 
-    ' The row of the purchase with nomor_faktur faktur in one of form_beranda's lists.
-    Private Shared Function RowOf(v As DevExpress.XtraGrid.Views.Grid.GridView, faktur As String) As Integer
-        Return Enumerable.Range(0, v.RowCount).First(Function(i) CStr(v.GetRowCellValue(i, "nomor_faktur")) = faktur)
-    End Function
-
     ' form_in_produk as the purchase screens call it; a quantity that is no number is refused first.
     Private Shared Sub PickProduct(d As String(), qty As String, harga As String)
         TestEnv.OnDialog(Of form_in_produk)(Sub(f)
@@ -87,7 +82,7 @@ Public Class PembelianTests
         Using beranda As New form_beranda
             beranda.Show()
             beranda.btnbarangkeluar.PerformClick()
-            beranda.GridView3.FocusedRowHandle = RowOf(beranda.GridView3, faktur)
+            beranda.GridView3.FocusedRowHandle = TestEnv.RowOf(beranda.GridView3, "nomor_faktur", faktur)
             Run(beranda, "GridView3_DoubleClick")
         End Using
         Assert.Equal("5000", potongan)
@@ -152,7 +147,7 @@ Public Class PembelianTests
         Using beranda As New form_beranda
             beranda.Show()
             beranda.BarButtonItem2.PerformClick()
-            beranda.GridView6.FocusedRowHandle = RowOf(beranda.GridView6, faktur)
+            beranda.GridView6.FocusedRowHandle = TestEnv.RowOf(beranda.GridView6, "nomor_faktur", faktur)
             Run(beranda, "GridView6_DoubleClick")
         End Using
         Assert.Equal("10000", saldo)

@@ -21,6 +21,11 @@ Public Module TestEnv
         getData()
     End Sub
 
+    ' The handle of the row whose field holds value.
+    Public Function RowOf(v As DevExpress.XtraGrid.Views.Grid.GridView, field As String, value As String) As Integer
+        Return Enumerable.Range(0, v.RowCount).First(Function(i) Convert.ToString(v.GetRowCellValue(i, field)) = value)
+    End Function
+
     ' Types text into field's cell of the last row of a grid (a GridControl), as the user does.
     Public Sub TypeInto(grid As Control, field As String, text As String)
         Dim g = grid.Controls.OfType(Of DataGridView).Single
