@@ -52,6 +52,7 @@ Public Class FormBayar
     End Sub
 
     Private Sub ComboBoxEdit1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxEdit1.SelectedIndexChanged
+        jenis = ""
         If Convert.ToString(ComboBoxEdit1.EditValue) = "Cash" Then
             txtbank.Enabled = False
             txtkartu.Enabled = False
@@ -164,7 +165,8 @@ Public Class FormBayar
             TextPoin.Text = ""
             Txtbayar.EditValue = 0
             txtsisabayar.EditValue = txtTotalBayar.EditValue
-            ' jenis records the last card type picked and decides which card field btnsimpan
+            Txtbayar.Enabled = True
+            ' jenis records the card type currently picked and decides which card field btnsimpan
             ' sends.
             jenis = "Kartu Debit"
         ElseIf Convert.ToString(ComboBoxEdit1.EditValue) = "Kartu Kredit" Then
@@ -176,6 +178,7 @@ Public Class FormBayar
             TextPoin.Text = ""
             Txtbayar.EditValue = 0
             txtsisabayar.EditValue = txtTotalBayar.EditValue
+            Txtbayar.Enabled = True
             jenis = "Kartu Kredit"
         End If
 
@@ -190,6 +193,7 @@ Public Class FormBayar
                 TextEdit1.Text = CDec(Txtbayar.EditValue) - CDec(txtTotalBayar.EditValue)
                 txtsisabayar.Text = "0"
             Else
+                TextEdit1.Text = "0"
                 txtsisabayar.Text = CDec(txtTotalBayar.EditValue) - CDec(Txtbayar.EditValue)
             End If
 
@@ -218,7 +222,7 @@ Public Class FormBayar
             MsgBox("Jumlah deposit tidak boleh nol", vbExclamation + vbOKOnly, "Informasi")
             Textdeposit.Select()
             Exit Sub
-        ElseIf Not String.IsNullOrEmpty(id_customer) And (Convert.ToString(ComboBoxEdit1.EditValue) = "Kartu Debit" Or Convert.ToString(ComboBoxEdit1.EditValue) = "Kartu Kredit") And (Convert.ToString(txtbank.EditValue) = "" Or Convert.ToString(txtkartu.EditValue) = "") Then
+        ElseIf (Convert.ToString(ComboBoxEdit1.EditValue) = "Kartu Debit" Or Convert.ToString(ComboBoxEdit1.EditValue) = "Kartu Kredit") And (Convert.ToString(txtbank.EditValue) = "" Or Convert.ToString(txtkartu.EditValue) = "") Then
             MsgBox("Data Nama Bank atau Nomor harus diisi.", vbExclamation + vbOKOnly, "Informasi")
             Exit Sub
         End If
@@ -247,7 +251,7 @@ Public Class FormBayar
                 ' Non-members send an empty value. Members paying another way omit this key.
                 pdata += "&penggunaan_deposit="
             ElseIf Not id_customer = "" And Convert.ToString(ComboBoxEdit1.EditValue) = "Deposit" Then
-                pdata += "&penggunaan_deposit=" & Decimal.Parse(txtTotalBayar.Text, Globalization.NumberStyles.Currency)
+                pdata += "&penggunaan_deposit=" & Decimal.Parse(Txtbayar.Text, Globalization.NumberStyles.Currency)
             End If
             If Convert.ToString(ComboBoxEdit1.EditValue) = "Cash" Then
                 ' Only cash carries its amount here; every other method sends 0 and puts its
@@ -258,12 +262,12 @@ Public Class FormBayar
             End If
 
             pdata += "&limit_jatuh_tempo=" & Convert.ToString(txtjatuhtempo.EditValue)
-            pdata += "&list_produk=" & JsonConvert.SerializeObject(tb_temp)
+            pdata += "&list_produk=" & Uri.EscapeDataString(JsonConvert.SerializeObject(tb_temp))
             pdata += "&token=" & base_api.token
             If id_customer = "" Then
                 pdata += "&penggunaan_poin="
             ElseIf Not id_customer = "" And Convert.ToString(ComboBoxEdit1.EditValue) = "Poin" Then
-                pdata += "&penggunaan_poin=" & CStr(TextPoin.EditValue)
+                pdata += "&penggunaan_poin=" & Decimal.Parse(Txtbayar.Text, Globalization.NumberStyles.Currency)
             End If
             If jenis = "Kartu Debit" Then
                 ' The unused card key is still sent empty, so both card keys always appear for
@@ -272,14 +276,14 @@ Public Class FormBayar
                 Dim debit = New Temp_bank(Convert.ToString(nominal_bank), Convert.ToString(txtbank.EditValue), Convert.ToString(txtkartu.EditValue))
 
 
-                pdata += "&penggunaan_kartu_debit=" & JsonConvert.SerializeObject(debit)
+                pdata += "&penggunaan_kartu_debit=" & Uri.EscapeDataString(JsonConvert.SerializeObject(debit))
 
             ElseIf jenis = "Kartu Kredit" Then
                 pdata += "&penggunaan_kartu_debit="
                 Dim kredit = New Temp_bank(Convert.ToString(nominal_bank), Convert.ToString(txtbank.EditValue), Convert.ToString(txtkartu.EditValue))
 
 
-                pdata += "&penggunaan_kartu_kredit=" & JsonConvert.SerializeObject(kredit)
+                pdata += "&penggunaan_kartu_kredit=" & Uri.EscapeDataString(JsonConvert.SerializeObject(kredit))
 
             End If
 
