@@ -92,22 +92,22 @@ Public Class Form_Detail_penjualan
                             TextEdit11.Text = table.Rows(0)(3).ToString
                             txtTotalBayar.EditValue = table.Rows(0)(4).ToString
 
-                            ' A bayar of "0" means the sale is on debt. Otherwise the first method
+                            ' A bayar of 0 means the sale is on debt. Otherwise the first method
                             ' in the order tunai, deposit, poin, debit, kredit wins, so a split
                             ' payment shows only one method. If none matches, TextEdit4 keeps its
                             ' previous text.
-                            If table.Rows(0)(4).ToString = "0" Then
+                            If Val(table.Rows(0)(4).ToString) = 0 Then
                                 TextEdit4.Text = "Utang"
                             Else
-                                If table.Rows(0)(5).ToString > "0" Then
+                                If Val(table.Rows(0)(5).ToString) > 0 Then
                                     TextEdit4.Text = "Tunai"
 
                                 Else
-                                    If table.Rows(0)(6).ToString > "0" Then
+                                    If Val(table.Rows(0)(6).ToString) > 0 Then
                                         TextEdit4.Text = "Deposit"
 
                                     Else
-                                        If table.Rows(0)(7).ToString > "0" Then
+                                        If Val(table.Rows(0)(7).ToString) > 0 Then
                                             TextEdit4.Text = "Poin"
 
                                         Else
