@@ -180,8 +180,8 @@ Partial Class form_bayar_utang_pembelian
         Me.tbsisakredit.Properties.Mask.EditMask = "n0"
         Me.tbsisakredit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         Me.tbsisakredit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.tbsisakredit.Properties.NullText = "Saldo Deposit"
-        Me.tbsisakredit.Properties.NullValuePrompt = "Saldo Deposit"
+        Me.tbsisakredit.Properties.NullText = "Sisa Kredit"
+        Me.tbsisakredit.Properties.NullValuePrompt = "Sisa Kredit"
         Me.tbsisakredit.Properties.ReadOnly = True
         Me.tbsisakredit.Size = New System.Drawing.Size(275, 24)
         Me.tbsisakredit.TabIndex = 24
