@@ -38,7 +38,7 @@ Public Class form_bayar_utang_pembelian
             ' as 2.
             pdata += "&pemakaian_deposit=" & Convert.ToInt64(pemakaian_deposit)
             pdata += "&nilai_bayar=" & Convert.ToInt64(nilai_bayar)
-            pdata += "&keterangan=" & tbketerangan.Text
+            pdata += "&keterangan=" & Uri.EscapeDataString(tbketerangan.Text)
             pdata += "&token=" & base_api.token
             pdata += "&id_pegawai=" & base_api.id_user
 
