@@ -87,6 +87,7 @@ Public Class Form_in_transaksi
     End Sub
 
     Private Sub GridView1_DoubleClick(sender As Object, e As EventArgs) Handles GridView1.DoubleClick
+        If Not GridView1.IsDataRow(GridView1.FocusedRowHandle) Then Exit Sub
         If id = "laporan" Then
             form_laporan_penjualan.TextEdit1.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, id_penjualan).ToString
             form_laporan_penjualan.txttransaksi.EditValue = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, nomor_nota).ToString
@@ -109,7 +110,7 @@ Public Class Form_in_transaksi
             input_retur.Txtcustomer.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, nama_customer).ToString
             input_retur.ShowDialog()
         End If
-        ' The picker closes after any double-click, whatever the mode.
+        ' The picker closes after any double-click on a data row, whatever the mode.
         Me.Close()
     End Sub
 End Class

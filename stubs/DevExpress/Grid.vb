@@ -518,6 +518,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return rowHandle = GridControl.NewItemRowHandle
         End Function
 
+        Public Function IsDataRow(rowHandle As Integer) As Boolean
+            Return rowHandle >= 0 AndAlso rowHandle < RowCount
+        End Function
+
         Public Function GetRowCellValue(rowHandle As Integer, column As GridColumn) As Object
             Return GetRowCellValue(rowHandle, column.FieldName)
         End Function
