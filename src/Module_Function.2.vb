@@ -44,7 +44,7 @@ Module Module_Function
         ' The binding follows the table's current row, so it is only added when a row exists. On
         ' an empty table the editor stays unbound.
         If dc.Rows.Count > 0 Then
-            searchlookup.DataBindings.Add("EditValue", dc, "id")
+            searchlookup.DataBindings.Add("EditValue", dc, "id", False, DataSourceUpdateMode.Never)
         End If
         searchlookup.Properties.DataSource = dc
         searchlookup.Properties.DisplayMember = "nama"
@@ -80,7 +80,7 @@ Module Module_Function
     Public Sub InitLookUpDataKota(ByRef searchlookup As DevExpress.XtraEditors.SearchLookUpEdit, ByVal dc As DataTable)
         searchlookup.DataBindings.Clear()
         If dc.Rows.Count > 0 Then
-            searchlookup.DataBindings.Add("EditValue", dc, "id")
+            searchlookup.DataBindings.Add("EditValue", dc, "id", False, DataSourceUpdateMode.Never)
         End If
         searchlookup.Properties.DataSource = dc
         searchlookup.Properties.DisplayMember = "kota"
@@ -97,8 +97,8 @@ Module Module_Function
         cName.VisibleIndex = 1
         cName.Caption = "Kota"
 
-        Dim cProvinsi As GridColumn = searchlookup.Properties.PopupView.Columns.AddField("kota")
-        cProvinsi.VisibleIndex = 1
+        Dim cProvinsi As GridColumn = searchlookup.Properties.PopupView.Columns.AddField("provinsi")
+        cProvinsi.VisibleIndex = 2
         cProvinsi.Caption = "Provinsi"
 
         searchlookup.Properties.PopupFormWidth = 300
@@ -206,7 +206,7 @@ Module Module_Function
     Public Sub InitLookUpDataPegawai(ByRef searchlookup As DevExpress.XtraEditors.SearchLookUpEdit, ByVal dc As DataTable)
         searchlookup.DataBindings.Clear()
         If dc.Rows.Count > 0 Then
-            searchlookup.DataBindings.Add("EditValue", dc, "id_pegawai")
+            searchlookup.DataBindings.Add("EditValue", dc, "id_pegawai", False, DataSourceUpdateMode.Never)
         End If
         searchlookup.Properties.DataSource = dc
         searchlookup.Properties.DisplayMember = "nama_pegawai"
@@ -231,7 +231,7 @@ Module Module_Function
     Public Sub InitLookUpDataSupplier(ByRef searchlookup As DevExpress.XtraEditors.SearchLookUpEdit, ByVal dc As DataTable)
         searchlookup.DataBindings.Clear()
         If dc.Rows.Count > 0 Then
-            searchlookup.DataBindings.Add("EditValue", dc, "id_supplier")
+            searchlookup.DataBindings.Add("EditValue", dc, "id_supplier", False, DataSourceUpdateMode.Never)
         End If
         searchlookup.Properties.DataSource = dc
         searchlookup.Properties.DisplayMember = "nama_supplier"
@@ -266,7 +266,7 @@ Module Module_Function
     Public Sub InitLookUpDataCustomer(ByRef searchlookup As DevExpress.XtraEditors.SearchLookUpEdit, ByVal dc As DataTable)
         searchlookup.DataBindings.Clear()
         If dc.Rows.Count > 0 Then
-            searchlookup.DataBindings.Add("EditValue", dc, "id_customer")
+            searchlookup.DataBindings.Add("EditValue", dc, "id_customer", False, DataSourceUpdateMode.Never)
         End If
         searchlookup.Properties.DataSource = dc
         searchlookup.Properties.DisplayMember = "nama_customer"
@@ -348,7 +348,7 @@ Module Module_Function
         ' The binding is added only when the warehouse shelf list has rows, as with the
         ' caller-supplied tables.
         If base_api.dataMasterEtalaseGudang.Rows.Count > 0 Then
-            searchlookup.DataBindings.Add("EditValue", base_api.dataMasterEtalaseGudang, "id_etalase_gudang")
+            searchlookup.DataBindings.Add("EditValue", base_api.dataMasterEtalaseGudang, "id_etalase_gudang", False, DataSourceUpdateMode.Never)
         End If
         searchlookup.Properties.DataSource = base_api.dataMasterEtalaseGudang()
         searchlookup.Properties.DisplayMember = "gudang_etalase"
