@@ -70,7 +70,7 @@ Module Module_Function
         Dim sf As StackFrame = st.GetFrame(st.FrameCount - 1)
         Console.WriteLine()
         Console.WriteLine("Exception Message : " & ex.Message & vbNewLine)
-        Console.WriteLine("Exception InnerException : " & ex.InnerException.Message & vbNewLine)
+        Console.WriteLine("Exception InnerException : " & If(ex.InnerException IsNot Nothing, ex.InnerException.Message, "") & vbNewLine)
         Console.WriteLine("Exception File : " & sf.GetFileName() & vbNewLine)
         Console.WriteLine("Exception Method : " & sf.GetMethod().ToString & vbNewLine)
         Console.WriteLine("Exception Line : " & sf.GetFileLineNumber())
@@ -102,7 +102,7 @@ Module Module_Function
         dtProduk.Columns.Add(New DataColumn("id_satuan", GetType(String)))
         dtProduk.Columns.Add(New DataColumn("nama_satuan", GetType(String)))
         lookup.Properties.ValueMember = "id_satuan"
-        lookup.Properties.DisplayMember = "nama_kemasan"
+        lookup.Properties.DisplayMember = "nama_satuan"
         lookup.Properties.DataSource = dtProduk
         lookup.Properties.PopupFormSize = New Size(450, 150)
     End Sub
