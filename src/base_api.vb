@@ -37,9 +37,10 @@ Module base_api
                     Using datastream As Stream = request.GetRequestStream
                         datastream.Write(byteArray, 0, byteArray.Length)
                     End Using
-                    Dim response As HttpWebResponse = request.GetResponse
-                    Dim responsestring As String = New StreamReader(response.GetResponseStream).ReadToEnd
-                    response.Close()
+                    Dim responsestring As String
+                    Using response As HttpWebResponse = request.GetResponse, sr As New StreamReader(response.GetResponseStream)
+                        responsestring = sr.ReadToEnd
+                    End Using
                     Console.WriteLine(pdata)
                     Console.WriteLine(responsestring.ToString)
                     o = JObject.Parse(responsestring.ToString)
@@ -47,10 +48,11 @@ Module base_api
                     Console.WriteLine(server_url & linkapi & "?" & pdata)
                     request = WebRequest.Create(server_url & linkapi & "?" & pdata)
                     request.Method = "GET"
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    responsereader = New StreamReader(response.GetResponseStream())
-                    o = JsonConvert.DeserializeObject(responsereader.ReadToEnd())
-                    response.Close()
+                    Using response As HttpWebResponse = request.GetResponse()
+                        responsereader = New StreamReader(response.GetResponseStream())
+                        o = JsonConvert.DeserializeObject(responsereader.ReadToEnd())
+                        responsereader.Close()
+                    End Using
             End Select
 
             sukses = True
@@ -60,6 +62,11 @@ Module base_api
         Catch ex As WebException
             SplashScreenManager.CloseForm(False)
             MsgBox("Terjadi Gangguan Koneksi Ke Server (Respon Code : " & ex.Status.ToString & " Isi Error : " & ex.Message, MsgBoxStyle.Information,)
+            sukses = False
+            Return Nothing
+        Catch ex As JsonException
+            SplashScreenManager.CloseForm(False)
+            MsgBox("Respon dari server tidak valid. Isi Error : " & ex.Message, MsgBoxStyle.Information,)
             sukses = False
             Return Nothing
         End Try
@@ -442,13 +449,14 @@ Module base_api
     Public Function isKonekDB() As Boolean
         Try
             Dim str As String = System.Configuration.ConfigurationManager.ConnectionStrings("koneksi_db").ConnectionString
-            Dim Sqlconect As New MySqlConnection(str)
-            If Sqlconect.State = ConnectionState.Closed Then
-                Sqlconect.Open()
-                Return True
-            Else
-                Return False
-            End If
+            Using Sqlconect As New MySqlConnection(str)
+                If Sqlconect.State = ConnectionState.Closed Then
+                    Sqlconect.Open()
+                    Return True
+                Else
+                    Return False
+                End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
             MsgBox("Koneksi ke database Bermasalah/Belum Terhubung, Periksa koneksi jaringan...", MsgBoxStyle.Critical, "Pesan")
