@@ -70,8 +70,9 @@ Module base_xml
 
     Public Sub getDataXML()
         list_xml_login.Clear()
-        ' Throws if today's file does not exist yet. getData creates only the folder, not the
-        ' file.
+        ' Leaves the list empty if today's file does not exist yet. getData creates only the
+        ' folder, not the file.
+        If Not File.Exists(strPathLogin) Then Return
         MyXML.Load(strPathLogin)
 
         listNode = MyXML.GetElementsByTagName("m_xml_log")

@@ -25,7 +25,7 @@ Public Class form_login
                     ' The day's log is read back before anything is logged, so createXMLLog adds to
                     ' the file instead of replacing it.
                     getData()
-                    If IO.File.Exists(strPathLogin) Then getDataXML()
+                    getDataXML()
                     form_beranda.Show()
                     Me.Hide()
                 Else
