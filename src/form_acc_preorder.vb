@@ -107,8 +107,8 @@ Public Class form_acc_preorder
                 ' The flag is inverted: approving (True) sends cancel=0 and cancelling (False)
                 ' sends cancel=1.
                 pdata += "&cancel=" & If(status, "0", "1")
-                pdata += "&keterangan=" & TextEdit1.Text
-                pdata += "&list_produk=" & JsonConvert.SerializeObject(list_produk)
+                pdata += "&keterangan=" & Uri.EscapeDataString(TextEdit1.Text)
+                pdata += "&list_produk=" & Uri.EscapeDataString(JsonConvert.SerializeObject(list_produk))
                 ' Copied before the token is appended, so the console and the log never get the
                 ' token.
                 Dim pdata_log As String = pdata
@@ -121,7 +121,7 @@ Public Class form_acc_preorder
                     token = Obj.Item("token").ToString
                     If Obj.Item("sukses").ToString = "True" Then
 
-                        Call createXMLLog(nama & "MELAKUKAN ACC PREORDER", pdata_log)
+                        Call createXMLLog(nama & If(status, "MELAKUKAN ACC PREORDER", "MEMBATALKAN PREORDER"), pdata_log)
                         MsgBox("Input data berhasil!", vbInformation, "Pesan")
                         ' Setting DialogResult closes a form shown modally and returns OK to the
                         ' caller.
