@@ -55,6 +55,7 @@ Public Class form_akun
             e.Valid = False
             view.SetColumnError(username, "Username harus diisi")
         End If
+        If Not e.Valid Then Exit Sub
 
         ' A password is required only for a new row. Loaded rows carry an empty password, so an
         ' edit where none is typed sends an empty password field.
@@ -64,9 +65,9 @@ Public Class form_akun
                     e.Valid = False
                     view.SetColumnError(password, "Password harus diisi")
                 Else
-                    pdata = "username=" & isiUsername
-                    pdata = pdata & "&password=" & isiPassword
-                    pdata = pdata & "&id_pegawai=" & isiPegawai
+                    pdata = "username=" & Uri.EscapeDataString(isiUsername)
+                    pdata = pdata & "&password=" & Uri.EscapeDataString(isiPassword)
+                    pdata = pdata & "&id_pegawai=" & Uri.EscapeDataString(isiPegawai)
                     pdata = pdata & "&token=" & base_api.token
                     Dim jsonData As JObject = base_api.baseUrlCRUD("akun/input", pdata, "POST")
                     If base_api.sukses Then
@@ -92,8 +93,8 @@ Public Class form_akun
                 Dim focusrow As Integer = Me.GridView1.FocusedRowHandle
                 Dim id As String = Me.GridView1.GetRowCellValue(focusrow, "id_akun").ToString
                 pdata = "id=" & id
-                pdata = pdata & "&username=" & isiUsername
-                pdata = pdata & "&password=" & isiPassword
+                pdata = pdata & "&username=" & Uri.EscapeDataString(isiUsername)
+                pdata = pdata & "&password=" & Uri.EscapeDataString(isiPassword)
                 pdata = pdata & "&token=" & base_api.token
                 Dim jsonData As JObject = base_api.baseUrlCRUD("akun/edit", pdata, "POST")
                 If base_api.sukses Then

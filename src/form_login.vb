@@ -9,8 +9,8 @@ Public Class form_login
             Exit Sub
         End If
         Try
-            pdata = "username=" & tbusername.Text
-            pdata &= "&password=" & tbpassword.Text
+            pdata = "username=" & Uri.EscapeDataString(tbusername.Text)
+            pdata &= "&password=" & Uri.EscapeDataString(tbpassword.Text)
             pdata &= "&token=" & token
             Dim json As JObject = baseUrlCRUD("akun/login", pdata, "POST")
             If sukses Then

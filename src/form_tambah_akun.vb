@@ -13,7 +13,7 @@ Public Class form_tambah_akun
         ElseIf tbpassword.Text.Trim.Length = 0 Then
             MsgBox("Password harus diisi", MsgBoxStyle.Information, "Informasi")
             tbpassword.Select()
-        ElseIf simpanMaster("akun/input", "username=" & tbusername.Text & "&id_pegawai=" & id_pegawai, "&password=" & tbpassword.Text) Then
+        ElseIf simpanMaster("akun/input", "username=" & Uri.EscapeDataString(tbusername.Text) & "&id_pegawai=" & id_pegawai, "&password=" & Uri.EscapeDataString(tbpassword.Text)) Then
             ' Setting DialogResult closes the dialog; form_akun then reloads its list.
             Me.DialogResult = DialogResult.OK
         End If

@@ -129,7 +129,7 @@ Public Class MasterFormsTests
     End Sub
 
     ' form_akun's grid: a username edited in a row signs in with the old password, a blanked one
-    ' is sent (the grid's check does not stop an edit) and refused; Ctrl+Delete removes the account.
+    ' is stopped by the grid's check and never sent; Ctrl+Delete removes the account.
     <Fact>
     Public Sub AccountEditedInGridThenDeleted()
         Dim user = Uniq("u"), baru = Uniq("u")
@@ -142,7 +142,7 @@ Public Class MasterFormsTests
                        v.UpdateCurrentRow()
                    Next
                End Sub)
-        Assert.Contains("username wajib diisi", texts)
+        Assert.DoesNotContain("username wajib diisi", texts)
         Assert.True(SignsIn(baru))
         InAkun(Sub(f, v)
                    v.FocusedRowHandle = TestEnv.RowOf(v, "username", baru)
