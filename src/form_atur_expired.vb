@@ -72,7 +72,7 @@ Public Class form_atur_expired
 
     Private Sub GridView1_EditFormPrepared(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormPreparedEventArgs) Handles GridView1.EditFormPrepared
         Dim parent As Form = TryCast(e.Panel.Parent, Form)
-        parent.StartPosition = FormStartPosition.CenterScreen
+        If parent IsNot Nothing Then parent.StartPosition = FormStartPosition.CenterScreen
     End Sub
 
     Private Sub GridView1_EditFormHidden(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormHiddenEventArgs) Handles GridView1.EditFormHidden
