@@ -110,7 +110,7 @@ Partial Public Class form_beranda
     Private Sub tampilDataProduk(ByVal kata_kunci As String, ByVal jenis_produk As String, ByVal available_only As String, ByVal display_only As String, ByVal pagination_number As String)
         Try
             GridControl24.DataSource = Nothing
-            pdata = "katakunci=" & kata_kunci
+            pdata = "katakunci=" & Uri.EscapeDataString(kata_kunci)
             pdata &= "&jenis_produk=" & jenis_produk
             pdata &= "&available_only=" & available_only
             pdata &= "&total_data=" & total_data
@@ -300,7 +300,10 @@ Partial Public Class form_beranda
         isicomboboxhalaman(ComboBox6, total_page_produk, 1)
     End Sub
 
+    Private mengisiHalaman As Boolean = False
+
     Sub isicomboboxhalaman(ByRef combo As ComboBox, ByVal totaldata As Integer, ByVal page As Integer)
+        mengisiHalaman = True
         combo.Items.Clear()
         ' A page count of 0 adds no items. The SelectedItem assignment below then finds nothing
         ' and leaves the combo unselected.
@@ -310,12 +313,13 @@ Partial Public Class form_beranda
         ' Items are boxed Integers and SelectedItem matches by value, so page must be an Integer.
         ' Page 1 lands on index 0, which the SelectedIndexChanged handler does not reload.
         combo.SelectedItem = page
+        mengisiHalaman = False
     End Sub
 
     Private Sub ComboBox6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox6.SelectedIndexChanged
-        ' Selecting the first page never triggers a load from this handler. Page 1 is only loaded
-        ' when the tab is opened or after a product is saved.
-        If ComboBox6.SelectedIndex <> 0 Then
+        ' Selecting the first page while the combo is being filled does not trigger a load from
+        ' this handler. A user selecting page 1 reloads it.
+        If ComboBox6.SelectedIndex <> 0 OrElse Not mengisiHalaman Then
             Dim jenis_produk As String
             ' Index 0 of ComboBoxEdit1 stands for every product type and is sent as an empty
             ' filter.
@@ -341,6 +345,7 @@ Partial Public Class form_beranda
             End If
             tampilDataProduk(TextBox1.Text, jenis_produk, "", "", Convert.ToString(ComboBox6.SelectedItem))
         End If
+        form.Dispose()
     End Sub
 
     Private Sub btnsales_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnsales.ItemClick
