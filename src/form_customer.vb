@@ -29,7 +29,11 @@ Public Class form_customer
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Currency style accepts the symbol and group separators the "c" mask displays.
-        Dim nsaldo = Decimal.Parse(tbsaldo.Text, Globalization.NumberStyles.Currency)
+        Dim nsaldo As Decimal
+        If Not Decimal.TryParse(tbsaldo.Text, Globalization.NumberStyles.Currency, Globalization.CultureInfo.CurrentCulture, nsaldo) Then
+            tbsaldo.ErrorText = "Saldo wajib diisi"
+            Exit Sub
+        End If
         Dim json As JObject
         If tbnamacustomer.Text.Trim.Length = 0 Then
             tbnamacustomer.ErrorText = "Nama wajib diisi"
@@ -54,11 +58,11 @@ Public Class form_customer
         End If
         If is_new = True Then
             Try
-                pdata = "nama=" + tbnamacustomer.Text
+                pdata = "nama=" + Uri.EscapeDataString(tbnamacustomer.Text)
                 pdata = pdata + "&deposit=" + CStr(nsaldo)
                 pdata = pdata + "&id_kota=" + searchkota.EditValue.ToString
-                pdata = pdata + "&alamat=" + tbalamat.Text
-                pdata = pdata + "&no_telp=" + tbnotelpon.Text
+                pdata = pdata + "&alamat=" + Uri.EscapeDataString(tbalamat.Text)
+                pdata = pdata + "&no_telp=" + Uri.EscapeDataString(tbnotelpon.Text)
                 pdata = pdata + "&token=" + base_api.token
                 pdata = pdata + "&id_outlet=" + base_api.id_outlet
                 json = baseUrlCRUD("customer/input", pdata, "POST")
@@ -86,10 +90,10 @@ Public Class form_customer
         Else
             Try
                 pdata = "id=" + id_customer
-                pdata = pdata + "&nama=" + tbnamacustomer.Text
+                pdata = pdata + "&nama=" + Uri.EscapeDataString(tbnamacustomer.Text)
                 pdata = pdata + "&id_kota=" + searchkota.EditValue.ToString
-                pdata = pdata + "&alamat=" + tbalamat.Text
-                pdata = pdata + "&no_telp=" + tbnotelpon.Text
+                pdata = pdata + "&alamat=" + Uri.EscapeDataString(tbalamat.Text)
+                pdata = pdata + "&no_telp=" + Uri.EscapeDataString(tbnotelpon.Text)
                 pdata = pdata + "&token=" + base_api.token
                 pdata = pdata + "&id_outlet=" + base_api.id_outlet
                 json = baseUrlCRUD("customer/edit", pdata, "POST")
