@@ -118,7 +118,7 @@ Public Class form_detail_produk
 
             Next
             pdata = "id=" & id_produk
-            pdata = pdata & "&nama=" & tbnamaproduk.Text
+            pdata = pdata & "&nama=" & Uri.EscapeDataString(tbnamaproduk.Text)
             pdata = pdata & "&is_available=" & If(cbstatus.Checked = True, "1", "0")
             pdata = pdata & "&id_kategori=" & If(cbjenis.SelectedItem.ToString = "BAHAN OPERASIONAL", "0", Convert.ToString(searchkategori.EditValue))
             pdata = pdata & "&harga_pokok_produksi=" & tbhargapokok.Text
@@ -167,6 +167,7 @@ Public Class form_detail_produk
 
 
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             viewErrorCatch(ex)
         End Try
 
