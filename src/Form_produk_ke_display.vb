@@ -27,6 +27,7 @@ Public Class form_produk_ke_display
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim qtyValue As Decimal
         If Convert.ToString(SearchLookUpEdit1.EditValue) = "" Then
             MsgBox("Produk belum dipilih", MsgBoxStyle.Exclamation, "Informasi")
             SearchLookUpEdit1.Select()
@@ -44,7 +45,7 @@ Public Class form_produk_ke_display
         End If
         ' The mask allows two decimals; the quantity starts at zero, so the user must enter an
         ' amount above zero.
-        If Convert.ToDecimal(tbqty.Text) <= 0 Then
+        If Not Decimal.TryParse(tbqty.Text, qtyValue) OrElse qtyValue <= 0 Then
             MsgBox("Qty harus diatas 0", MsgBoxStyle.Exclamation, "Informasi")
             tbqty.Select()
             Exit Sub

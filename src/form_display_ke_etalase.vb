@@ -34,13 +34,14 @@ Public Class form_display_ke_etalase
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim qtyValue As Decimal
         If Convert.ToString(searchetalasedisplay.EditValue) = "" Then
             MsgBox((If(is_display, "Display", "Etalase")) & " belum dipilih", vbExclamation, "Informasi")
             searchetalasedisplay.Select()
             Exit Sub
         End If
 
-        If Convert.ToDecimal(tbqty.Text) <= 0 Then
+        If Not Decimal.TryParse(tbqty.Text, qtyValue) OrElse qtyValue <= 0 Then
             MsgBox("Qty harus diatas 0", vbExclamation, "Informasi")
             tbqty.Select()
             Exit Sub

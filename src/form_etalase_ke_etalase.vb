@@ -19,13 +19,14 @@ Public Class form_etalase_ke_etalase
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim qtyValue As Decimal
 
         If Convert.ToString(searchetalasedisplay.EditValue) = "" Then
             MsgBox("Etalase belum dipilih", MsgBoxStyle.Exclamation, "Informasi")
             searchetalasedisplay.Select()
             Exit Sub
 
-        ElseIf Convert.ToDecimal(tbqty.Text) <= 0 Then
+        ElseIf Not Decimal.TryParse(tbqty.Text, qtyValue) OrElse qtyValue <= 0 Then
             MsgBox("Qty harus diatas 0", MsgBoxStyle.Exclamation, "Informasi")
             tbqty.Select()
             Exit Sub
