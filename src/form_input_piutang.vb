@@ -100,7 +100,7 @@ Public Class form_input_piutang
                 pdata = "id_penjualan=" + id
                 pdata &= "&id_pegawai=" + id_user
                 pdata &= "&penggunaan_deposit=" & Decimal.Parse(TxtDeposit.Text, Globalization.NumberStyles.Currency)
-                pdata &= "&keterangan=" + RichTextBox1.Text
+                pdata &= "&keterangan=" + Uri.EscapeDataString(RichTextBox1.Text)
                 pdata &= "&nilai_bayar=" & Decimal.Parse(Txtbayar.Text, Globalization.NumberStyles.Currency)
                 pdata &= "&token=" + token
                 Dim data As JObject = baseUrlCRUD("penjualan/pembayaran_piutang", pdata, "POST")
@@ -112,12 +112,13 @@ Public Class form_input_piutang
                         MsgBox("Input data berhasil!", MsgBoxStyle.Information, "Pesan")
                         ' Remaining balance is worked out locally rather than re-read from the
                         ' server, e.g. remaining 500,000 − deposit 100,000 − cash 150,000 =
-                        ' 250,000. Currency style lets the masked text, with symbol and group
-                        ' separators, parse.
-                        Dim sisabayar As Decimal = Decimal.Parse(TxtSisa.Text, Globalization.NumberStyles.Currency) - Decimal.Parse(TxtDeposit.Text, Globalization.NumberStyles.Currency) - Decimal.Parse(Txtbayar.Text, Globalization.NumberStyles.Currency)
+                        ' 250,000. The server uses no more deposit than is still owed, so it
+                        ' never goes below 0. Currency style lets the masked text, with symbol
+                        ' and group separators, parse.
+                        Dim sisabayar As Decimal = Math.Max(0D, Decimal.Parse(TxtSisa.Text, Globalization.NumberStyles.Currency) - Decimal.Parse(TxtDeposit.Text, Globalization.NumberStyles.Currency) - Decimal.Parse(Txtbayar.Text, Globalization.NumberStyles.Currency))
                         TxtSisa.EditValue = sisabayar
 
-                        If Convert.ToString(TxtSisa.EditValue) = "0" Then
+                        If sisabayar = 0 Then
                             Txtbayar.Enabled = False
                             CheckEdit1.Enabled = False
                             CheckEdit2.Enabled = False
