@@ -193,7 +193,7 @@ Public Class form_input_retur_penjualan
         If Val(cek_nilai_qty) < Val(cek_nilai_qty_retur) Then
             e.Valid = False
             View.SetColumnError(qty_retur, "Jumlah Qty Retur melebihi qty")
-        ElseIf cek_nilai_qty_retur = "0" Or cek_nilai_qty_retur = "" Then
+        ElseIf Val(cek_nilai_qty_retur) <= 0 Or cek_nilai_qty_retur = "" Then
             e.Valid = False
             View.SetColumnError(qty_retur, "Jumlah Qty Retur tidak boleh nol atau kosong.")
         Else
