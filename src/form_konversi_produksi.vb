@@ -85,6 +85,8 @@ Public Class form_konversi_produksi
 
         End If
 
+        f1.Dispose()
+
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -101,7 +103,8 @@ Public Class form_konversi_produksi
 
         ' A starting quantity below 1 is rejected. The same integer conversion is what gets sent
         ' as qty_produk_awal.
-        If Convert.ToInt32(tbqtyawal.Text) < 1 Then
+        Dim qtyAwal As Integer
+        If Not Integer.TryParse(tbqtyawal.Text, qtyAwal) OrElse qtyAwal < 1 Then
             MsgBox("Qty Awal belum diisi", 48, "Informasi")
             Exit Sub
         End If
