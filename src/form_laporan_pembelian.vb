@@ -474,5 +474,6 @@ Public Class form_laporan_pembelian
             ' transaction chosen".
             Me.txttransaksi.EditValue = Convert.ToString(form.GridView4.GetRowCellValue(form.GridView4.FocusedRowHandle, "nomor_faktur"))
         End If
+        form.Dispose()
     End Sub
 End Class
