@@ -725,6 +725,8 @@ Public Class form_laporan_penjualan
     End Sub
 
     Private Sub RadioButton12_CheckedChanged(sender As Object, e As EventArgs) Handles radiolabajual.CheckedChanged
+        ' Laba Jual has no User or Status filter, so one chosen before falls back to Off.
+        If RadioUser.Checked Or RadioStatus.Checked Then RadioOff.Checked = True
         Call start_clear()
         ' The order matters: start_clear re-enables Status and User, so they are disabled again
         ' afterwards.
@@ -738,6 +740,7 @@ Public Class form_laporan_penjualan
         ' Opens the transaction picker modally with id "laporan".
         frmTransaksi.id = "laporan"
         frmTransaksi.ShowDialog()
+        frmTransaksi.Dispose()
     End Sub
 
     Private Sub form_laporan_penjualan_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
