@@ -95,9 +95,8 @@ Public Class form_laporan_po_pembelian
                 End If
 
             ElseIf RadioTransaksi.Checked = True Then
-                ' This checks the visible number box, but the value sent to the report is read
-                ' from the hidden TextEdit1.
-                If txttransaksi.Text = "" Then
+                ' This checks the hidden TextEdit1, which holds the value sent to the report.
+                If Convert.ToString(TextEdit1.EditValue) = "" Then
                     MsgBox("Transaksi belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
                     Exit Sub
                 Else
@@ -229,7 +228,7 @@ Public Class form_laporan_po_pembelian
                 printTool = New ReportPrintTool(report)
                 printTool.ShowPreviewDialog()
             ElseIf RadioTransaksi.Checked = True Then
-                If txttransaksi.Text = "" Then
+                If Convert.ToString(TextEdit1.EditValue) = "" Then
                     MsgBox("Transaksi belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
                     Exit Sub
                 Else
@@ -390,6 +389,15 @@ Public Class form_laporan_po_pembelian
             txttransaksi.Text = Convert.ToString(dialogList.GridView4.GetRowCellValue(dialogList.GridView4.FocusedRowHandle, "nomor_preorder"))
             TextEdit1.Text = Convert.ToString(dialogList.GridView4.GetRowCellValue(dialogList.GridView4.FocusedRowHandle, "id_preorder"))
         End If
+        dialogList.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Any change to the shown number drops the stored id, so only a value picked in the dialog
+    ''' is sent to the report.
+    ''' </summary>
+    Private Sub txttransaksi_TextChanged(sender As Object, e As EventArgs) Handles txttransaksi.TextChanged
+        TextEdit1.Text = ""
     End Sub
 
     ''' <summary>
