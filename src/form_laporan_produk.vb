@@ -60,6 +60,8 @@ Public Class Form_laporan_produk
             report.CreateDocument()
             Dim print = New ReportPrintTool(report)
             print.ShowPreviewDialog()
+            print.Dispose()
+            report.Dispose()
             Me.Close()
         ElseIf RadioButton1.Checked = True Then
             ' Convert.ToString turns Nothing into an empty string, so both an unset and a cleared
@@ -82,6 +84,8 @@ Public Class Form_laporan_produk
                 report.CreateDocument()
                 Dim print = New ReportPrintTool(report)
                 print.ShowPreviewDialog()
+                print.Dispose()
+                report.Dispose()
             End If
         ElseIf RadioButton3.Checked = True Then
             Dim report = New report_produk_by
@@ -96,6 +100,8 @@ Public Class Form_laporan_produk
             report.CreateDocument()
             Dim print = New ReportPrintTool(report)
             print.ShowPreviewDialog()
+            print.Dispose()
+            report.Dispose()
         ElseIf RadioButton2.Checked = True Then
             Dim report = New report_produk_by
             report.Parameters.Item("id_produk").Value = ""
@@ -109,16 +115,22 @@ Public Class Form_laporan_produk
             report.CreateDocument()
             Dim print = New ReportPrintTool(report)
             print.ShowPreviewDialog()
+            print.Dispose()
+            report.Dispose()
         ElseIf RadioButton6.Checked = True Then
             Dim report As New report_produk_by_display
             report.CreateDocument()
             Dim print = New ReportPrintTool(report)
             print.ShowPreviewDialog()
+            print.Dispose()
+            report.Dispose()
         ElseIf RadioButton4.Checked = True Then
             Dim report As New report_produk_by_gudang
             report.CreateDocument()
             Dim print = New ReportPrintTool(report)
             print.ShowPreviewDialog()
+            print.Dispose()
+            report.Dispose()
         ElseIf RadioButton7.Checked = True Then
             Dim report = New report_produk_by_etalase
             ' Unlike the product choice, an empty warehouse pick is not rejected and is passed on
@@ -129,6 +141,8 @@ Public Class Form_laporan_produk
             report.CreateDocument()
             Dim print = New ReportPrintTool(report)
             print.ShowPreviewDialog()
+            print.Dispose()
+            report.Dispose()
         End If
         Me.Close()
 

@@ -314,6 +314,7 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class ReportPrintTool
+        Implements IDisposable
         Private ReadOnly report As XtraReport
 
         Public Sub New(report As XtraReport)
@@ -325,6 +326,10 @@ Namespace DevExpress.XtraReports.UI
             Using form As New ReportPreviewForm(report)
                 form.ShowDialog()
             End Using
+        End Sub
+
+        ' The preview window is disposed when it closes; the tool holds nothing else.
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 
