@@ -104,7 +104,7 @@ Public Class form_order_preorder
                 If sukses = True Then
                     token = hasil("token").ToString()
                     If hasil("sukses").ToString() = "True" Then
-                        createXMLLog(nama + "MELAKUKAN ORDER PREORDER", pdataLog)
+                        createXMLLog(nama + If(status = True, "MELAKUKAN ORDER PREORDER", "MEMBATALKAN PREORDER"), pdataLog)
                         MsgBox("Input data berhasil!", vbInformation, "Pesan")
                         ' Setting DialogResult closes the form when it is shown modally.
                         Me.DialogResult = DialogResult.OK
