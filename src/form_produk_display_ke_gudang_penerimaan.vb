@@ -30,7 +30,8 @@ Public Class form_produk_display_ke_gudang_penerimaan
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If Convert.ToDecimal(tbqty.Text) <= 0 Then
+        Dim qtyValue As Decimal
+        If Not Decimal.TryParse(tbqty.Text, qtyValue) OrElse qtyValue <= 0 Then
             MsgBox("Qty harus diatas 0", vbExclamation, "Informasi")
             tbqty.Select()
             Exit Sub
