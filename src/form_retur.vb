@@ -205,6 +205,7 @@ Public Class form_retur
             Me.GridView1.DeleteRow(GridView1.FocusedRowHandle)
 
         End If
+        formPilihProduk.Dispose()
 
     End Sub
 
@@ -244,9 +245,14 @@ Public Class form_retur
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' NumberStyles.Currency accepts the "c0"-masked text, e.g. with a currency symbol and
-        ' group separators. Convert.ToInt32 then rounds to a whole number.
-        Dim terima_deposit As Integer = Convert.ToInt32(Decimal.Parse(tbterimadeposit.Text, Globalization.NumberStyles.Currency))
-        Dim deposit_potong_utang As Integer = Convert.ToInt32(Decimal.Parse(tbdepositpotongutang.Text, Globalization.NumberStyles.Currency))
+        ' group separators. Convert.ToInt32 then rounds to a whole number. Text that cannot be
+        ' parsed counts as 0.
+        Dim nilai_terima_deposit As Decimal
+        Dim nilai_deposit_potong_utang As Decimal
+        Decimal.TryParse(tbterimadeposit.Text, Globalization.NumberStyles.Currency, Globalization.CultureInfo.CurrentCulture, nilai_terima_deposit)
+        Decimal.TryParse(tbdepositpotongutang.Text, Globalization.NumberStyles.Currency, Globalization.CultureInfo.CurrentCulture, nilai_deposit_potong_utang)
+        Dim terima_deposit As Integer = Convert.ToInt32(nilai_terima_deposit)
+        Dim deposit_potong_utang As Integer = Convert.ToInt32(nilai_deposit_potong_utang)
 
         ' At least one deposit amount must be 1 or more before anything is sent.
         If terima_deposit < 1 And deposit_potong_utang < 1 Then
@@ -270,8 +276,8 @@ Public Class form_retur
                 Next
 
                 pdata = "id_pembelian=" & id_pembelian
-                pdata &= "&terima_deposit=" & Convert.ToInt32(Decimal.Parse(tbterimadeposit.Text, Globalization.NumberStyles.Currency)).ToString
-                pdata &= "&deposit_potong_utang=" & Convert.ToInt32(Decimal.Parse(tbdepositpotongutang.Text, Globalization.NumberStyles.Currency)).ToString
+                pdata &= "&terima_deposit=" & terima_deposit.ToString
+                pdata &= "&deposit_potong_utang=" & deposit_potong_utang.ToString
                 pdata &= "&id_pegawai=" & id_user
                 ' All return lines travel as one JSON array in the list_produk field.
                 pdata &= "&list_produk=" & JsonConvert.SerializeObject(produk_retur)
