@@ -64,7 +64,8 @@ Public Class form_satuan
     End Sub
 
     Private Sub GridView1_EditFormPrepared(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormPreparedEventArgs) Handles GridView1.EditFormPrepared
-        TryCast(e.Panel.Parent, Form).StartPosition = FormStartPosition.CenterScreen
+        Dim editForm As Form = TryCast(e.Panel.Parent, Form)
+        If editForm IsNot Nothing Then editForm.StartPosition = FormStartPosition.CenterScreen
     End Sub
 
     Private Sub GridView1_EditFormHidden(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormHiddenEventArgs) Handles GridView1.EditFormHidden
@@ -90,7 +91,7 @@ Public Class form_satuan
         ' sent.
         If e.Valid AndAlso GridView1.IsNewItemRow(View.FocusedRowHandle) Then
             Try
-                pdata = "nama=" & title
+                pdata = "nama=" & Uri.EscapeDataString(title)
                 pdata = pdata & "&is_paten=" & If(is_paten, "1", "0")
                 ' qty is sent only for fixed-quantity units, otherwise it is empty.
                 pdata = pdata & "&qty=" & If(is_paten, qty, "")
