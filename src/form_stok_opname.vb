@@ -22,7 +22,8 @@ Public Class form_stok_opname
 
 
         ' Remaining stock below 1 is rejected, so zero cannot be submitted.
-        If Convert.ToInt64(tbsisastok.Text) < 1 Then
+        Dim sisa As Long
+        If Not Long.TryParse(tbsisastok.Text, sisa) OrElse sisa < 1 Then
             MsgBox("Quantity harus diinput terlebih dahulu", vbExclamation, "Informasi")
             Exit Sub
         End If
@@ -47,7 +48,7 @@ Public Class form_stok_opname
             pdata = pdata & "&sisa_stok=" & Convert.ToInt64(tbsisastok.Text)
             pdata = pdata & "&qty_kemasan="
             pdata = pdata & "&jenis=" & jenis
-            pdata = pdata & "&keterangan=" & tbketerangan.Text
+            pdata = pdata & "&keterangan=" & Uri.EscapeDataString(tbketerangan.Text)
             pdata = pdata & "&id_pegawai=" & id_user
             pdata = pdata & "&token=" & token
             pdata = pdata & "&id_outlet=" & base_api.id_outlet
