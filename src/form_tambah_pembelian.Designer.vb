@@ -271,7 +271,7 @@ Partial Class form_tambah_pembelian
         '
         Me.diskon5.Caption = "(%5)"
         Me.diskon5.ColumnEdit = Me.RepositoryItemTextEdit1
-        Me.diskon5.DisplayFormat.FormatString = "n0"
+        Me.diskon5.DisplayFormat.FormatString = "n2"
         Me.diskon5.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.diskon5.FieldName = "potongan_persen_5"
         Me.diskon5.Name = "diskon5"
