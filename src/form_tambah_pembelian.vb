@@ -279,15 +279,15 @@ Public Class form_tambah_pembelian
                 total_pembelian += Convert.ToDecimal(GridView1.GetRowCellValue(x, "subtotal"))
             Next
 
-            ' This shows the sum before note-level deductions. The deducted figure appears only
-            ' when one of the three note-deduction fields is edited.
-            tbtotalpenjualan.Text = total_pembelian.ToString
+            ' The total box receives the sum with the note-level deductions applied, through the
+            ' same formula the three deduction handlers use.
+            tbpotongannominalawal_EditValueChanged(Nothing, EventArgs.Empty)
             Dim tunai As Decimal = Decimal.Parse(If(tbpenggunaandeposit.Text = "", "0", tbpenggunaandeposit.Text), NumberStyles.Currency)
             Dim derposit As Decimal = Decimal.Parse(If(tbtunai.Text = "", "0", tbtunai.Text), NumberStyles.Currency)
             ' A negative balance means an amount still owed and a positive one an overpayment.
             ' Example: total 250500 with 100000 deposit and 100000 cash gives -50500. The two
             ' payments are simply added, so their order does not matter.
-            tbsisa.Text = ((tunai + derposit) - total_pembelian).ToString
+            tbsisa.Text = ((tunai + derposit) - Decimal.Parse(tbtotalpenjualan.Text, NumberStyles.Currency)).ToString
         End If
 
     End Sub

@@ -28,7 +28,7 @@ Public Class form_tambah_pembelian_manual
         ' These defaults give every Decimal.Parse in the handlers a number to read. tbdeposit is
         ' set before tbpenggunaandeposit because setting the latter fires its handler, which
         ' compares against tbdeposit.
-        tbdeposit.Text = "0"
+        If tbdeposit.Text = "" Then tbdeposit.Text = "0"
         tbpotongannominalawal.Text = "0"
         tbpotongannominalakhir.Text = "0"
         tbpotonganpersen.Text = "0"
@@ -98,9 +98,9 @@ Public Class form_tambah_pembelian_manual
                 total_pembelian += Convert.ToDecimal(GridView1.GetRowCellValue(j, "subtotal"))
             Next
 
-            ' The total box receives the undeducted sum here. The invoice deductions are applied
-            ' to it only in the three deduction handlers.
-            tbtotalpenjualan.Text = total_pembelian.ToString
+            ' The total box receives the sum with the invoice deductions applied, through the
+            ' same formula the three deduction handlers use.
+            tbpotongannominalawal_EditValueChanged(Nothing, EventArgs.Empty)
 
             ' Currency style lets the parse accept the symbol and group separators the masked
             ' boxes display. An empty box counts as 0.
@@ -108,7 +108,7 @@ Public Class form_tambah_pembelian_manual
             Dim txttunai As Decimal = Decimal.Parse(If(tbtunai.Text = "", "0", tbtunai.Text), System.Globalization.NumberStyles.Currency)
             ' Sisa is deposit use plus cash minus the total, so a negative value is the amount
             ' still unpaid. Example: total 255000, deposit 50000 and cash 100000 give -105000.
-            tbsisa.Text = ((txtdeposit + txttunai) - total_pembelian).ToString
+            tbsisa.Text = ((txtdeposit + txttunai) - Decimal.Parse(tbtotalpenjualan.Text, System.Globalization.NumberStyles.Currency)).ToString
         End If
     End Sub
     Private Sub GridView1_KeyDown(sender As Object, e As KeyEventArgs) Handles GridView1.KeyDown
@@ -127,11 +127,11 @@ Public Class form_tambah_pembelian_manual
                         total_pembelian += Convert.ToDecimal(GridView1.GetRowCellValue(j, "subtotal"))
                     Next
 
-                    tbtotalpenjualan.Text = total_pembelian.ToString
+                    tbpotongannominalawal_EditValueChanged(Nothing, EventArgs.Empty)
 
                     Dim txtdeposit As Decimal = Decimal.Parse(If(tbpenggunaandeposit.Text = "", "0", tbpenggunaandeposit.Text), System.Globalization.NumberStyles.Currency)
                     Dim txttunai As Decimal = Decimal.Parse(If(tbtunai.Text = "", "0", tbtunai.Text), System.Globalization.NumberStyles.Currency)
-                    tbsisa.Text = ((txtdeposit + txttunai) - total_pembelian).ToString
+                    tbsisa.Text = ((txtdeposit + txttunai) - Decimal.Parse(tbtotalpenjualan.Text, System.Globalization.NumberStyles.Currency)).ToString
                 Else
                     tbtotalpenjualan.Text = "0"
                     tbsisa.Text = "0"
@@ -181,7 +181,7 @@ Public Class form_tambah_pembelian_manual
             Next
             pdata = "id_supplier=" & Convert.ToString(searchsupplier.EditValue)
             pdata &= "&tanggal=" & Format(Convert.ToDateTime(dttgltransaksi.EditValue), "yyyy-MM-dd")
-            pdata &= "&nomor_faktur=" & tbnomorfaktur.Text
+            pdata &= "&nomor_faktur=" & Uri.EscapeDataString(tbnomorfaktur.Text)
             pdata &= "&id_preorder="
             ' TimeSpan.Days keeps whole days only. Example: a transaction at 09:00 and a due time
             ' of 08:00 three days later are 2 days 23 hours apart, sent as 2.
@@ -195,7 +195,7 @@ Public Class form_tambah_pembelian_manual
             pdata &= "&potongan_nominal_nota_akhir=" & Convert.ToInt64(Decimal.Parse(tbpotongannominalakhir.Text, System.Globalization.NumberStyles.Currency))
             pdata &= "&penggunaan_deposit=" & Convert.ToInt64(Decimal.Parse(tbpenggunaandeposit.Text, System.Globalization.NumberStyles.Currency))
             pdata &= "&pembayaran_tunai=" & Convert.ToInt64(Decimal.Parse(tbtunai.Text, System.Globalization.NumberStyles.Currency))
-            pdata &= "&keterangan=" & tbketerangan.Text
+            pdata &= "&keterangan=" & Uri.EscapeDataString(tbketerangan.Text)
             pdata &= "&id_pegawai=" & id_user
             ' The product list is sent as JSON text inside the form body.
             pdata &= "&list_produk=" & JsonConvert.SerializeObject(list)
@@ -257,11 +257,11 @@ Public Class form_tambah_pembelian_manual
             total_pembelian += Convert.ToDecimal(GridView1.GetRowCellValue(j, "subtotal"))
         Next
 
-        tbtotalpenjualan.Text = total_pembelian.ToString
+        tbpotongannominalawal_EditValueChanged(Nothing, EventArgs.Empty)
 
         Dim txtdeposit As Decimal = Decimal.Parse(If(tbpenggunaandeposit.Text = "", "0", tbpenggunaandeposit.Text), System.Globalization.NumberStyles.Currency)
         Dim txttunai As Decimal = Decimal.Parse(If(tbtunai.Text = "", "0", tbtunai.Text), System.Globalization.NumberStyles.Currency)
-        tbsisa.Text = ((txtdeposit + txttunai) - total_pembelian).ToString
+        tbsisa.Text = ((txtdeposit + txttunai) - Decimal.Parse(tbtotalpenjualan.Text, System.Globalization.NumberStyles.Currency)).ToString
     End Sub
 
     Private Sub GridView1_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView1.CellValueChanged
@@ -457,7 +457,7 @@ Public Class form_tambah_pembelian_manual
     Private Sub tbpenggunaandeposit_EditValueChanged(sender As Object, e As EventArgs) Handles tbpenggunaandeposit.EditValueChanged
         ' Deposit use above the supplier's available deposit only shows a message. The typed
         ' amount stays in the box and tbsisa is not recalculated.
-        If Decimal.Parse(If(tbpenggunaandeposit.Text = "", "0", tbpenggunaandeposit.Text), System.Globalization.NumberStyles.Currency) > Convert.ToDecimal(tbdeposit.Text) Then
+        If Decimal.Parse(If(tbpenggunaandeposit.Text = "", "0", tbpenggunaandeposit.Text), System.Globalization.NumberStyles.Currency) > Decimal.Parse(If(tbdeposit.Text = "", "0", tbdeposit.Text), System.Globalization.NumberStyles.Currency) Then
             MsgBox("Maaf, deposit supplier kurang", MsgBoxStyle.Critical, "Informasi")
             Exit Sub
         End If
