@@ -30,7 +30,7 @@ Public Class form_etalase
             GridView1.SetColumnError(Me.id_gudang, "Gudang harus diisi")
         ElseIf GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then
             ' Only the new-item row is posted; it stays in edit when the server refuses it.
-            e.Valid = simpanMaster("gudang/input_etalase", "nama=" & nama & "&id_gudang=" & gudang)
+            e.Valid = simpanMaster("gudang/input_etalase", "nama=" & Uri.EscapeDataString(nama) & "&id_gudang=" & gudang)
         End If
     End Sub
 
@@ -40,7 +40,7 @@ Public Class form_etalase
             e.Valid = False
             GridView2.SetColumnError(Me.nama_display, "Nama harus diisi")
         ElseIf GridView2.IsNewItemRow(GridView2.FocusedRowHandle) Then
-            e.Valid = simpanMaster("gudang/input_display", "nama=" & nama)
+            e.Valid = simpanMaster("gudang/input_display", "nama=" & Uri.EscapeDataString(nama))
         End If
     End Sub
 End Class

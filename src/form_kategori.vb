@@ -16,7 +16,7 @@ Public Class form_kategori
             GridView1.SetColumnError(Me.nama, "Nama harus diisi")
         ElseIf GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then
             ' Only the new-item row is posted; it stays in edit when the server refuses it.
-            e.Valid = simpanMaster("kategori/input", "nama=" & nama)
+            e.Valid = simpanMaster("kategori/input", "nama=" & Uri.EscapeDataString(nama))
         End If
     End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class form_kota
             GridView1.SetColumnError(Me.nama, "Nama harus diisi")
         ElseIf GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then
             ' Only the new-item row is posted; it stays in edit when the server refuses it.
-            e.Valid = simpanMaster("kota/input", "nama=" & nama & "&provinsi=" & provinsi)
+            e.Valid = simpanMaster("kota/input", "nama=" & Uri.EscapeDataString(nama) & "&provinsi=" & Uri.EscapeDataString(provinsi))
         End If
     End Sub
 End Class

@@ -18,7 +18,7 @@ Public Class form_outlet
             GridView1.SetColumnError(Me.nama, "Nama harus diisi")
         ElseIf GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then
             ' Only the new-item row is posted; it stays in edit when the server refuses it.
-            e.Valid = simpanMaster("outlet/input", "nama=" & nama & "&alamat=" & alamat & "&telepon=" & telepon)
+            e.Valid = simpanMaster("outlet/input", "nama=" & Uri.EscapeDataString(nama) & "&alamat=" & Uri.EscapeDataString(alamat) & "&telepon=" & Uri.EscapeDataString(telepon))
         End If
     End Sub
 End Class

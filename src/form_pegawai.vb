@@ -21,7 +21,7 @@ Public Class form_pegawai
             GridView1.SetColumnError(Me.jabatan, "Jabatan harus diisi")
         ElseIf GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then
             ' Only the new-item row is posted; it stays in edit when the server refuses it.
-            e.Valid = simpanMaster("pegawai/input", "nama=" & nama & "&jabatan=" & jabatan & "&telepon=" & telepon)
+            e.Valid = simpanMaster("pegawai/input", "nama=" & Uri.EscapeDataString(nama) & "&jabatan=" & jabatan & "&telepon=" & Uri.EscapeDataString(telepon))
         End If
     End Sub
 End Class

@@ -74,7 +74,7 @@ Public Class form_produk
                 ListHarga.Add(New DataProdukSatuan With {.id_satuan = Convert.ToString(GridView1.GetRowCellValue(i, satuan)), .qty = Convert.ToString(GridView1.GetRowCellValue(i, qty_kemasan)),
                               .harga_jual = Convert.ToString(GridView1.GetRowCellValue(i, harga_jual)), .minimum_stok = Convert.ToString(GridView1.GetRowCellValue(i, minimum_stok))})
             Next
-            pdata = "nama=" & tbnamaproduk.Text
+            pdata = "nama=" & Uri.EscapeDataString(tbnamaproduk.Text)
             pdata = pdata & "&is_available=" & If(cbstatus.Checked = True, "1", "0")
             pdata = pdata & "&id_kategori=" & If(cbjenis.SelectedItem.ToString = "BAHAN OPERASIONAL", "0", Convert.ToString(searchkategori.EditValue))
             pdata = pdata & "&harga_pokok_produksi=" & tbhargapokok.Text

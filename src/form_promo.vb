@@ -108,7 +108,7 @@ Public Class form_promo
             If Convert.ToString(row("syarat_id_produk")) <> "" Then kemasan.syarat.Add(New SyaratKemasan With {.id_produk = row("syarat_id_produk").ToString, .id_satuan = row("syarat_id_satuan").ToString, .req_qty = CDec(row("req_qty")).ToString(CultureInfo.InvariantCulture)})
         Next
         Try
-            Dim pdata As String = "id=" & id_promo & "&kode_promo=" & tbkodeproduk.Text & "&keterangan=" & TextEdit1.Text
+            Dim pdata As String = "id=" & id_promo & "&kode_promo=" & Uri.EscapeDataString(tbkodeproduk.Text) & "&keterangan=" & Uri.EscapeDataString(TextEdit1.Text)
             pdata &= "&date_start=" & Format(Convert.ToDateTime(dtawal.EditValue), "yyyy-MM-dd") & "&date_end=" & Format(Convert.ToDateTime(dtakhir.EditValue), "yyyy-MM-dd")
             pdata &= "&produk_promo=" & JsonConvert.SerializeObject(list) & "&token=" & token
             Dim hasil As JObject = baseUrlCRUD(If(id_promo = "", "promo/input/promo", "promo/edit/promo"), pdata, "POST")

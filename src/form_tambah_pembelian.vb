@@ -140,7 +140,7 @@ Public Class form_tambah_pembelian
             pdata += "&tanggal=" + Format(Convert.ToDateTime(dttgltransaksi.EditValue), "yyyy-MM-dd")
             ' The mask limits the invoice number to letters, digits and spaces, at most 25
             ' characters.
-            pdata += "&nomor_faktur=" + tbnomorfaktur.Text
+            pdata += "&nomor_faktur=" + Uri.EscapeDataString(tbnomorfaktur.Text)
             pdata += "&id_preorder=" + id_preorder
             ' The due date is sent as a whole number of days after the transaction date. Example:
             ' transaction on the 1st and due on the 31st sends 30. TimeSpan.Days truncates, and
@@ -157,7 +157,7 @@ Public Class form_tambah_pembelian
             pdata += "&potongan_nominal_nota_akhir=" + Convert.ToInt64(Decimal.Parse(tbpotongannominalakhir.Text, NumberStyles.Currency)).ToString
             pdata += "&penggunaan_deposit=" + Convert.ToInt64(Decimal.Parse(tbpenggunaandeposit.Text, NumberStyles.Currency)).ToString
             pdata += "&pembayaran_tunai=" + Convert.ToInt64(Decimal.Parse(tbtunai.Text, NumberStyles.Currency)).ToString
-            pdata += "&keterangan=" + tbketerangan.Text
+            pdata += "&keterangan=" + Uri.EscapeDataString(tbketerangan.Text)
             pdata += "&id_pegawai=" + base_api.id_user
             ' The product list goes as a JSON array inside the same form body.
             pdata += "&list_produk=" + JsonConvert.SerializeObject(listproduk)

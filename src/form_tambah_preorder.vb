@@ -58,7 +58,7 @@ Public Class form_tambah_preorder
                 list_produk.Add(row)
             Next
             pdata = "id_supplier=" & Convert.ToString(searchsupplier.EditValue)
-            pdata &= "&keterangan=" & TextEdit1.Text
+            pdata &= "&keterangan=" & Uri.EscapeDataString(TextEdit1.Text)
             pdata &= "&id_pegawai=" & id_user
             pdata &= "&id_outlet=" & base_api.id_outlet
             pdata &= "&list_produk=" & JsonConvert.SerializeObject(list_produk)

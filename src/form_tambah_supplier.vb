@@ -29,10 +29,10 @@ Public Class form_tambah_supplier
             tbnomortelpon.ErrorText = "Nomor Telpon wajib diisi"
         ElseIf is_new Then
             Try
-                pdata = "nama=" + tbnamasupplier.Text
+                pdata = "nama=" + Uri.EscapeDataString(tbnamasupplier.Text)
                 pdata += "&id_kota=" + searchkota.EditValue.ToString
-                pdata += "&alamat=" + tbalamat.Text
-                pdata += "&no_telp=" + tbnomortelpon.Text
+                pdata += "&alamat=" + Uri.EscapeDataString(tbalamat.Text)
+                pdata += "&no_telp=" + Uri.EscapeDataString(tbnomortelpon.Text)
                 pdata += "&limit_jatuh_tempo=" + tblimitjatuhtempo.Text
                 pdata += "&token=" + base_api.token
                 pdata += "&id_outlet=" + base_api.id_outlet
@@ -61,11 +61,11 @@ Public Class form_tambah_supplier
         Else
             Try
                 pdata = "id=" + id_supplier
-                pdata += "&nama=" + tbnamasupplier.Text
+                pdata += "&nama=" + Uri.EscapeDataString(tbnamasupplier.Text)
                 pdata += "&limit_jatuh_tempo=" + tblimitjatuhtempo.Text
                 pdata += "&id_kota=" + searchkota.EditValue.ToString
-                pdata += "&alamat=" + tbalamat.Text
-                pdata += "&no_telp=" + tbnomortelpon.Text
+                pdata += "&alamat=" + Uri.EscapeDataString(tbalamat.Text)
+                pdata += "&no_telp=" + Uri.EscapeDataString(tbnomortelpon.Text)
                 pdata += "&token=" + base_api.token
                 pdata += "&id_outlet=" + base_api.id_outlet
                 Dim jo As JObject = base_api.baseUrlCRUD("supplier/edit", pdata, "POST")
