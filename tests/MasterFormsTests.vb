@@ -94,9 +94,9 @@ Public Class MasterFormsTests
         End Using
     End Sub
 
-    ' form_akun › Tambah for a new employee (password "rahasia"): the employee is picked in
-    ' form_list_pegawai, form_tambah_akun saves the account; returns the usernames form_akun lists then.
-    Private Shared Function AddAccount(user As String) As List(Of String)
+    ' form_akun › Tambah for a new employee: the employee is picked in form_list_pegawai,
+    ' form_tambah_akun saves the account; returns the usernames form_akun lists then.
+    Private Shared Function AddAccount(user As String, Optional password As String = "rahasia") As List(Of String)
         Dim nama = Uniq("Peg"), users As New List(Of String)
         AddRow(Of form_pegawai)("GridControl1", "nama_pegawai", nama, "jabatan", "KASIR")
         TestEnv.OnDialog(Of form_list_pegawai)(Sub(f)
@@ -106,7 +106,7 @@ Public Class MasterFormsTests
                                                End Sub)
         TestEnv.OnDialog(Of form_tambah_akun)(Sub(f)
                                                   f.Controls.Find("tbusername", True)(0).Text = user
-                                                  f.Controls.Find("tbpassword", True)(0).Text = "rahasia"
+                                                  f.Controls.Find("tbpassword", True)(0).Text = password
                                                   CType(f.Controls.Find("Button2", True)(0), Button).PerformClick()
                                               End Sub)
         InAkun(Sub(f, v)
@@ -126,6 +126,27 @@ Public Class MasterFormsTests
         TestEnv.Answer(MsgBoxResult.Ok)
         Assert.Contains(user, AddAccount(user))
         Assert.True(SignsIn(user))
+    End Sub
+
+    ' A password with & in it is kept whole: at form_login its first part alone is refused, the
+    ' whole password signs in.
+    <Fact>
+    Public Sub AccountWithAmpersandInPasswordSignsInAtLogin()
+        Dim user = Uniq("u")
+        TestEnv.Answer(MsgBoxResult.Yes)
+        AddAccount(user, "rah&sia")
+        Using login As New form_login
+            login.Show()
+            login.tbusername.Text = user
+            For Each password In {"rah", "rah&sia"}
+                login.tbpassword.Text = password
+                login.btnlogin.PerformClick()
+                Assert.Equal(password = "rah", login.Visible)
+            Next
+        End Using
+        Application.OpenForms.OfType(Of form_beranda)().Last(Function(b) b.Visible).Close()
+        base_api.id_user = ""
+        TestEnv.SignIn()
     End Sub
 
     ' form_akun's grid: a username edited in a row signs in with the old password, a blanked one

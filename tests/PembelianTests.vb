@@ -56,19 +56,22 @@ Public Class PembelianTests
 
     <Fact>
     Public Sub ManualPurchaseLeavesPayableAndStockThenPaymentClearsIt()
-        Dim d = Data(), faktur = Uniq("INV")
+        Dim d = Data(), faktur = Uniq("INV"), total As Decimal
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
         TestEnv.OnDialog(Of form_tambah_pembelian_manual)(Sub(f)
                                                               f.searchsupplier.EditValue = d(0)
                                                               f.tbnomorfaktur.Text = faktur
+                                                              f.tbpotongannominalawal.Text = "5000"
                                                               PickProduct(d, "10", "15000")
                                                               f.Button3.PerformClick()
-                                                              f.tbpotongannominalawal.Text = "5000"
+                                                              total = Decimal.Parse(f.tbtotalpenjualan.Text, Globalization.NumberStyles.Currency)
                                                               f.tbtunai.Text = "45000"
                                                               f.Button2.PerformClick()
                                                           End Sub)
         Assert.Equal(DialogResult.OK, New form_tambah_pembelian_manual().ShowDialog())
         Assert.Contains("Qty harus diatas 0", texts)
+        ' The invoice discount typed before the product is taken off the total shown.
+        Assert.Equal(145000D, total)
         Dim b = Beli(faktur)
         Assert.Equal("100000", b("sisa_kredit").ToString)
         Assert.Equal("10", Penerimaan(d(1)))

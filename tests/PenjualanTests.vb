@@ -150,7 +150,8 @@ Public Class PenjualanTests
         Assert.Equal("Tunai", bayar)
     End Sub
 
-    ' Retur Penjualan: 2 of the 3 pieces go back to the display; their value comes off the receivable.
+    ' Retur Penjualan: 5 and -1 pieces are refused; 2 of the 3 pieces go back to the display; their value
+    ' comes off the receivable.
     <Fact>
     Public Sub SalesReturnPutsGoodsBackAndCutsReceivable()
         Dim p = Produk(), c = Member()
@@ -164,6 +165,8 @@ Public Class PenjualanTests
             ' The return line waits as the grid's last row for the quantity the clerk types.
             TestEnv.TypeInto(Find(f, "GridControl1"), "qty_retur", "5")
             refused = M(f, "GridView1").RowCount
+            TestEnv.TypeInto(Find(f, "GridControl1"), "qty_retur", "-1")
+            refused += M(f, "GridView1").RowCount
             TestEnv.TypeInto(Find(f, "GridControl1"), "qty_retur", "2")
             Find(f, "Btnsimpan").PerformClick()
         End Sub)
@@ -214,6 +217,49 @@ Public Class PenjualanTests
         Assert.Equal(1, paid)
         Assert.Equal("0", Sale(c)("sisa_kredit").ToString)
         Assert.Equal("0", base_api.dataMaster("customer/list?id_customer=" & c).Rows(0)("deposit").ToString)
+    End Sub
+
+    ' A deposit above what is still owed pays only the rest: the dialog shows nothing left and takes no
+    ' more payments, and the note is kept whole.
+    <Fact>
+    Public Sub ReceivablePaymentWithMoreDepositThanOwedEndsAtZero()
+        Dim c = Member()
+        Jual(Produk(), c)
+        Dim s = Sale(c)
+        TestEnv.Answer(MsgBoxResult.Ok)
+        Dim sisa As Object = Nothing, open = True, note As Object = Nothing
+        TestEnv.OnDialog(Of form_input_piutang)(Sub(f)
+            Find(f, "Txtbayar").Text = "3000"
+            Find(f, "CheckEdit2").Checked = True
+            Find(f, "RichTextBox1").Text = "Tunai & deposit"
+            Find(f, "Button3").PerformClick()
+            sisa = Find(f, "TxtSisa").EditValue
+            open = Find(f, "Button3").Enabled
+            note = M(f, "GridView3").GetRowCellValue(0, "keterangan")
+            f.Close()
+        End Sub)
+        Using f As New form_input_piutang With {.id = s("id_penjualan").ToString, .id_customer = c}
+            Find(f, "TxtSisa").Text = "4000"
+            f.ShowDialog()
+        End Using
+        Assert.Equal(0D, Convert.ToDecimal(sisa))
+        Assert.False(open)
+        Assert.Equal("Tunai & deposit", note)
+        Assert.Equal("0", Sale(c)("sisa_kredit").ToString)
+        Assert.Equal("1000", base_api.dataMaster("customer/list?id_customer=" & c).Rows(0)("deposit").ToString)
+    End Sub
+
+    ' FormBayar: a member who picks Deposit, then a card, can type the card amount again.
+    <Fact>
+    Public Sub MemberSwitchingFromDepositToCardCanTypeTheAmount()
+        Using f As New FormBayar(New DataTable) With {.id_customer = Member()}
+            Find(f, "txtTotalBayar").Text = "6000"
+            f.Show()
+            Find(f, "ComboBoxEdit1").SelectedItem = "Deposit"
+            Assert.False(Find(f, "Txtbayar").Enabled)
+            Find(f, "ComboBoxEdit1").SelectedItem = "Kartu Debit"
+            Assert.True(Find(f, "Txtbayar").Enabled)
+        End Using
     End Sub
 
     Private Shared Function Harga(id_produk As String) As String
