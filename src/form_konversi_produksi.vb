@@ -92,12 +92,12 @@ Public Class form_konversi_produksi
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         If Convert.ToString(SearchLookUpEdit1.EditValue) = "" Then
-            MsgBox("Produk Awal belum dipilih", 48, "Informasi")
+            MsgBox("Produk Awal belum dipilih", MsgBoxStyle.Exclamation, "Informasi")
             Exit Sub
         End If
 
         If Convert.ToString(SearchLookUpEdit2.EditValue) = "" Then
-            MsgBox("Satuan Awal belum dipilih", 48, "Informasi")
+            MsgBox("Satuan Awal belum dipilih", MsgBoxStyle.Exclamation, "Informasi")
             Exit Sub
         End If
 
@@ -105,7 +105,7 @@ Public Class form_konversi_produksi
         ' as qty_produk_awal.
         Dim qtyAwal As Integer
         If Not Integer.TryParse(tbqtyawal.Text, qtyAwal) OrElse qtyAwal < 1 Then
-            MsgBox("Qty Awal belum diisi", 48, "Informasi")
+            MsgBox("Qty Awal belum diisi", MsgBoxStyle.Exclamation, "Informasi")
             Exit Sub
         End If
 

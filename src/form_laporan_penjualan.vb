@@ -201,9 +201,8 @@ Public Class form_laporan_penjualan
             If RadioPeriode.Checked = True Then 'periode
                 If RadioTransaki.Checked = True Then 'no.transaksi
                     If txttransaksi.Text = "" Then
-                        ' 48 is MsgBoxStyle.Exclamation. Return exits before any report object is
-                        ' created.
-                        MsgBox("Transaksi belum dipilih.", 48, "Informasi")
+                        ' Return exits before any report object is created.
+                        MsgBox("Transaksi belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
                     End If
@@ -212,7 +211,7 @@ Public Class form_laporan_penjualan
 
                 If Radiopelanggan.Checked = True Then
                     If Convert.ToString(SearchLookUpEditpelanggan.EditValue) = "" Then
-                        MsgBox("Pelanggan belum dipilih.", 48, "Informasi")
+                        MsgBox("Pelanggan belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -220,7 +219,7 @@ Public Class form_laporan_penjualan
                 End If
                 If RadioUser.Checked = True Then
                     If Convert.ToString(SearchLookUpEditUser.EditValue) = "" Then
-                        MsgBox("User belum dipilih.", 48, "Informasi")
+                        MsgBox("User belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
                     End If
@@ -228,7 +227,7 @@ Public Class form_laporan_penjualan
 
                 If RadioStatus.Checked = True Then
                     If ComboBoxStatus.Text = "" Then
-                        MsgBox("Status Pembayaran belum dipilih.", 48, "Informasi")
+                        MsgBox("Status Pembayaran belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -316,7 +315,7 @@ Public Class form_laporan_penjualan
                 If RadioAll.Checked = True Then 'all
                     If RadioTransaki.Checked = True Then
                         If txttransaksi.Text = "" Then
-                            MsgBox("Transaksi belum dipilih.", 48, "Informasi")
+                            MsgBox("Transaksi belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                             Return
 
@@ -325,7 +324,7 @@ Public Class form_laporan_penjualan
 
                     If Radiopelanggan.Checked = True Then
                         If Convert.ToString(SearchLookUpEditpelanggan.EditValue) = "" Then
-                            MsgBox("Pelanggan belum dipilih.", 48, "Informasi")
+                            MsgBox("Pelanggan belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                             Return
 
@@ -333,7 +332,7 @@ Public Class form_laporan_penjualan
                     End If
                     If RadioUser.Checked = True Then
                         If Convert.ToString(SearchLookUpEditUser.EditValue) = "" Then
-                            MsgBox("User belum dipilih.", 48, "Informasi")
+                            MsgBox("User belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                             Return
 
@@ -343,7 +342,7 @@ Public Class form_laporan_penjualan
 
                     If RadioStatus.Checked = True Then
                         If ComboBoxStatus.Text = "" Then
-                            MsgBox("Status Pembayaran belum dipilih.", 48, "Informasi")
+                            MsgBox("Status Pembayaran belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                             Return
 
@@ -393,7 +392,7 @@ Public Class form_laporan_penjualan
             If RadioPeriode.Checked = True Then 'periode
                 If RadioTransaki.Checked = True Then 'no.transaksi
                     If txttransaksi.Text = "" Then
-                        MsgBox("Transaksi belum dipilih.", 48, "Informasi")
+                        MsgBox("Transaksi belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -403,7 +402,7 @@ Public Class form_laporan_penjualan
 
                 If Radiopelanggan.Checked = True Then
                     If Convert.ToString(SearchLookUpEditpelanggan.EditValue) = "" Then
-                        MsgBox("Pelanggan belum dipilih.", 48, "Informasi")
+                        MsgBox("Pelanggan belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -411,7 +410,7 @@ Public Class form_laporan_penjualan
                 End If
                 If RadioUser.Checked = True Then
                     If Convert.ToString(SearchLookUpEditUser.EditValue) = "" Then
-                        MsgBox("User belum dipilih.", 48, "Informasi")
+                        MsgBox("User belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -420,7 +419,7 @@ Public Class form_laporan_penjualan
 
                 If RadioStatus.Checked = True Then
                     If ComboBoxStatus.Text = "" Then
-                        MsgBox("Status Pembayaran belum dipilih.", 48, "Informasi")
+                        MsgBox("Status Pembayaran belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -491,7 +490,7 @@ Public Class form_laporan_penjualan
                 If RadioAll.Checked = True Then 'all
                     If RadioTransaki.Checked = True Then
                         If txttransaksi.Text = "" Then
-                            MsgBox("Transaksi belum dipilih.", 48, "Informasi")
+                            MsgBox("Transaksi belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                             Return
 
@@ -500,7 +499,7 @@ Public Class form_laporan_penjualan
 
                     If Radiopelanggan.Checked = True Then
                         If Convert.ToString(SearchLookUpEditpelanggan.EditValue) = "" Then
-                            MsgBox("Pelanggan belum dipilih.", 48, "Informasi")
+                            MsgBox("Pelanggan belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                             Return
 
@@ -508,7 +507,7 @@ Public Class form_laporan_penjualan
                     End If
                     If RadioUser.Checked = True Then
                         If Convert.ToString(SearchLookUpEditUser.EditValue) = "" Then
-                            MsgBox("User belum dipilih.", 48, "Informasi")
+                            MsgBox("User belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                             Return
 
@@ -518,7 +517,7 @@ Public Class form_laporan_penjualan
 
                     If RadioStatus.Checked = True Then
                         If ComboBoxStatus.Text = "" Then
-                            MsgBox("Status Pembayaran belum dipilih.", 48, "Informasi")
+                            MsgBox("Status Pembayaran belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                             Return
 
@@ -566,7 +565,7 @@ Public Class form_laporan_penjualan
             If RadioPeriode.Checked = True Then 'periode
                 If RadioTransaki.Checked = True Then 'no.transaksi
                     If txttransaksi.Text = "" Then
-                        MsgBox("Transaksi belum dipilih.", 48, "Informasi")
+                        MsgBox("Transaksi belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -574,7 +573,7 @@ Public Class form_laporan_penjualan
                 End If
                 If Radiopelanggan.Checked = True Then
                     If Convert.ToString(SearchLookUpEditpelanggan.EditValue) = "" Then
-                        MsgBox("Pelanggan belum dipilih.", 48, "Informasi")
+                        MsgBox("Pelanggan belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -582,7 +581,7 @@ Public Class form_laporan_penjualan
                 End If
                 If RadioUser.Checked = True Then
                     If Convert.ToString(SearchLookUpEditUser.EditValue) = "" Then
-                        MsgBox("User belum dipilih.", 48, "Informasi")
+                        MsgBox("User belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -630,7 +629,7 @@ Public Class form_laporan_penjualan
             ElseIf RadioAll.Checked = True Then
                 If RadioTransaki.Checked = True Then
                     If txttransaksi.Text = "" Then
-                        MsgBox("Transaksi belum dipilih.", 48, "Informasi")
+                        MsgBox("Transaksi belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -639,7 +638,7 @@ Public Class form_laporan_penjualan
 
                 If Radiopelanggan.Checked = True Then
                     If Convert.ToString(SearchLookUpEditpelanggan.EditValue) = "" Then
-                        MsgBox("Pelanggan belum dipilih.", 48, "Informasi")
+                        MsgBox("Pelanggan belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
@@ -647,7 +646,7 @@ Public Class form_laporan_penjualan
                 End If
                 If RadioUser.Checked = True Then
                     If Convert.ToString(SearchLookUpEditUser.EditValue) = "" Then
-                        MsgBox("User belum dipilih.", 48, "Informasi")
+                        MsgBox("User belum dipilih.", MsgBoxStyle.Exclamation, "Informasi")
 
                         Return
 
