@@ -217,12 +217,10 @@ Public Class form_retur
         Try
 
             If e.Column.FieldName = "qty" Then
-                Dim qty As Decimal
                 Dim harga As Decimal
                 ' An empty qty_old gives a limit of 0, so any positive quantity is rejected.
                 Dim max_qty As Decimal = If(Convert.ToString(GridView4.GetRowCellValue(GridView4.FocusedRowHandle, "qty_old")) = "", 0, Convert.ToDecimal(GridView4.GetRowCellValue(GridView4.FocusedRowHandle, "qty_old")))
-                ' This variable receives the row's harga, not a quantity.
-                qty = If(Convert.ToString(GridView4.GetRowCellValue(GridView4.FocusedRowHandle, "harga")) = "", 0, Convert.ToDecimal(GridView4.GetRowCellValue(GridView4.FocusedRowHandle, "harga")))
+                harga = If(Convert.ToString(GridView4.GetRowCellValue(GridView4.FocusedRowHandle, "harga")) = "", 0, Convert.ToDecimal(GridView4.GetRowCellValue(GridView4.FocusedRowHandle, "harga")))
 
                 ' The entered quantity may not exceed the purchased quantity. Equal is allowed.
                 If Convert.ToDecimal(e.Value) > max_qty Then
@@ -233,7 +231,7 @@ Public Class form_retur
                 End If
 
                 ' The total is harga times the entered quantity, e.g. 15000 × 2 = 30000.
-                GridView4.SetRowCellValue(GridView4.FocusedRowHandle, "total_harga", qty * Convert.ToDecimal(e.Value))
+                GridView4.SetRowCellValue(GridView4.FocusedRowHandle, "total_harga", harga * Convert.ToDecimal(e.Value))
             End If
 
         Catch ex As Exception

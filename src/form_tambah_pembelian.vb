@@ -282,12 +282,12 @@ Public Class form_tambah_pembelian
             ' The total box receives the sum with the note-level deductions applied, through the
             ' same formula the three deduction handlers use.
             tbpotongannominalawal_EditValueChanged(Nothing, EventArgs.Empty)
-            Dim tunai As Decimal = Decimal.Parse(If(tbpenggunaandeposit.Text = "", "0", tbpenggunaandeposit.Text), NumberStyles.Currency)
-            Dim derposit As Decimal = Decimal.Parse(If(tbtunai.Text = "", "0", tbtunai.Text), NumberStyles.Currency)
+            Dim deposit As Decimal = Decimal.Parse(If(tbpenggunaandeposit.Text = "", "0", tbpenggunaandeposit.Text), NumberStyles.Currency)
+            Dim tunai As Decimal = Decimal.Parse(If(tbtunai.Text = "", "0", tbtunai.Text), NumberStyles.Currency)
             ' A negative balance means an amount still owed and a positive one an overpayment.
             ' Example: total 250500 with 100000 deposit and 100000 cash gives -50500. The two
             ' payments are simply added, so their order does not matter.
-            tbsisa.Text = ((tunai + derposit) - Decimal.Parse(tbtotalpenjualan.Text, NumberStyles.Currency)).ToString
+            tbsisa.Text = ((deposit + tunai) - Decimal.Parse(tbtotalpenjualan.Text, NumberStyles.Currency)).ToString
         End If
 
     End Sub

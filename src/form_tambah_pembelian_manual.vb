@@ -485,8 +485,8 @@ Public Class form_tambah_pembelian_manual
         Dim index As Integer = view.FocusedRowHandle
         ' The deposit is taken from the "deposit" column of the popup's focused row and stored as
         ' raw text. The deposit-use check later converts it.
-        Dim idsupl As String = Convert.ToString(view.GetRowCellValue(index, "deposit"))
-        tbdeposit.Text = idsupl
+        Dim deposit_supplier As String = Convert.ToString(view.GetRowCellValue(index, "deposit"))
+        tbdeposit.Text = deposit_supplier
     End Sub
 
     Private Sub form_tambah_pembelian_manual_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
