@@ -5,7 +5,7 @@ Imports Newtonsoft.Json.Linq
 Public Class form_satuan
     Dim table As New DataTable
     Dim pdata As String = ""
-    Private Sub tampilDataPegawai(ByVal katakunci As String)
+    Private Sub tampilDataSatuan(ByVal katakunci As String)
         ' The grid stays unbound if the request fails or the response has no "data" property.
         GridControl1.DataSource = Nothing
 
@@ -48,7 +48,7 @@ Public Class form_satuan
     End Sub
 
     Public Sub createTable()
-        ' Column order must match the positional Rows.Add in tampilDataPegawai. id has no grid
+        ' Column order must match the positional Rows.Add in tampilDataSatuan. id has no grid
         ' column but stays in the row.
         table.Columns.Add(New DataColumn("id", GetType(String)))
         table.Columns.Add(New DataColumn("nama", GetType(String)))
@@ -57,10 +57,10 @@ Public Class form_satuan
         GridControl1.DataSource = table
     End Sub
 
-    Private Sub form_pegawai_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_satuan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The table columns must exist before the first load adds rows.
         createTable()
-        tampilDataPegawai("")
+        tampilDataSatuan("")
     End Sub
 
     Private Sub GridView1_EditFormPrepared(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormPreparedEventArgs) Handles GridView1.EditFormPrepared
@@ -71,19 +71,19 @@ Public Class form_satuan
     Private Sub GridView1_EditFormHidden(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormHiddenEventArgs) Handles GridView1.EditFormHidden
         If e.Result = DevExpress.XtraGrid.Views.Grid.EditFormResult.Update Then
             ' Reloading after an update fetches the server's row, including its id.
-            tampilDataPegawai("")
+            tampilDataSatuan("")
         End If
     End Sub
 
     Private Sub GridView1_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridView1.ValidateRow
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
-        Dim title, qty As String
+        Dim nama_satuan, qty As String
         Dim is_paten As Boolean
-        title = View.GetRowCellValue(View.FocusedRowHandle, Me.nama).ToString()
+        nama_satuan = View.GetRowCellValue(View.FocusedRowHandle, Me.nama).ToString()
         qty = View.GetRowCellValue(View.FocusedRowHandle, Me.qty).ToString()
         is_paten = Convert.ToBoolean(View.GetRowCellValue(View.FocusedRowHandle, Me.is_paten))
         Dim readData As JObject
-        If title.Trim.Length = 0 Then
+        If nama_satuan.Trim.Length = 0 Then
             e.Valid = False
             View.SetColumnError(Me.nama, "Nama harus diisi")
         End If
@@ -91,7 +91,7 @@ Public Class form_satuan
         ' sent.
         If e.Valid AndAlso GridView1.IsNewItemRow(View.FocusedRowHandle) Then
             Try
-                pdata = "nama=" & Uri.EscapeDataString(title)
+                pdata = "nama=" & Uri.EscapeDataString(nama_satuan)
                 pdata = pdata & "&is_paten=" & If(is_paten, "1", "0")
                 ' qty is sent only for fixed-quantity units, otherwise it is empty.
                 pdata = pdata & "&qty=" & If(is_paten, qty, "")
