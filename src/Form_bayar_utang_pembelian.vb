@@ -64,7 +64,7 @@ Public Class form_bayar_utang_pembelian
         End Try
     End Sub
 
-    Private Sub form_tambah_supplier_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_bayar_utang_pembelian_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Both amounts start at "0" so either one can be left untouched and still parse.
         tbnilaibayar.Text = "0"
         tbpenggunaandeposit.Text = "0"

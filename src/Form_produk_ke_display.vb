@@ -2,7 +2,7 @@ Public Class form_produk_ke_display
     Dim pdata As String = ""
     Public is_display As Boolean = True
 
-    Private Sub form_in_produk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_produk_ke_display_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call InitLookUpProduk(SearchLookUpEdit1)
         ' is_display must be set before the form loads; it picks which list fills the same lookup
         ' and which endpoint the save posts to.

@@ -5,7 +5,7 @@ Public Class form_acc_preorder
     Dim tablepreorder As New DataTable
     Dim pdata As String = ""
     Public id_preorder As String = ""
-    Private Sub form_retur_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub form_acc_preorder_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Columns must exist before the load adds rows, because rows are added by position.
         Call createTableRetur()
         Call tampilDataDetailPOPembelian()

@@ -8,7 +8,7 @@ Public Class form_detail_pembelian
     Public id_pembelian As String = ""
     Dim tablepreorder As New DataTable()
     Dim pdata As String = ""
-    Private Sub form_retur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_detail_pembelian_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The columns must exist before rows are added, and this runs once only, since adding the
         ' same column again would throw.
         createTableRetur()

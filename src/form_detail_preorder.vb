@@ -8,7 +8,7 @@ Public Class form_detail_preorder
     Dim pdata As String = ""
     Public id_preorder As String = ""
 
-    Private Sub form_retur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_detail_preorder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The columns must exist before rows are loaded. Calling createTableRetur a second time
         ' throws, because the column names would repeat.
         createTableRetur()

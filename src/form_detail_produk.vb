@@ -16,7 +16,7 @@ Public Class form_detail_produk
         Me.Close()
     End Sub
 
-    Private Sub form_produk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_detail_produk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitLookUpData(searchkategori, dataMaster("kategori/list"))
         Module_Function.InitLookUpRepositorySatuan(RepositoryItemSearchLookUpEdit1)
         Module_Function.InitLookUpSatuan(searchstokawalsatuan)

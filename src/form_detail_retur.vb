@@ -9,7 +9,7 @@ Public Class form_detail_retur
     Public id_retur As String = ""
     Dim pdata As String = ""
 
-    Private Sub form_retur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_detail_retur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         createTableRetur()
         Call tampilDataDetailRetur()
     End Sub

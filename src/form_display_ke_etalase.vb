@@ -16,7 +16,7 @@ Public Class form_display_ke_etalase
     Public qty As Decimal
     Public id_display_etalase As String
 
-    Private Sub form_in_produk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_display_ke_etalase_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' When is_display is True the source is a display, so the lookup lists etalase
         ' destinations, and the reverse otherwise.
         If is_display Then

@@ -11,7 +11,7 @@ Public Class form_etalase_ke_etalase
     Public qty As Decimal
     Public id_etalase As String
 
-    Private Sub form_in_produk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_etalase_ke_etalase_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call InitLookUpEtalaseGudang(searchetalasedisplay)
         Label5.Text = "Etalase"
         tbqty.Text = 0

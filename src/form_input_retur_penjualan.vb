@@ -10,7 +10,7 @@ Public Class form_input_retur_penjualan
     Dim pdata As String = ""
     Dim table_detail As New DataTable
     Dim table As New DataTable
-    Private Sub form_retur_penjualan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_input_retur_penjualan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Both tables need their columns before tampilDataPenjualan adds rows.
         createTabledetail()
         createTable()

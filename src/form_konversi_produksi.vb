@@ -20,7 +20,7 @@ Public Class form_konversi_produksi
     End Sub
 
     Dim pdata As String = ""
-    Private Sub form_konversi_satuan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_konversi_produksi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call Module_Function.InitLookUpProduk(SearchLookUpEdit1)
 
         DateEdit1.EditValue = Now

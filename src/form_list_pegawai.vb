@@ -66,7 +66,7 @@ Public Class form_list_pegawai
         table.Columns.Add(New DataColumn("jabatan", GetType(String)))
         GridControl1.DataSource = table
     End Sub
-    Private Sub form_pegawai_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_list_pegawai_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         createTable()
         tampilDataPegawai("")
     End Sub

@@ -61,7 +61,7 @@ Public Class form_list_pembelian
         End Try
     End Sub
 
-    Private Sub form_list_preorder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_list_pembelian_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DateEdit1.EditValue = Now
         DateEdit5.EditValue = Now
         ' The columns must exist before tampilDataPembelian adds rows.

@@ -5,7 +5,7 @@ Public Class form_order_preorder
     Private tablepreorder As New DataTable()
     Private pdata As String = ""
     Public id_preorder As String = ""
-    Private Sub form_retur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_order_preorder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The columns must exist before the load adds rows.
         createTableRetur()
         tampilDataDetailPOPembelian()

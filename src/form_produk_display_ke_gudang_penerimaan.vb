@@ -14,7 +14,7 @@ Public Class form_produk_display_ke_gudang_penerimaan
     Public qty As Decimal
     Public id_display_etalase As String
 
-    Private Sub form_in_produk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_produk_display_ke_gudang_penerimaan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If is_display Then
             Me.Text = "Perpindahan Produk Display ke Gudang Penerimaan"
             Label4.Visible = False

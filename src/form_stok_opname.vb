@@ -10,7 +10,7 @@ Public Class form_stok_opname
     Public jenis_sumber As String = ""
     Public id_etalase_display As String = ""
     Private pdata As String = ""
-    Private Sub form_in_produk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_stok_opname_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         tbsisastok.Text = "0"
     End Sub
 

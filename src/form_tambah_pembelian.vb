@@ -16,7 +16,7 @@ Public Class form_tambah_pembelian
     ''' </summary>
     Public total_pembelian As Decimal = 0
 
-    Private Sub form_retur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_tambah_pembelian_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         dttgljatuhtempo.EditValue = Now
         createTableRetur()
         Module_Function.InitLookUpDataSupplier(searchsupplier, base_api.dataMaster("supplier/list"))

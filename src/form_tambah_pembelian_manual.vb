@@ -16,7 +16,7 @@ Public Class form_tambah_pembelian_manual
     ''' handlers.
     ''' </summary>
     Public total_pembelian As Decimal = 0
-    Private Sub form_retur_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_tambah_pembelian_manual_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Both dates start at the current time, so saving without changing them sends
         ' limit_jatuh_tempo as 0.
         dttgltransaksi.EditValue = Now

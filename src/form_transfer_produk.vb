@@ -23,7 +23,7 @@ Public Class form_transfer_produk
     End Sub
 
 
-    Private Sub form_konversi_satuan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub form_transfer_produk_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitLookUpData(SearchLookUpEdit1, dataMaster("outlet/list_outlet"))
         InitLookUpData(SearchLookUpEdit2, dataMaster("outlet/list_outlet"))
         createTableSatuanProduk()
