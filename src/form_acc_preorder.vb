@@ -7,7 +7,7 @@ Public Class form_acc_preorder
     Public id_preorder As String = ""
     Private Sub form_acc_preorder_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Columns must exist before the load adds rows, because rows are added by position.
-        Call createTableRetur()
+        Call createTablePreorder()
         Call tampilDataDetailPOPembelian()
     End Sub
 
@@ -33,7 +33,7 @@ Public Class form_acc_preorder
                                 tablepreorder.Clear()
                                 Dim data_row = JsonConvert.DeserializeObject(Of List(Of get_detail_preorder))(item.Value.ToString)
                                 For Each x In data_row
-                                    ' Values go in column order from createTableRetur. The dot in
+                                    ' Values go in column order from createTablePreorder. The dot in
                                     ' qty and qty_kemasan becomes a comma before parsing with the
                                     ' current culture, so "12.5" reads as 12.5 where the comma is
                                     ' the decimal separator. The row note starts empty.
@@ -52,7 +52,7 @@ Public Class form_acc_preorder
             Call viewErrorCatch(ex)
         End Try
     End Sub
-    Public Sub createTableRetur()
+    Public Sub createTablePreorder()
         tablepreorder.Columns.Add(New DataColumn("id_produk", GetType(String)))
         tablepreorder.Columns.Add(New DataColumn("nama_produk", GetType(String)))
         tablepreorder.Columns.Add(New DataColumn("id_satuan", GetType(String)))

@@ -9,9 +9,9 @@ Public Class form_detail_preorder
     Public id_preorder As String = ""
 
     Private Sub form_detail_preorder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The columns must exist before rows are loaded. Calling createTableRetur a second time
+        ' The columns must exist before rows are loaded. Calling createTablePreorder a second time
         ' throws, because the column names would repeat.
-        createTableRetur()
+        createTablePreorder()
         tampilDataDetailPOPembelian()
     End Sub
 
@@ -41,7 +41,7 @@ Public Class form_detail_preorder
                                 Dim datalist As List(Of detail_preorder) = JsonConvert.DeserializeObject(Of List(Of detail_preorder))(item.Value.ToString)
                                 For Each dd In datalist
                                     ' Values are added by position and must follow the column
-                                    ' order in createTableRetur. qty and acc_qty have "." turned
+                                    ' order in createTablePreorder. qty and acc_qty have "." turned
                                     ' into ",", so "2.5" parses as 2.5 only under a culture whose
                                     ' decimal separator is a comma.
                                     tablepreorder.Rows.Add(
@@ -72,7 +72,7 @@ Public Class form_detail_preorder
             viewErrorCatch(ex)
         End Try
     End Sub
-    Public Sub createTableRetur()
+    Public Sub createTablePreorder()
         tablepreorder.Columns.Add(New DataColumn("id_produk", GetType(String)))
         tablepreorder.Columns.Add(New DataColumn("nama_produk", GetType(String)))
         tablepreorder.Columns.Add(New DataColumn("id_satuan", GetType(String)))

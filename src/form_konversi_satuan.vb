@@ -15,7 +15,7 @@ Public Class form_konversi_satuan
     ''' Column names must match GridView2's FieldName values. Call once per instance, because adding
     ''' a column name that already exists throws DuplicateNameException.
     ''' </summary>
-    Public Sub createTableRetur()
+    Public Sub createTableProdukEtalase()
         tableProdukEtalase.Columns.Add(New DataColumn("id_etalase", GetType(String)))
         tableProdukEtalase.Columns.Add(New DataColumn("nama_etalase", GetType(String)))
         tableProdukEtalase.Columns.Add(New DataColumn("id_satuan", GetType(String)))
@@ -37,7 +37,7 @@ Public Class form_konversi_satuan
 
         ' Defaulting to now passes the expiry check in Button2_Click.
         DateEdit1.EditValue = Now
-        createTableRetur()
+        createTableProdukEtalase()
         createTableSatuanProduk()
     End Sub
 

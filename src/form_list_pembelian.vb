@@ -5,16 +5,16 @@ Imports Newtonsoft.Json.Linq
 Imports Newtonsoft.Json
 
 Public Class form_list_pembelian
-    Sub createtablePO()
+    Sub createTablePembelian()
         'master table'
-        tablePO.Columns.Add(New DataColumn("id_pembelian", GetType(String)))
-        tablePO.Columns.Add(New DataColumn("nomor_faktur", GetType(String)))
-        tablePO.Columns.Add(New DataColumn("tanggal_faktur", GetType(Date)))
-        tablePO.Columns.Add(New DataColumn("nama_supplier", GetType(String)))
-        GridControl4.DataSource = tablePO
+        tablePembelian.Columns.Add(New DataColumn("id_pembelian", GetType(String)))
+        tablePembelian.Columns.Add(New DataColumn("nomor_faktur", GetType(String)))
+        tablePembelian.Columns.Add(New DataColumn("tanggal_faktur", GetType(Date)))
+        tablePembelian.Columns.Add(New DataColumn("nama_supplier", GetType(String)))
+        GridControl4.DataSource = tablePembelian
     End Sub
     Dim pdata As String = ""
-    Dim tablePO As New DataTable
+    Dim tablePembelian As New DataTable
     Sub tampilDataPembelian(ByVal nomor_faktur As String, ByVal id_produk As String, ByVal utang_only As String, ByVal start_date As String, ByVal end_date As String)
         Try
             ' The grid is rebound only when the response has a "data" property; otherwise it stays
@@ -40,14 +40,14 @@ Public Class form_list_pembelian
                         Select Case item.Name
                             Case "data"
                                 'kosongkan tabel
-                                tablePO.Clear()
-                                Dim cabang As List(Of Pembelian) = JsonConvert.DeserializeObject(Of List(Of Pembelian))(item.Value.ToString)
-                                For Each d As Pembelian In cabang
+                                tablePembelian.Clear()
+                                Dim listPembelian As List(Of Pembelian) = JsonConvert.DeserializeObject(Of List(Of Pembelian))(item.Value.ToString)
+                                For Each d As Pembelian In listPembelian
                                     ' The tanggal_faktur column is typed Date, so the string is
                                     ' converted here.
-                                    tablePO.Rows.Add(d.id_pembelian, d.nomor_faktur, CDate(d.tanggal_faktur), d.nama_supplier)
+                                    tablePembelian.Rows.Add(d.id_pembelian, d.nomor_faktur, CDate(d.tanggal_faktur), d.nama_supplier)
                                 Next
-                                GridControl4.DataSource = tablePO
+                                GridControl4.DataSource = tablePembelian
                         End Select
                     Next
                 Else
@@ -65,7 +65,7 @@ Public Class form_list_pembelian
         DateEdit1.EditValue = Now
         DateEdit5.EditValue = Now
         ' The columns must exist before tampilDataPembelian adds rows.
-        createtablePO()
+        createTablePembelian()
         tampilDataPembelian("", "", "", Format(Now, "yyyy-MM-dd"), Format(Now, "yyyy-MM-dd"))
     End Sub
 

@@ -7,7 +7,7 @@ Public Class form_order_preorder
     Public id_preorder As String = ""
     Private Sub form_order_preorder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The columns must exist before the load adds rows.
-        createTableRetur()
+        createTablePreorder()
         tampilDataDetailPOPembelian()
     End Sub
     Private Sub tampilDataDetailPOPembelian()
@@ -32,7 +32,7 @@ Public Class form_order_preorder
                                 Dim colorData As List(Of get_detail_acc_preorder) = JsonConvert.DeserializeObject(Of List(Of get_detail_acc_preorder))(item.Value.ToString)
                                 For Each x As get_detail_acc_preorder In colorData
                                     ' Values are added in the column order set in
-                                    ' createTableRetur. The dot is replaced with a comma because
+                                    ' createTablePreorder. The dot is replaced with a comma because
                                     ' Convert.ToDecimal parses with the current culture, which is
                                     ' taken to use a comma decimal separator: "2.5" becomes "2,5".
                                     ' The delivered column is typed String, so this decimal is
@@ -53,7 +53,7 @@ Public Class form_order_preorder
             viewErrorCatch(ex)
         End Try
     End Sub
-    Sub createTableRetur()
+    Sub createTablePreorder()
         tablepreorder.Columns.Add(New DataColumn("id_produk", GetType(String)))
         tablepreorder.Columns.Add(New DataColumn("nama_produk", GetType(String)))
         tablepreorder.Columns.Add(New DataColumn("id_satuan", GetType(String)))

@@ -18,11 +18,11 @@ Public Class form_tambah_pembelian
 
     Private Sub form_tambah_pembelian_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         dttgljatuhtempo.EditValue = Now
-        createTableRetur()
+        createTablePembelian()
         Module_Function.InitLookUpDataSupplier(searchsupplier, base_api.dataMaster("supplier/list"))
         ' The lookup is read-only, so this assignment is the only way a supplier is chosen.
         searchsupplier.EditValue = id_supplier
-        ' Must run after createTableRetur, because it adds rows by position to the columns created
+        ' Must run after createTablePembelian, because it adds rows by position to the columns created
         ' there.
         tampilDataDetailPOPembelian()
 
@@ -39,7 +39,7 @@ Public Class form_tambah_pembelian
     ''' Columns.Add throws DuplicateNameException on a repeated name, so this may run only once per
     ''' form instance.
     ''' </summary>
-    Sub createTableRetur()
+    Sub createTablePembelian()
         tablepreorder.Columns.Add(New DataColumn("id_produk", GetType(String)))
         tablepreorder.Columns.Add(New DataColumn("nama_produk", GetType(String)))
         tablepreorder.Columns.Add(New DataColumn("id_satuan", GetType(String)))
@@ -220,7 +220,7 @@ Public Class form_tambah_pembelian
                                 Dim aa = JsonConvert.DeserializeObject(Of List(Of detail_preorder_acc))(jr)
                                 For Each zz As detail_preorder_acc In aa
                                     ' Values are positional and must follow the column order set
-                                    ' in createTableRetur: id_produk, nama_produk, id_satuan,
+                                    ' in createTablePembelian: id_produk, nama_produk, id_satuan,
                                     ' nama_satuan, qty, harga, potongan_awal, the five
                                     ' percentages, potongan_akhir, set_modal, subtotal. The unit
                                     ' name comes from nama_kemasan. Lines load with qty 0, so each

@@ -5,7 +5,7 @@ Public Class form_tambah_pembelian_manual
     ''' <summary>
     ''' Backing rows for GridControl1. The grid edits these rows directly.
     ''' </summary>
-    Dim tablepreorder As New DataTable
+    Dim tablePembelian As New DataTable
     ''' <summary>
     ''' Holds the request body of the last save attempt. It is rebuilt from scratch on each save.
     ''' </summary>
@@ -21,7 +21,7 @@ Public Class form_tambah_pembelian_manual
         ' limit_jatuh_tempo as 0.
         dttgltransaksi.EditValue = Now
         dttgljatuhtempo.EditValue = Now
-        createTableRetur()
+        createTablePembelian()
         InitLookUpDataSupplier(searchsupplier, dataMaster("supplier/list"))
         ' id_supplier is public so that a caller can preset the supplier before the form loads.
         searchsupplier.EditValue = id_supplier
@@ -39,23 +39,23 @@ Public Class form_tambah_pembelian_manual
     ''' Column names must match the grid FieldNames and the names read in the handlers and at save.
     ''' Adding a column that already exists throws, so this runs once per form.
     ''' </summary>
-    Public Sub createTableRetur()
-        tablepreorder.Columns.Add(New DataColumn("id_produk", GetType(String)))
-        tablepreorder.Columns.Add(New DataColumn("nama_produk", GetType(String)))
-        tablepreorder.Columns.Add(New DataColumn("id_satuan", GetType(String)))
-        tablepreorder.Columns.Add(New DataColumn("nama_satuan", GetType(String)))
-        tablepreorder.Columns.Add(New DataColumn("qty", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("harga", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("potongan_awal", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("potongan_persen_1", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("potongan_persen_2", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("potongan_persen_3", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("potongan_persen_4", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("potongan_persen_5", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("potongan_akhir", GetType(Decimal)))
-        tablepreorder.Columns.Add(New DataColumn("set_modal", GetType(Boolean)))
-        tablepreorder.Columns.Add(New DataColumn("subtotal", GetType(Decimal)))
-        GridControl1.DataSource = tablepreorder
+    Public Sub createTablePembelian()
+        tablePembelian.Columns.Add(New DataColumn("id_produk", GetType(String)))
+        tablePembelian.Columns.Add(New DataColumn("nama_produk", GetType(String)))
+        tablePembelian.Columns.Add(New DataColumn("id_satuan", GetType(String)))
+        tablePembelian.Columns.Add(New DataColumn("nama_satuan", GetType(String)))
+        tablePembelian.Columns.Add(New DataColumn("qty", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("harga", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_awal", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_persen_1", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_persen_2", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_persen_3", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_persen_4", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_persen_5", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("potongan_akhir", GetType(Decimal)))
+        tablePembelian.Columns.Add(New DataColumn("set_modal", GetType(Boolean)))
+        tablePembelian.Columns.Add(New DataColumn("subtotal", GetType(Decimal)))
+        GridControl1.DataSource = tablePembelian
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim form As New form_in_produk
