@@ -81,15 +81,14 @@ Partial Public Class form_beranda
         tableHistoryPembayaran.Columns.Add(New DataColumn("nama_admin", GetType(String)))
         GridControl9.DataSource = tableHistoryPembayaran
     End Sub
-    Private Sub tampilDataCustomer(ByVal katakunci As String, ByVal saldo_kurang_dari As String, ByVal saldo_lebih_dari As String, ByVal id_kota As String)
+    Private Sub tampilDataCustomer(ByVal katakunci As String, ByVal no_customer As String, ByVal id_customer As String, ByVal id_kota As String)
         Try
             GridControl2.DataSource = Nothing
 
-            ' The second argument is sent as no_customer and the third as id_customer. Values are
-            ' appended as they are, with no encoding.
+            ' Values are appended as they are, with no encoding.
             pdata = "katakunci=" + katakunci
-            pdata = pdata + "&no_customer=" + saldo_kurang_dari
-            pdata = pdata + "&id_customer=" + saldo_lebih_dari
+            pdata = pdata + "&no_customer=" + no_customer
+            pdata = pdata + "&id_customer=" + id_customer
 
             ' Unlike the purchase lists, the customer and preorder requests also send id_outlet.
             pdata = pdata + "&id_outlet=" + base_api.id_outlet

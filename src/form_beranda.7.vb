@@ -296,38 +296,38 @@ Partial Public Class form_beranda
     End Sub
 
     Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
-        ' Status mapping sent as (id_temp, status_lunas): all statuses gives ("0","0"), unpaid
+        ' Status mapping sent as (utang_only, status_lunas): all statuses gives ("0","0"), unpaid
         ' gives ("1","0"), paid gives ("0","1"). If no status radio is checked, status_lunas stays
-        ' "", and id_temp keeps whatever an earlier click left in the field.
+        ' "", and utang_only keeps whatever an earlier click left in the field.
         Dim status_lunas = ""
         ' The per-customer branch sends the lookup's EditValue, and the all-customers branch sends
         ' "". If neither radio is checked, nothing is loaded.
         If rbpercustpiutang.Checked Then
             If rbsemuastatus.Checked Then
-                id_temp = "0"
+                utang_only = "0"
                 status_lunas = "0"
             ElseIf rbblmlunaspiutang.Checked Then
-                id_temp = "1"
+                utang_only = "1"
                 status_lunas = "0"
 
             ElseIf RadioLunas.Checked Then
-                id_temp = "0"
+                utang_only = "0"
                 status_lunas = "1"
 
             End If
-            tampilDataPiutang(id_temp, status_lunas, searchcustomerpiutang.EditValue, Format(Convert.ToDateTime(DateEdit11.EditValue), "yyyy-MM-dd"), Format(Convert.ToDateTime(DateEdit12.EditValue), "yyyy-MM-dd"))
+            tampilDataPiutang(utang_only, status_lunas, searchcustomerpiutang.EditValue, Format(Convert.ToDateTime(DateEdit11.EditValue), "yyyy-MM-dd"), Format(Convert.ToDateTime(DateEdit12.EditValue), "yyyy-MM-dd"))
         ElseIf rbsemuacustpiutang.Checked Then
             If rbsemuastatus.Checked Then
-                id_temp = "0"
+                utang_only = "0"
                 status_lunas = "0"
             ElseIf rbblmlunaspiutang.Checked Then
-                id_temp = "1"
+                utang_only = "1"
                 status_lunas = "0"
             ElseIf RadioLunas.Checked Then
-                id_temp = "0"
+                utang_only = "0"
                 status_lunas = "1"
             End If
-            tampilDataPiutang(id_temp, status_lunas, "", Format(Convert.ToDateTime(DateEdit11.EditValue), "yyyy-MM-dd"), Format(Convert.ToDateTime(DateEdit12.EditValue), "yyyy-MM-dd"))
+            tampilDataPiutang(utang_only, status_lunas, "", Format(Convert.ToDateTime(DateEdit11.EditValue), "yyyy-MM-dd"), Format(Convert.ToDateTime(DateEdit12.EditValue), "yyyy-MM-dd"))
 
         End If
     End Sub

@@ -12,13 +12,13 @@ Imports Newtonsoft.Json.Linq
 Partial Class form_beranda
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Private Sub tampilDataPiutang(ByVal id As String, ByVal status As String, ByVal id_customer As String, ByVal start_date As String, ByVal end_date As String)
+    Private Sub tampilDataPiutang(ByVal utang_only As String, ByVal status_lunas As String, ByVal id_customer As String, ByVal start_date As String, ByVal end_date As String)
 
         ' The grid is unbound first so a failed request leaves it empty rather than showing the
         ' previous result.
         GridControl7.DataSource = Nothing
 
-        pdata = "utang_only=" & id
+        pdata = "utang_only=" & utang_only
         pdata += "&id_customer=" & id_customer
         pdata += "&start_date=" & start_date
         pdata += "&end_date=" & end_date
@@ -60,8 +60,8 @@ Partial Class form_beranda
                             Next
                             table_dump.Clear()
                             For x As Integer = 0 To tableDaftarPiutang.Rows.Count - 1
-                                If status = "1" Then
-                                    ' status "1" keeps only sales that were on credit and have
+                                If status_lunas = "1" Then
+                                    ' status_lunas "1" keeps only sales that were on credit and have
                                     ' nothing left to pay. Both values are compared as text, not
                                     ' as numbers.
                                     If Convert.ToString(tableDaftarPiutang.Rows(x)(4)) > "0" And Convert.ToString(tableDaftarPiutang.Rows(x)(5)) = "0" Then
@@ -77,7 +77,7 @@ Partial Class form_beranda
                                         table_dump.Rows.Add(row)
                                     End If
                                 Else
-                                    ' Any other status keeps every sale with a total_kredit above
+                                    ' Any other status_lunas keeps every sale with a total_kredit above
                                     ' "0", whether or not it is paid off.
                                     If Convert.ToString(tableDaftarPiutang.Rows(x)(4)) > "0" Then
                                         Dim row As DataRow = table_dump.NewRow

@@ -134,9 +134,9 @@ Partial Public Class form_beranda
     Friend WithEvents Button22 As Button
 
     ''' <summary>
-    ''' In VB.NET a single As clause covers every name in the declaration, so id_temp and
+    ''' In VB.NET a single As clause covers every name in the declaration, so utang_only and
     ''' id_customer_temp are both String. Like every other field here, both start as Nothing. Dim at
     ''' class level declares a Private field, the same access as the DataTable fields above.
     ''' </summary>
-    Dim id_temp, id_customer_temp As String
+    Dim utang_only, id_customer_temp As String
 End Class
