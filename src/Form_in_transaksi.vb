@@ -3,10 +3,10 @@ Imports Newtonsoft.Json.Linq
 Imports MySql.Data.MySqlClient
 Public Class Form_in_transaksi
     ''' <summary>
-    ''' id sets the mode, "laporan", "piutang" or "retur", and is read by the search and
+    ''' mode is "laporan", "piutang" or "retur", and is read by the search and
     ''' double-click handlers.
     ''' </summary>
-    Public id, id_penjualan_temp, id_customer_temp, nama, nomor As String
+    Public mode, id_penjualan_temp, id_customer_temp, nama, nomor As String
     Dim pdata As String = ""
     Dim table As New DataTable
     Private Sub Form_in_transaksi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -77,7 +77,7 @@ Public Class Form_in_transaksi
         Else
             ' Only the receivable mode asks the server for transactions with unpaid credit; the
             ' other modes send an empty flag.
-            If id = "piutang" Then
+            If mode = "piutang" Then
                 tampilDataPenjualan("1", Format(Convert.ToDateTime(DateEdit1.EditValue), "yyyy-MM-dd"), Format(Convert.ToDateTime(DateEdit2.EditValue), "yyyy-MM-dd"))
             Else
                 tampilDataPenjualan("", Format(Convert.ToDateTime(DateEdit1.EditValue), "yyyy-MM-dd"), Format(Convert.ToDateTime(DateEdit2.EditValue), "yyyy-MM-dd"))
@@ -88,10 +88,10 @@ Public Class Form_in_transaksi
 
     Private Sub GridView1_DoubleClick(sender As Object, e As EventArgs) Handles GridView1.DoubleClick
         If Not GridView1.IsDataRow(GridView1.FocusedRowHandle) Then Exit Sub
-        If id = "laporan" Then
+        If mode = "laporan" Then
             form_laporan_penjualan.TextEdit1.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, id_penjualan).ToString
             form_laporan_penjualan.txttransaksi.EditValue = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, nomor_nota).ToString
-        ElseIf id = "piutang" Then
+        ElseIf mode = "piutang" Then
             Dim input_piutang As New form_input_piutang
             input_piutang.TxtTransaksi.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, nomor_nota).ToString
             input_piutang.id = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, id_penjualan).ToString
@@ -102,7 +102,7 @@ Public Class Form_in_transaksi
             input_piutang.TxtSisa.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, sisa_kredit).ToString
             ' ShowDialog blocks, so this picker closes only after the payment form is dismissed.
             input_piutang.ShowDialog()
-        ElseIf id = "retur" Then
+        ElseIf mode = "retur" Then
             Dim input_retur As New form_input_retur_penjualan
             input_retur.id_penjualan = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, id_penjualan).ToString
             input_retur.id_customer = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, id_customer).ToString

@@ -135,7 +135,7 @@ Partial Public Class form_beranda
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
         Dim form As New Form_in_transaksi
         ' The "retur" id selects the mode the shared transaction dialog opens in.
-        form.id = "retur"
+        form.mode = "retur"
         form.ShowDialog()
 
     End Sub
@@ -236,7 +236,7 @@ Partial Public Class form_beranda
     Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
         Dim form As New Form_in_transaksi
         ' Same dialog as the return button, opened with the "piutang" id.
-        form.id = "piutang"
+        form.mode = "piutang"
         form.ShowDialog()
     End Sub
     Private Sub GridView36_KeyDown(sender As Object, e As KeyEventArgs) Handles GridView36.KeyDown

@@ -736,8 +736,8 @@ Public Class form_laporan_penjualan
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim frmTransaksi As New Form_in_transaksi
-        ' Opens the transaction picker modally with id "laporan".
-        frmTransaksi.id = "laporan"
+        ' Opens the transaction picker modally in mode "laporan".
+        frmTransaksi.mode = "laporan"
         frmTransaksi.ShowDialog()
         frmTransaksi.Dispose()
     End Sub
