@@ -535,10 +535,10 @@ Public Class Form_input_penjualan
             Dim qt_kemasan = Convert.ToDecimal(GridView1.GetRowCellValue(a, "qty_kemasan").ToString.Replace(",", ","))
             ' Payment gets each line in base units. For example, 3 × 6 = 18, formatted with two
             ' decimals and with commas turned into dots, so "18,00" becomes "18.00".
-            Dim qty_kemasan = qt * qt_kemasan
+            Dim qty_dasar = qt * qt_kemasan
 
             row.Item("id_produk") = GridView1.GetRowCellValue(a, "id_produk").ToString
-            row.Item("qty") = String.Format("{0:n2}", qty_kemasan).Replace(",", ".")
+            row.Item("qty") = String.Format("{0:n2}", qty_dasar).Replace(",", ".")
             tbl_produk.Rows.Add(row)
         Next
 

@@ -218,9 +218,9 @@ Module Module_Function
         cName.VisibleIndex = 1
         cName.Caption = "Pegawai"
 
-        Dim cAlamat As GridColumn = searchlookup.Properties.PopupView.Columns.AddField("jabatan")
-        cAlamat.VisibleIndex = 2
-        cAlamat.Caption = "Jabatan"
+        Dim cJabatan As GridColumn = searchlookup.Properties.PopupView.Columns.AddField("jabatan")
+        cJabatan.VisibleIndex = 2
+        cJabatan.Caption = "Jabatan"
 
         searchlookup.Properties.PopupFormWidth = 300
         searchlookup.Properties.View.GridControl.BindingContext = New BindingContext()

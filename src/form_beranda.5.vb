@@ -130,13 +130,13 @@ Partial Public Class form_beranda
                         Select Case item.Name
                             Case "data"
                                 tableProduk.Clear()
-                                Dim jsonPembelian As List(Of Produk) = JsonConvert.DeserializeObject(Of List(Of Produk))(item.Value.ToString)
-                                For Each itemReturn As Produk In jsonPembelian
+                                Dim listProduk As List(Of Produk) = JsonConvert.DeserializeObject(Of List(Of Produk))(item.Value.ToString)
+                                For Each itemProduk As Produk In listProduk
                                     ' All three numeric columns go through Convert.ToDecimal. Only
                                     ' the two quantities get the dot-to-comma swap, so
                                     ' harga_pokok_produksi must already parse under the current
                                     ' culture.
-                                    tableProduk.Rows.Add(itemReturn.id_produk, itemReturn.barcode, itemReturn.nama_produk, Convert.ToDecimal(itemReturn.harga_pokok_produksi), itemReturn.jenis_produk, itemReturn.nama_kategori, itemReturn.stok_awal_nama_satuan, Convert.ToDecimal(itemReturn.stok_awal_qty.Replace(".", ",")), Convert.ToDecimal(itemReturn.stok_keseluruhan.Replace(".", ",")))
+                                    tableProduk.Rows.Add(itemProduk.id_produk, itemProduk.barcode, itemProduk.nama_produk, Convert.ToDecimal(itemProduk.harga_pokok_produksi), itemProduk.jenis_produk, itemProduk.nama_kategori, itemProduk.stok_awal_nama_satuan, Convert.ToDecimal(itemProduk.stok_awal_qty.Replace(".", ",")), Convert.ToDecimal(itemProduk.stok_keseluruhan.Replace(".", ",")))
                                 Next
                                 GridControl24.DataSource = tableProduk
                             Case "number_of_page"

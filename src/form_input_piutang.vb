@@ -180,17 +180,17 @@ Public Class form_input_piutang
 
     Private Sub CheckEdit2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit2.CheckedChanged
         If CheckEdit2.Checked = True Then
-            Dim pdata As String = "customer/list?id_customer=" & id_customer
-            Dim thisTable As DataTable = dataMaster(pdata)
+            Dim url_customer As String = "customer/list?id_customer=" & id_customer
+            Dim dtCustomer As DataTable = dataMaster(url_customer)
             ' Expects at least one customer row; the value in column 6 is applied as the whole
             ' deposit, not part of it.
-            If thisTable.Rows(0).Item(6).ToString = "0" Then
+            If dtCustomer.Rows(0).Item(6).ToString = "0" Then
                 TxtDeposit.Text = "0"
                 MsgBox("Customer ini tidak mempunyai deposit yang dapat digunakan.", MsgBoxStyle.Information, "Pesan")
                 ' Unchecking re-enters this handler, which resets the deposit to zero again.
                 CheckEdit2.Checked = False
             Else
-                TxtDeposit.Text = thisTable.Rows(0).Item(6).ToString
+                TxtDeposit.Text = dtCustomer.Rows(0).Item(6).ToString
             End If
         Else
             TxtDeposit.Text = "0"

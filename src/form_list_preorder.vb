@@ -60,10 +60,10 @@ Public Class form_list_preorder
                                 ' The same table is reused across searches, so clearing it keeps
                                 ' old rows from piling up.
                                 tablePO.Clear()
-                                Dim list_data_barang As List(Of Preorder) = JsonConvert.DeserializeObject(Of List(Of Preorder))(item.Value.ToString)
+                                Dim listPreorder As List(Of Preorder) = JsonConvert.DeserializeObject(Of List(Of Preorder))(item.Value.ToString)
 
 
-                                For Each datax In list_data_barang
+                                For Each datax In listPreorder
                                     ' Values are added by position, so their order must match the
                                     ' column order in createtablePO.
                                     tablePO.Rows.Add({datax.id_preorder, datax.nomor_preorder, datax.status, datax.ordered_datetime, datax.keterangan, datax.id_supplier, datax.nama_supplier, datax.deposit_supplier, datax.nama_pegawai_acc})

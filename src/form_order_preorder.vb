@@ -29,8 +29,8 @@ Public Class form_order_preorder
                                 ' Clears old rows but keeps the columns.
                                 tablepreorder.Clear()
 
-                                Dim colorData As List(Of get_detail_acc_preorder) = JsonConvert.DeserializeObject(Of List(Of get_detail_acc_preorder))(item.Value.ToString)
-                                For Each x As get_detail_acc_preorder In colorData
+                                Dim detailPreorder As List(Of get_detail_acc_preorder) = JsonConvert.DeserializeObject(Of List(Of get_detail_acc_preorder))(item.Value.ToString)
+                                For Each x As get_detail_acc_preorder In detailPreorder
                                     ' Values are added in the column order set in
                                     ' createTablePreorder. The dot is replaced with a comma because
                                     ' Convert.ToDecimal parses with the current culture, which is
