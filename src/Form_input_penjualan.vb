@@ -54,18 +54,18 @@ Public Class Form_input_penjualan
     ''' </summary>
     Sub createTable()
         'CREATE TABEL---------------------------------------------------
-        Dim barulah As New DataTable
-        barulah.Columns.Add(New DataColumn("barcode", GetType(String)))
-        barulah.Columns.Add(New DataColumn("id_produk", GetType(String)))
-        barulah.Columns.Add(New DataColumn("nama_produk", GetType(String)))
-        barulah.Columns.Add(New DataColumn("qty", GetType(Decimal)))
-        barulah.Columns.Add(New DataColumn("nama_satuan", GetType(String)))
-        barulah.Columns.Add(New DataColumn("harga_jual", GetType(Decimal)))
-        barulah.Columns.Add(New DataColumn("total_harga", GetType(Decimal)))
-        barulah.Columns.Add(New DataColumn("potongan", GetType(Decimal)))
-        barulah.Columns.Add(New DataColumn("subtotal", GetType(Decimal)))
-        barulah.Columns.Add(New DataColumn("qty_kemasan", GetType(Decimal)))
-        GridControl1.DataSource = barulah
+        Dim tableKeranjang As New DataTable
+        tableKeranjang.Columns.Add(New DataColumn("barcode", GetType(String)))
+        tableKeranjang.Columns.Add(New DataColumn("id_produk", GetType(String)))
+        tableKeranjang.Columns.Add(New DataColumn("nama_produk", GetType(String)))
+        tableKeranjang.Columns.Add(New DataColumn("qty", GetType(Decimal)))
+        tableKeranjang.Columns.Add(New DataColumn("nama_satuan", GetType(String)))
+        tableKeranjang.Columns.Add(New DataColumn("harga_jual", GetType(Decimal)))
+        tableKeranjang.Columns.Add(New DataColumn("total_harga", GetType(Decimal)))
+        tableKeranjang.Columns.Add(New DataColumn("potongan", GetType(Decimal)))
+        tableKeranjang.Columns.Add(New DataColumn("subtotal", GetType(Decimal)))
+        tableKeranjang.Columns.Add(New DataColumn("qty_kemasan", GetType(Decimal)))
+        GridControl1.DataSource = tableKeranjang
         '---------------------------------------------------------------
     End Sub
     ''' <summary>
@@ -74,14 +74,14 @@ Public Class Form_input_penjualan
     ''' </summary>
     Sub createTablepromo()
         'CREATE TABEL---------------------------------------------------
-        Dim barulah As New DataTable
-        barulah.Columns.Add(New DataColumn("id_produk", GetType(String)))
-        barulah.Columns.Add(New DataColumn("nama_produk", GetType(String)))
-        barulah.Columns.Add(New DataColumn("jenis_promo", GetType(String)))
-        barulah.Columns.Add(New DataColumn("qty_kemasan", GetType(Decimal)))
-        barulah.Columns.Add(New DataColumn("satuan_qty", GetType(String)))
-        barulah.Columns.Add(New DataColumn("potongan_harga", GetType(Decimal)))
-        GridControl2.DataSource = barulah
+        Dim tablePromo As New DataTable
+        tablePromo.Columns.Add(New DataColumn("id_produk", GetType(String)))
+        tablePromo.Columns.Add(New DataColumn("nama_produk", GetType(String)))
+        tablePromo.Columns.Add(New DataColumn("jenis_promo", GetType(String)))
+        tablePromo.Columns.Add(New DataColumn("qty_kemasan", GetType(Decimal)))
+        tablePromo.Columns.Add(New DataColumn("satuan_qty", GetType(String)))
+        tablePromo.Columns.Add(New DataColumn("potongan_harga", GetType(Decimal)))
+        GridControl2.DataSource = tablePromo
         '---------------------------------------------------------------
     End Sub
     Sub createTabletemppromo()

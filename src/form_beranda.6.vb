@@ -41,11 +41,11 @@ Partial Public Class form_beranda
         Dim form_open As New form_produk_ke_display()
         form_open.is_display = False
         If form_open.ShowDialog() = DialogResult.OK Then
-            Dim find As String
+            Dim expiry_date As String
             ' Convert.ToDateTime turns an empty editor into DateTime.MinValue, which would format
             ' as "0001-01-01"; this test sends an empty date instead when DateEdit3 holds nothing.
-            find = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
-            Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), find)
+            expiry_date = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
+            Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), expiry_date)
         End If
     End Sub
 
@@ -61,9 +61,9 @@ Partial Public Class form_beranda
         Dim form_open As New form_produk_display_ke_gudang_penerimaan()
         form_open.is_display = False
         If form_open.ShowDialog() = DialogResult.OK Then
-            Dim find As String
-            find = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
-            Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), find)
+            Dim expiry_date As String
+            expiry_date = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
+            Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), expiry_date)
         End If
     End Sub
 
@@ -143,9 +143,9 @@ Partial Public Class form_beranda
                     open_form.qty = Convert.ToDecimal(GridView33.GetRowCellValue(row_ke, "qty"))
                     open_form.is_display = False
                     If open_form.ShowDialog() = DialogResult.OK Then
-                        Dim find As String
-                        find = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
-                        Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), find)
+                        Dim expiry_date As String
+                        expiry_date = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
+                        Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), expiry_date)
                     End If
                 ElseIf nForm.pilihan = "etalase_2_gudang_penerimaan" Then
                     Dim open_form As New form_produk_display_ke_gudang_penerimaan()
@@ -157,9 +157,9 @@ Partial Public Class form_beranda
                     open_form.qty = Convert.ToDecimal(GridView33.GetRowCellValue(row_ke, "qty"))
                     open_form.is_display = False
                     If open_form.ShowDialog() = DialogResult.OK Then
-                        Dim find As String
-                        find = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
-                        Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), find)
+                        Dim expiry_date As String
+                        expiry_date = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
+                        Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), expiry_date)
                     End If
                 ElseIf nForm.pilihan = "etalase_2_etalase" Then
                     Dim open_form As New form_etalase_ke_etalase()
@@ -170,9 +170,9 @@ Partial Public Class form_beranda
                     open_form.id_satuan = Convert.ToString(GridView33.GetRowCellValue(row_ke, "id_satuan"))
                     open_form.qty = Convert.ToDecimal(GridView33.GetRowCellValue(row_ke, "qty"))
                     If open_form.ShowDialog() = DialogResult.OK Then
-                        Dim find As String
-                        find = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
-                        Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), find)
+                        Dim expiry_date As String
+                        expiry_date = If(Convert.ToString(DateEdit3.EditValue) = "", "", Format(Convert.ToDateTime(DateEdit3.EditValue), "yyyy-MM-dd"))
+                        Call tampilDataCariProdukEtalase(Convert.ToString(SearchLookUpEdit5.EditValue), Convert.ToString(SearchLookUpEdit6.EditValue), expiry_date)
                     End If
                 End If
             End If

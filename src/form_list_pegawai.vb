@@ -31,15 +31,15 @@ Public Class form_list_pegawai
                         item.CreateReader()
                         Select Case item.Name
                             Case "data"
-                                Dim dataAll As List(Of Akun) = JsonConvert.DeserializeObject(Of List(Of Akun))(item.Value.ToString())
-                                For Each jAdmin As Akun In dataAll
+                                Dim listPegawai As List(Of Akun) = JsonConvert.DeserializeObject(Of List(Of Akun))(item.Value.ToString())
+                                For Each itemPegawai As Akun In listPegawai
                                     ' Only employees without an account are listed;
                                     ' Convert.ToString turns a missing id_akun into "", so null
                                     ' counts as no account.
-                                    If Convert.ToString(jAdmin.id_akun) = "" Then
+                                    If Convert.ToString(itemPegawai.id_akun) = "" Then
                                         ' Values must stay in the column order set in createTable:
                                         ' id, name, position.
-                                        table.Rows.Add(jAdmin.id_pegawai, jAdmin.nama_pegawai, jAdmin.jabatan)
+                                        table.Rows.Add(itemPegawai.id_pegawai, itemPegawai.nama_pegawai, itemPegawai.jabatan)
                                     End If
                                 Next
                                 ' Rebinds the grid, which was cleared at the start of the load.
