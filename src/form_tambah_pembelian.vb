@@ -310,12 +310,12 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5")))
                     Dim potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal")))
                     Dim potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir")))
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
                     ' The line subtotal is qty times the discounted unit price, minus the two
                     ' fixed deductions once per line, not per unit. Example: qty 3, discounted
                     ' price 85500, potongan awal 5000, potongan akhir 1000 gives 256500 - 6000 =
                     ' 250500.
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
                 Case "harga"
                     Dim q As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "qty") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "qty")))
@@ -327,8 +327,8 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5")))
                     Dim potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal")))
                     Dim potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir")))
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
                 Case "potongan_persen_1"
                     Dim q As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "qty") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "qty")))
@@ -340,8 +340,8 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5")))
                     Dim potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal")))
                     Dim potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir")))
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
                 Case "potongan_persen_2"
                     Dim q As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "qty") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "qty")))
@@ -353,8 +353,8 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5")))
                     Dim potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal")))
                     Dim potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir")))
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
                 Case "potongan_persen_3"
                     Dim q As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "qty") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "qty")))
@@ -366,8 +366,8 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5")))
                     Dim potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal")))
                     Dim potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir")))
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
                 Case "potongan_persen_4"
                     Dim q As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "qty") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "qty")))
@@ -379,8 +379,8 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5")))
                     Dim potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal")))
                     Dim potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir")))
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
                 Case "potongan_persen_5"
                     Dim q As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "qty") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "qty")))
@@ -392,8 +392,8 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = Convert.ToDecimal(e.Value)
                     Dim potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal")))
                     Dim potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir")))
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
                 Case "potongan_awal"
                     Dim q As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "qty") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "qty")))
@@ -405,8 +405,8 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5")))
                     Dim potongan_awal As Decimal = Convert.ToDecimal(e.Value)
                     Dim potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_akhir")))
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
                 Case "potongan_akhir"
                     Dim q As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "qty") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "qty")))
@@ -418,8 +418,8 @@ Public Class form_tambah_pembelian
                     Dim diskon5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_persen_5")))
                     Dim potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal") Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, "potongan_awal")))
                     Dim potongan_akhir As Decimal = Convert.ToDecimal(e.Value)
-                    Dim diskon As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
-                    Dim subtot As Decimal = (q * diskon) - potongan_awal - potongan_akhir
+                    Dim harga_net As Decimal = hitungdiskonGridView(h, diskon1, diskon2, diskon3, diskon4, diskon5)
+                    Dim subtot As Decimal = (q * harga_net) - potongan_awal - potongan_akhir
                     GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
             End Select
         Catch ex As Exception
@@ -434,12 +434,12 @@ Public Class form_tambah_pembelian
     ''' every later step 0.
     ''' </summary>
     Public Function hitungdiskonGridView(harga As Decimal, d1 As Decimal, d2 As Decimal, d3 As Decimal, d4 As Decimal, d5 As Decimal) As Decimal
-        Dim diskon1 As Decimal = harga - (harga * (d1 / 100))
-        Dim diskon2 As Decimal = diskon1 - (diskon1 * (d2 / 100))
-        Dim diskon3 As Decimal = diskon2 - (diskon2 * (d3 / 100))
-        Dim diskon4 As Decimal = diskon3 - (diskon3 * (d4 / 100))
-        Dim diskon5 As Decimal = diskon4 - (diskon4 * (d5 / 100))
-        Return diskon5
+        Dim harga1 As Decimal = harga - (harga * (d1 / 100))
+        Dim harga2 As Decimal = harga1 - (harga1 * (d2 / 100))
+        Dim harga3 As Decimal = harga2 - (harga2 * (d3 / 100))
+        Dim harga4 As Decimal = harga3 - (harga3 * (d4 / 100))
+        Dim harga5 As Decimal = harga4 - (harga4 * (d5 / 100))
+        Return harga5
     End Function
 
     Private Sub tbpotongannominalawal_EditValueChanged(sender As Object, e As EventArgs) Handles tbpotongannominalawal.EditValueChanged

@@ -249,7 +249,6 @@ Public Class form_tambah_pembelian_manual
             Exit Sub
         End If
 
-        '1. Update the Total kembali
         total_pembelian = 0
         ' This only runs after the checks pass, so a rejected row leaves the shown totals as they
         ' were.
@@ -275,15 +274,15 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon3) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon3)))
                 Dim pgp4 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon4) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon4)))
                 Dim pgp5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon5) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon5)))
-                Dim initpotonangambaranawal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
-                Dim initpotonganakhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
+                Dim nominal_potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
+                Dim nominal_potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
 
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
 
                 ' The row subtotal is qty times the compounded unit price. Both nominal deductions
                 ' are then taken once from the whole row, not per unit. Example: qty 3, net price
                 ' 85500, potongan_awal 1000 and potongan_akhir 500 give 256500 - 1500 = 255000.
-                Dim subtot As Decimal = ((Convert.ToDecimal(e.Value) * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((Convert.ToDecimal(e.Value) * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 ' Writing subtotal raises CellValueChanged again. "subtotal" matches no branch, so
                 ' the chain ends there. A branch that reacted to subtotal would re-enter this
                 ' handler.
@@ -296,12 +295,12 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon3) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon3)))
                 Dim pgp4 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon4) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon4)))
                 Dim pgp5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon5) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon5)))
-                Dim initpotonangambaranawal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
-                Dim initpotonganakhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
+                Dim nominal_potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
+                Dim nominal_potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
 
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
 
-                Dim subtot As Decimal = ((qbeli * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((qbeli * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
 
             ElseIf e.Column.FieldName = "potongan_persen_1" Then
@@ -312,12 +311,12 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon3) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon3)))
                 Dim pgp4 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon4) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon4)))
                 Dim pgp5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon5) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon5)))
-                Dim initpotonangambaranawal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
-                Dim initpotonganakhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
+                Dim nominal_potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
+                Dim nominal_potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
 
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
 
-                Dim subtot As Decimal = ((qbeli * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((qbeli * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
 
             ElseIf e.Column.FieldName = "potongan_persen_2" Then
@@ -328,10 +327,10 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon3) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon3)))
                 Dim pgp4 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon4) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon4)))
                 Dim pgp5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon5) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon5)))
-                Dim initpotonangambaranawal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
-                Dim initpotonganakhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
+                Dim nominal_potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
+                Dim nominal_potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
-                Dim subtot As Decimal = ((qbeli * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((qbeli * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
 
             ElseIf e.Column.FieldName = "potongan_persen_3" Then
@@ -342,10 +341,10 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = Convert.ToDecimal(e.Value)
                 Dim pgp4 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon4) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon4)))
                 Dim pgp5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon5) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon5)))
-                Dim initpotonangambaranawal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
-                Dim initpotonganakhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
+                Dim nominal_potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
+                Dim nominal_potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
-                Dim subtot As Decimal = ((qbeli * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((qbeli * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
 
             ElseIf e.Column.FieldName = "potongan_persen_4" Then
@@ -356,10 +355,10 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon3) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon3)))
                 Dim pgp4 As Decimal = Convert.ToDecimal(e.Value)
                 Dim pgp5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon5) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon5)))
-                Dim initpotonangambaranawal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
-                Dim initpotonganakhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
+                Dim nominal_potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
+                Dim nominal_potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
-                Dim subtot As Decimal = ((qbeli * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((qbeli * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
 
             ElseIf e.Column.FieldName = "potongan_persen_5" Then
@@ -370,10 +369,10 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon3) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon3)))
                 Dim pgp4 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon4) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon4)))
                 Dim pgp5 As Decimal = Convert.ToDecimal(e.Value)
-                Dim initpotonangambaranawal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
-                Dim initpotonganakhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
+                Dim nominal_potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
+                Dim nominal_potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
-                Dim subtot As Decimal = ((qbeli * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((qbeli * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
 
             ElseIf e.Column.FieldName = "potongan_awal" Then 'AKSI POTONGAN AWAL KENA FUNGSI HITUNG TOTAL BELANJA
@@ -384,11 +383,11 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon3) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon3)))
                 Dim pgp4 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon4) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon4)))
                 Dim pgp5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon5) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon5)))
-                Dim initpotonangambaranawal As Decimal = Convert.ToDecimal(e.Value)
-                Dim initpotonganakhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
+                Dim nominal_potongan_awal As Decimal = Convert.ToDecimal(e.Value)
+                Dim nominal_potongan_akhir As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_akhir)))
 
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
-                Dim subtot As Decimal = ((qbeli * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((qbeli * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
 
             ElseIf e.Column.FieldName = "potongan_akhir" Then  'AKSI POTONGAN AKHIR KENA FUNGSI HITUNG TOTAL BELANJA
@@ -399,11 +398,11 @@ Public Class form_tambah_pembelian_manual
                 Dim pgp3 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon3) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon3)))
                 Dim pgp4 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon4) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon4)))
                 Dim pgp5 As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, diskon5) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, diskon5)))
-                Dim initpotonangambaranawal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
-                Dim initpotonganakhir As Decimal = Convert.ToDecimal(e.Value)
+                Dim nominal_potongan_awal As Decimal = If(GridView1.GetRowCellValue(e.RowHandle, potongan_awal) Is DBNull.Value, 0, Convert.ToDecimal(GridView1.GetRowCellValue(e.RowHandle, potongan_awal)))
+                Dim nominal_potongan_akhir As Decimal = Convert.ToDecimal(e.Value)
 
                 Dim subdiskon As Decimal = hitungdiskonGridView(hargabeli, pgp1, pgp2, pgp3, pgp4, pgp5)
-                Dim subtot As Decimal = ((qbeli * subdiskon) - initpotonangambaranawal - initpotonganakhir)
+                Dim subtot As Decimal = ((qbeli * subdiskon) - nominal_potongan_awal - nominal_potongan_akhir)
                 GridView1.SetRowCellValue(e.RowHandle, subtotal, subtot)
             End If
         Catch ex As Exception
