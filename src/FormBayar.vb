@@ -273,14 +273,14 @@ Public Class FormBayar
                 ' The unused card key is still sent empty, so both card keys always appear for
                 ' card payments.
                 pdata += "&penggunaan_kartu_kredit="
-                Dim debit = New Temp_bank(Convert.ToString(nominal_bank), Convert.ToString(txtbank.EditValue), Convert.ToString(txtkartu.EditValue))
+                Dim debit = New Temp_bank(nominal_bank, Convert.ToString(txtbank.EditValue), Convert.ToString(txtkartu.EditValue))
 
 
                 pdata += "&penggunaan_kartu_debit=" & Uri.EscapeDataString(JsonConvert.SerializeObject(debit))
 
             ElseIf jenis = "Kartu Kredit" Then
                 pdata += "&penggunaan_kartu_debit="
-                Dim kredit = New Temp_bank(Convert.ToString(nominal_bank), Convert.ToString(txtbank.EditValue), Convert.ToString(txtkartu.EditValue))
+                Dim kredit = New Temp_bank(nominal_bank, Convert.ToString(txtbank.EditValue), Convert.ToString(txtkartu.EditValue))
 
 
                 pdata += "&penggunaan_kartu_kredit=" & Uri.EscapeDataString(JsonConvert.SerializeObject(kredit))

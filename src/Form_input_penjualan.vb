@@ -142,7 +142,7 @@ Public Class Form_input_penjualan
                 row.Item("id_produk") = Convert.ToString(f.SearchLookUpEdit1.EditValue)
                 ' The line being added is sent with the quantity as typed in the dialog, without
                 ' multiplying by qty_kemasan.
-                row.Item("qty") = Convert.ToString(f.TextEdit2.Text.Replace(",", "."))
+                row.Item("qty") = f.TextEdit2.Text.Replace(",", ".")
                 db_temp.Rows.Add(row)
 
                 pdata = "id_outlet=" + base_api.id_outlet
@@ -531,8 +531,8 @@ Public Class Form_input_penjualan
         For a = 0 To GridView1.RowCount - 1
             Dim row As DataRow
             row = tbl_produk.NewRow()
-            Dim qt = Convert.ToDecimal(GridView1.GetRowCellValue(a, "qty").ToString.Replace(",", ","))
-            Dim qt_kemasan = Convert.ToDecimal(GridView1.GetRowCellValue(a, "qty_kemasan").ToString.Replace(",", ","))
+            Dim qt = Convert.ToDecimal(GridView1.GetRowCellValue(a, "qty").ToString)
+            Dim qt_kemasan = Convert.ToDecimal(GridView1.GetRowCellValue(a, "qty_kemasan").ToString)
             ' Payment gets each line in base units. For example, 3 × 6 = 18, formatted with two
             ' decimals and with commas turned into dots, so "18,00" becomes "18.00".
             Dim qty_dasar = qt * qt_kemasan

@@ -26,8 +26,7 @@ Module Module_Function
         ' Expects ex to have been thrown and caught, so its trace has at least one frame. The True
         ' argument reads file and line data, and the line shows as 0 when no symbol file is
         ' deployed.
-        Dim st As System.Diagnostics.StackTrace = New System.Diagnostics.StackTrace(True)
-        st = New System.Diagnostics.StackTrace(ex, True)
+        Dim st As New System.Diagnostics.StackTrace(ex, True)
         ' Frame 0 of an exception's trace is the method where it was thrown, not this handler, so
         ' the reported line points at the failing statement.
         MessageBox.Show(ex.Message & " Line: " & st.GetFrame(0).GetFileLineNumber.ToString, "Error")

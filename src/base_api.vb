@@ -19,7 +19,7 @@ Module base_api
     Public total_page_penjualan As Integer = 0
 
 
-    Public strPath As String = Application.StartupPath.ToString
+    Public strPath As String = Application.StartupPath
 
     Public Function baseUrlCRUD(linkapi As String, pdata As String, method As String) As JObject
         Dim o As JObject = Nothing
@@ -42,8 +42,8 @@ Module base_api
                         responsestring = sr.ReadToEnd
                     End Using
                     Console.WriteLine(pdata)
-                    Console.WriteLine(responsestring.ToString)
-                    o = JObject.Parse(responsestring.ToString)
+                    Console.WriteLine(responsestring)
+                    o = JObject.Parse(responsestring)
                 Case "GET"
                     Console.WriteLine(server_url & linkapi & "?" & pdata)
                     request = WebRequest.Create(server_url & linkapi & "?" & pdata)
@@ -232,8 +232,7 @@ Module base_api
                     item.CreateReader()
                     Select Case item.Name
                         Case "data"
-                            Dim dataproduk As ProdukDetail = JsonConvert.DeserializeObject(Of ProdukDetail)(item.Value.ToString)
-                            Return dataproduk
+                            Return JsonConvert.DeserializeObject(Of ProdukDetail)(item.Value.ToString)
                     End Select
                 Next
             Else
@@ -518,8 +517,6 @@ Module base_api
         End Try
     End Function
     Public Function dataSatuanByProduk(produk As ProdukDetail) As DataTable
-        Dim data_satuan_grosir As New DataTable
-        data_satuan_grosir = JsonConvert.DeserializeObject(Of DataTable)(JsonConvert.SerializeObject(produk.harga_grosir))
-        Return data_satuan_grosir
+        Return JsonConvert.DeserializeObject(Of DataTable)(JsonConvert.SerializeObject(produk.harga_grosir))
     End Function
 End Module

@@ -50,7 +50,7 @@ Module base_xml
     Private MyXML As New Xml.XmlDocument
     Private listNode As Xml.XmlNodeList
     Private serializer As Xml.Serialization.XmlSerializer
-    Public strPath As String = Application.StartupPath.ToString
+    Public strPath As String = Application.StartupPath
     ''' <summary>
     ''' Evaluated once, when the module is first used, so the date in the file name stays fixed for
     ''' the whole run. Entries written after midnight still go to the earlier day's file.

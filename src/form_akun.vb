@@ -90,8 +90,7 @@ Public Class form_akun
             End Try
         Else
             Try
-                Dim focusrow As Integer = Me.GridView1.FocusedRowHandle
-                Dim id As String = Me.GridView1.GetRowCellValue(focusrow, "id_akun").ToString
+                Dim id As String = Me.GridView1.GetRowCellValue(Me.GridView1.FocusedRowHandle, "id_akun").ToString
                 pdata = "id=" & id
                 pdata = pdata & "&username=" & Uri.EscapeDataString(isiUsername)
                 pdata = pdata & "&password=" & Uri.EscapeDataString(isiPassword)

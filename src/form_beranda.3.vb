@@ -42,10 +42,9 @@ Partial Public Class form_beranda
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim F As New form_tambah_supplier
-        Dim HasilForm As DialogResult = F.ShowDialog()
         ' The list reloads only when the dialog returns OK; a cancelled dialog leaves the grid as
         ' it was.
-        If HasilForm = System.Windows.Forms.DialogResult.OK Then
+        If F.ShowDialog() = DialogResult.OK Then
             ' Empty arguments load the list with no keyword and no city filter.
             Me.tampilDataSupplier("", "", "", "")
         End If

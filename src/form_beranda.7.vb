@@ -242,8 +242,7 @@ Partial Public Class form_beranda
     Private Sub GridView36_KeyDown(sender As Object, e As KeyEventArgs) Handles GridView36.KeyDown
         ' Exactly Ctrl+Delete. Ctrl+Shift+Delete or a plain Delete does nothing.
         If e.KeyCode = Keys.Delete And e.Modifiers = Keys.Control Then
-            Dim notanya = MessageBox.Show("Apakah anda yakin ingin hapus data ini?", "Konfirmasi", MessageBoxButtons.YesNo)
-            If Not notanya = DialogResult.Yes Then
+            If MessageBox.Show("Apakah anda yakin ingin hapus data ini?", "Konfirmasi", MessageBoxButtons.YesNo) <> DialogResult.Yes Then
                 Exit Sub
             End If
             Try

@@ -48,11 +48,11 @@ Public Class form_customer
             searchkota.ErrorText = "Kota wajib diisi"
             Exit Sub
         End If
-        If Convert.ToString(tbalamat.Text).Trim.Length = 0 Then
+        If tbalamat.Text.Trim.Length = 0 Then
             tbalamat.ErrorText = "Alamat wajib diisi"
             Exit Sub
         End If
-        If Convert.ToString(tbnotelpon.Text).Trim.Length = 0 Then
+        If tbnotelpon.Text.Trim.Length = 0 Then
             tbnotelpon.ErrorText = "Nomor Telpon wajib diisi"
             Exit Sub
         End If

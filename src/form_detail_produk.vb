@@ -128,7 +128,7 @@ Public Class form_detail_produk
             ' Otherwise both fields go out empty. If the load did not reach the data, the default
             ' True also sends them empty.
             pdata = pdata & "&stok_awal_id_satuan=" & If(is_stok_awal = True, "", Convert.ToString(searchstokawalsatuan.EditValue))
-            pdata = pdata & "&stok_awal_qty=" & If(is_stok_awal = True, "", Convert.ToString(tbqtystokawal.Text))
+            pdata = pdata & "&stok_awal_qty=" & If(is_stok_awal = True, "", tbqtystokawal.Text)
             pdata = pdata & "&id_pegawai=" & id_user
             ' This holds one JSON entry per unit row. qty carries the row's qty_kemasan.
             pdata = pdata & "&harga_jual_grosir=" & JsonConvert.SerializeObject(ListHarga)
@@ -137,8 +137,7 @@ Public Class form_detail_produk
             ' The token is stripped before the data is written to the console and the XML log.
             Dim pdataLog As String = pdata.Replace("&token=" & token, "")
             Console.WriteLine(pdataLog)
-            Dim json As New JObject
-            json = baseUrlCRUD("produk/edit", pdata, "POST")
+            Dim json As JObject = baseUrlCRUD("produk/edit", pdata, "POST")
             ' The token is removed from a deep clone, so json still holds it for the token read
             ' below.
             Dim jsonLog As JObject = If(json Is Nothing, Nothing, CType(json.DeepClone(), JObject))
@@ -221,8 +220,7 @@ Public Class form_detail_produk
             pdata &= "&for_kasir="
             pdata = pdata & "&token=" & token
             pdata = pdata & "&id_outlet=" & base_api.id_outlet
-            Dim json As New JObject
-            json = baseUrlCRUD("produk/detail", pdata, "GET")
+            Dim json As JObject = baseUrlCRUD("produk/detail", pdata, "GET")
             If sukses = True Then
                 token = json("token").ToString
                 If json("sukses").ToString = "True" Then

@@ -57,8 +57,8 @@ Public Class form_display_ke_etalase
 
         If is_display Then
             Try
-                pdata = "id_produk=" & Convert.ToString(id_produk)
-                pdata &= "&id_satuan=" & Convert.ToString(id_satuan)
+                pdata = "id_produk=" & id_produk
+                pdata &= "&id_satuan=" & id_satuan
                 pdata &= "&id_etalase_tujuan=" & Convert.ToString(searchetalasedisplay.EditValue)
                 pdata &= "&id_display_sumber=" & id_display_etalase
                 pdata &= "&expiry_date=" & Format(Convert.ToDateTime(dtexpired_date.EditValue), "yyyy-MM-dd")
@@ -89,8 +89,8 @@ Public Class form_display_ke_etalase
             End Try
         Else
             Try
-                pdata = "id_produk=" & Convert.ToString(id_produk)
-                pdata &= "&id_satuan=" & Convert.ToString(id_satuan)
+                pdata = "id_produk=" & id_produk
+                pdata &= "&id_satuan=" & id_satuan
                 pdata &= "&id_etalase_sumber=" & id_display_etalase
                 pdata &= "&id_display_tujuan=" & Convert.ToString(searchetalasedisplay.EditValue)
                 pdata &= "&expiry_date=" & Format(Convert.ToDateTime(dtexpired_date.EditValue), "yyyy-MM-dd")

@@ -34,8 +34,8 @@ Public Class form_etalase_ke_etalase
 
         Try
 
-            pdata = "id_produk=" & Convert.ToString(id_produk)
-            pdata = pdata & "&id_satuan=" & Convert.ToString(id_satuan)
+            pdata = "id_produk=" & id_produk
+            pdata = pdata & "&id_satuan=" & id_satuan
             pdata = pdata & "&id_etalase_sumber=" & id_etalase
             pdata = pdata & "&id_etalase_tujuan=" & Convert.ToString(searchetalasedisplay.EditValue)
             pdata = pdata & "&expiry_date=" & Format(Convert.ToDateTime(dtexpired_date.EditValue), "yyyy-MM-dd")

@@ -28,15 +28,10 @@ Public Class form_input_piutang
     ''' Runs once, from Load; a second call would add duplicate column names and throw.
     ''' </summary>
     Public Sub create_table()
-        Dim kolom1 As New DataColumn("waktu_created", GetType(String))
-        Dim kolom2 As New DataColumn("penggunaan_deposit", GetType(Decimal))
-        Dim kolom3 As New DataColumn("nilai_bayar", GetType(Decimal))
-        Dim kolom4 As New DataColumn("keterangan", GetType(String))
-
-        table.Columns.Add(kolom1)
-        table.Columns.Add(kolom2)
-        table.Columns.Add(kolom3)
-        table.Columns.Add(kolom4)
+        table.Columns.Add(New DataColumn("waktu_created", GetType(String)))
+        table.Columns.Add(New DataColumn("penggunaan_deposit", GetType(Decimal)))
+        table.Columns.Add(New DataColumn("nilai_bayar", GetType(Decimal)))
+        table.Columns.Add(New DataColumn("keterangan", GetType(String)))
 
         GridControl1.DataSource = table
 

@@ -49,9 +49,7 @@ Public Class form_konversi_produksi
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
         Dim f1 As New form_pilih_produk_etalase_display
-        Dim result As DialogResult = f1.ShowDialog()
-
-        If (result = DialogResult.OK) Then
+        If f1.ShowDialog() = DialogResult.OK Then
 
             jenis_sumber_etalase = f1.jenis_sumber
 

@@ -42,8 +42,8 @@ Public Class form_produk_display_ke_gudang_penerimaan
             Exit Sub
         End If
         Try
-            pdata = "id_produk=" & Convert.ToString(id_produk)
-            pdata = pdata & "&id_satuan=" & Convert.ToString(id_satuan)
+            pdata = "id_produk=" & id_produk
+            pdata = pdata & "&id_satuan=" & id_satuan
             pdata = pdata & "&jenis_sumber=" & If(is_display, "DISPLAY", "ETALASE")
             pdata = pdata & "&id_etalase_display=" & id_display_etalase
             ' Display moves send an empty expiry date; etalase moves send it as four-digit year,

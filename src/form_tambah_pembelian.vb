@@ -216,8 +216,7 @@ Public Class form_tambah_pembelian
                                 ' The table is cleared only when the reply carries a "data"
                                 ' property.
                                 tablepreorder.Clear()
-                                Dim jr = item.Value.ToString
-                                Dim aa = JsonConvert.DeserializeObject(Of List(Of detail_preorder_acc))(jr)
+                                Dim aa = JsonConvert.DeserializeObject(Of List(Of detail_preorder_acc))(item.Value.ToString)
                                 For Each zz As detail_preorder_acc In aa
                                     ' Values are positional and must follow the column order set
                                     ' in createTablePembelian: id_produk, nama_produk, id_satuan,

@@ -480,7 +480,7 @@ Public Class form_tambah_pembelian_manual
     End Sub
 
     Private Sub searchsupplier_EditValueChanged(sender As Object, e As EventArgs) Handles searchsupplier.EditValueChanged
-        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(searchsupplier.Properties.View, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = searchsupplier.Properties.View
         Dim index As Integer = view.FocusedRowHandle
         ' The deposit is taken from the "deposit" column of the popup's focused row and stored as
         ' raw text. The deposit-use check later converts it.

@@ -23,9 +23,9 @@ Public Class form_tambah_supplier
             tblimitjatuhtempo.ErrorText = "Saldo wajib diisi"
         ElseIf Convert.ToString(searchkota.EditValue) = "" Then
             searchkota.ErrorText = "Kota wajib diisi"
-        ElseIf Convert.ToString(tbalamat.Text).Trim.Length = 0 Then
+        ElseIf tbalamat.Text.Trim.Length = 0 Then
             tbalamat.ErrorText = "Alamat wajib diisi"
-        ElseIf Convert.ToString(tbnomortelpon.Text).Trim.Length = 0 Then
+        ElseIf tbnomortelpon.Text.Trim.Length = 0 Then
             tbnomortelpon.ErrorText = "Nomor Telpon wajib diisi"
         ElseIf is_new Then
             Try
