@@ -194,45 +194,24 @@ Public Class PenjualanTests
         Assert.Equal(1D, CDec(rows.Rows(0)("sisa_retur")))
     End Sub
 
-    ' Pembayaran Piutang: 2000 cash plus the member's whole deposit (2000) settle the 4000 owed.
-    <Fact>
-    Public Sub ReceivablePaymentWithDepositSettlesIt()
+    ' Pembayaran Piutang: cash plus the member's whole deposit (2000) settle the 4000 owed. With 2000 cash
+    ' the deposit is used up; with 3000 only the 1000 still owed comes off it. Either way the dialog shows
+    ' nothing left and takes no more payments, and the note is kept whole.
+    <Theory>
+    <InlineData("2000", "0")>
+    <InlineData("3000", "1000")>
+    Public Sub ReceivablePaymentWithDepositSettlesIt(tunai As String, depositLeft As String)
         Dim c = Member()
         Jual(Produk(), c)
         Dim s = Sale(c)
         Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
-        Dim paid As Integer = 0
+        Dim paid As Integer = 0, sisa As Object = Nothing, open = True, note As Object = Nothing
         TestEnv.OnDialog(Of form_input_piutang)(Sub(f)
-            Find(f, "Txtbayar").Text = "2000"
-            Find(f, "CheckEdit2").Checked = True
-            Find(f, "Button3").PerformClick()
-            paid = M(f, "GridView3").RowCount
-            f.Close()
-        End Sub)
-        Using f As New form_input_piutang With {.id = s("id_penjualan").ToString, .id_customer = c}
-            Find(f, "TxtSisa").Text = "4000"
-            f.ShowDialog()
-        End Using
-        Assert.Contains("Input data berhasil!", texts)
-        Assert.Equal(1, paid)
-        Assert.Equal("0", Sale(c)("sisa_kredit").ToString)
-        Assert.Equal("0", base_api.dataMaster("customer/list?id_customer=" & c).Rows(0)("deposit").ToString)
-    End Sub
-
-    ' A deposit above what is still owed pays only the rest: the dialog shows nothing left and takes no
-    ' more payments, and the note is kept whole.
-    <Fact>
-    Public Sub ReceivablePaymentWithMoreDepositThanOwedEndsAtZero()
-        Dim c = Member()
-        Jual(Produk(), c)
-        Dim s = Sale(c)
-        TestEnv.Answer(MsgBoxResult.Ok)
-        Dim sisa As Object = Nothing, open = True, note As Object = Nothing
-        TestEnv.OnDialog(Of form_input_piutang)(Sub(f)
-            Find(f, "Txtbayar").Text = "3000"
+            Find(f, "Txtbayar").Text = tunai
             Find(f, "CheckEdit2").Checked = True
             Find(f, "RichTextBox1").Text = "Tunai & deposit"
             Find(f, "Button3").PerformClick()
+            paid = M(f, "GridView3").RowCount
             sisa = Find(f, "TxtSisa").EditValue
             open = Find(f, "Button3").Enabled
             note = M(f, "GridView3").GetRowCellValue(0, "keterangan")
@@ -242,11 +221,13 @@ Public Class PenjualanTests
             Find(f, "TxtSisa").Text = "4000"
             f.ShowDialog()
         End Using
+        Assert.Contains("Input data berhasil!", texts)
+        Assert.Equal(1, paid)
         Assert.Equal(0D, Convert.ToDecimal(sisa))
         Assert.False(open)
         Assert.Equal("Tunai & deposit", note)
         Assert.Equal("0", Sale(c)("sisa_kredit").ToString)
-        Assert.Equal("1000", base_api.dataMaster("customer/list?id_customer=" & c).Rows(0)("deposit").ToString)
+        Assert.Equal(depositLeft, base_api.dataMaster("customer/list?id_customer=" & c).Rows(0)("deposit").ToString)
     End Sub
 
     ' FormBayar: a member who picks Deposit, then a card, can type the card amount again.
