@@ -49,7 +49,7 @@ Public Class form_display_ke_etalase
 
         ' qty is the source stock passed in by the caller. If it is left at 0, every positive
         ' input is rejected here.
-        If Convert.ToDecimal(tbqty.Text) > qty Then
+        If qtyValue > qty Then
             MsgBox("Qty yang diinput melebihi dari stok yang tersedia", vbExclamation, "Informasi")
             tbqty.Select()
             Exit Sub

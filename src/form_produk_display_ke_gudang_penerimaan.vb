@@ -36,7 +36,7 @@ Public Class form_produk_display_ke_gudang_penerimaan
             tbqty.Select()
             Exit Sub
         End If
-        If Convert.ToDecimal(tbqty.Text) > qty Then
+        If qtyValue > qty Then
             MsgBox("Qty yang diinput melebihi dari stok yang tersedia", vbExclamation, "Informasi")
             tbqty.Select()
             Exit Sub
