@@ -307,7 +307,7 @@ Partial Class form_beranda
     Private Sub GridControl7_DoubleClick(sender As Object, e As EventArgs) Handles GridControl7.DoubleClick
         ' Sales without a customer, or with a total_kredit of "0", have no receivable to pay and
         ' are refused.
-        If (GridView7.GetRowCellValue(GridView7.FocusedRowHandle, "nama_customer").ToString = "") Or GridView7.GetRowCellValue(GridView7.FocusedRowHandle, "total_kredit").ToString = "0" Then
+        If (Convert.ToString(GridView7.GetRowCellValue(GridView7.FocusedRowHandle, "nama_customer")) = "") Or Convert.ToString(GridView7.GetRowCellValue(GridView7.FocusedRowHandle, "total_kredit")) = "0" Then
             MsgBox("Transaksi ini tidak ada piutang.", MsgBoxStyle.Information, "Pesan")
             Return
         End If

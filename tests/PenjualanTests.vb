@@ -230,6 +230,21 @@ Public Class PenjualanTests
         Assert.Equal(depositLeft, base_api.dataMaster("customer/list?id_customer=" & c).Rows(0)("deposit").ToString)
     End Sub
 
+    ' Daftar Piutang: a double-click on the list left empty for a customer without sales opens no payment.
+    <Fact>
+    Public Sub DoubleClickOnEmptyReceivablesListOpensNoPayment()
+        Dim c = Member()
+        Dim texts = TestEnv.Answer(MsgBoxResult.Ok)
+        Using b = Beranda()
+            b.rbpercustpiutang.Checked = True
+            b.searchcustomerpiutang.EditValue = c
+            Run(b, "Button29_Click")
+            Assert.Equal(0, b.GridView7.RowCount)
+            Run(b, "GridControl7_DoubleClick")
+        End Using
+        Assert.Contains("Transaksi ini tidak ada piutang.", texts)
+    End Sub
+
     ' FormBayar: a member who picks Deposit, then a card, can type the card amount again.
     <Fact>
     Public Sub MemberSwitchingFromDepositToCardCanTypeTheAmount()
