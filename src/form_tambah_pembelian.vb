@@ -71,7 +71,7 @@ Public Class form_tambah_pembelian
             GridView1.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "id_satuan", Convert.ToString(frm.SearchLookUpEdit2.EditValue))
             GridView1.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "nama_satuan", Convert.ToString(frm.SearchLookUpEdit2.Properties.GetDisplayText(frm.SearchLookUpEdit2.EditValue)))
             GridView1.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "qty", Convert.ToDecimal(frm.TextEdit1.Text))
-            GridView1.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "harga_pokok_produksi", Convert.ToDecimal(frm.TextEdit2.Text))
+            GridView1.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, "harga", Convert.ToDecimal(frm.TextEdit2.Text))
             GridView1.UpdateCurrentRow()
         End If
 

@@ -184,15 +184,20 @@ Public Class PembelianTests
         Dim beli As New form_tambah_pembelian With {.id_preorder = id, .id_supplier = d(0)}
         beli.tbdeposit.Text = "0"
         beli.dttgltransaksi.EditValue = Now
+        Dim added As String() = Nothing
         TestEnv.OnDialog(Of form_tambah_pembelian)(Sub(f)
                                                        f.tbnomorfaktur.Text = Uniq("INV")
                                                        f.GridView1.SetRowCellValue(0, "qty", 5D)
                                                        f.GridView1.SetRowCellValue(0, "harga", 10000D)
+                                                       PickProduct(d, "2", "7000")
+                                                       Run(f, "Button3_Click")
+                                                       added = {Convert.ToString(f.GridView1.GetRowCellValue(1, "harga")), Convert.ToString(f.GridView1.GetRowCellValue(1, "subtotal"))}
                                                        f.Button2.PerformClick()
                                                    End Sub)
         Assert.Equal(DialogResult.OK, beli.ShowDialog())
+        Assert.Equal({"7000", "14000"}, added)
         Assert.Equal("DONE", Status()("status").ToString)
-        Assert.Equal("5", Penerimaan(d(1)))
+        Assert.Equal("7", Penerimaan(d(1)))
     End Sub
 
     ' form_beranda's Tambah on Daftar Pembelian: an empty choice is refused; "manual" opens the manual purchase.
