@@ -538,7 +538,7 @@ Public Class Form_input_penjualan
             Dim qty_dasar = qt * qt_kemasan
 
             row.Item("id_produk") = GridView1.GetRowCellValue(a, "id_produk").ToString
-            row.Item("qty") = String.Format("{0:n2}", qty_dasar).Replace(",", ".")
+            row.Item("qty") = String.Format("{0:F2}", qty_dasar).Replace(",", ".")
             tbl_produk.Rows.Add(row)
         Next
 

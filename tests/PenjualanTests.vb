@@ -101,6 +101,32 @@ Public Class PenjualanTests
         Assert.Equal({"9000", "5000", "4000", Format(Today.AddDays(14), "yyyy-MM-dd")}, {s("total_transaksi").ToString, s("bayar").ToString, s("sisa_kredit").ToString, s("jatuh_tempo").ToString})
     End Sub
 
+    ' A line of 1000 pieces reaches payment as "1000.00", with no thousands separator.
+    <Fact>
+    Public Sub ThousandPiecesReachPaymentAsOneNumber()
+        Dim p = Produk()
+        Dim qty As String = Nothing
+        TestEnv.Answer(MsgBoxResult.Ok)
+        TestEnv.OnDialog(Of Form_input_penjualan)(Sub(f)
+            TestEnv.OnDialog(Of Form_in_produk_penjualan)(Sub(d)
+                Find(d, "SearchLookUpEdit1").EditValue = p(0)
+                Find(d, "TextEdit2").Text = "1000"
+                Find(d, "Button2").PerformClick()
+            End Sub)
+            Run(f, "Button3_Click")
+            TestEnv.OnDialog(Of FormBayar)(Sub(b)
+                qty = DirectCast(b.GetType().GetField("tb_temp", Any).GetValue(b), DataTable).Rows(0)("qty").ToString
+                b.Close()
+            End Sub)
+            Run(f, "ButtonBayar_Click")
+            f.Close()
+        End Sub)
+        Using f As New Form_input_penjualan
+            f.ShowDialog()
+        End Using
+        Assert.Equal("1000.00", qty)
+    End Sub
+
     ' FormBayar's own check: a walk-in buyer must pay the whole total.
     <Fact>
     Public Sub NonMemberPayingLessThanTotalIsRefused()
